@@ -27,7 +27,7 @@ Module mdlGral
     ''' </summary>
     Public Function controlSerial() As Boolean
         Dim Blist As ManagementObjectCollection = BaseBoard.Get()
-        BoardInfo = Blist(0)
+        BoardInfo = Blist.Cast(Of ManagementObject)()(0)
         If My.Settings.serial = BoardInfo.Properties("SerialNumber").Value Then
             Return True
         Else
@@ -42,7 +42,7 @@ Module mdlGral
         'GUARDA SERIAL DE LA MAQUINA
         Try
             Dim Blist As ManagementObjectCollection = BaseBoard.Get
-            BoardInfo = Blist(0)
+            BoardInfo = Blist.Cast(Of ManagementObject)()(0)
             My.Settings.serial = BoardInfo.Properties("SerialNumber").Value
             My.Settings.Save()
         Catch ex As Exception

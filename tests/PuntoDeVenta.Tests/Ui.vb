@@ -1,0 +1,71 @@
+Imports System.Reflection
+
+''' <summary>
+''' Drives the program's forms as a user does. Message boxes and modal dialogs run their own
+''' message loops; a timer that ticks inside those loops reads and answers them.
+''' </summary>
+Public Module Ui
+    ''' <summary>Texts of the message boxes shown since the last Reset.</summary>
+    Public ReadOnly Messages As New List(Of String)
+    ''' <summary>Buttons that the next message boxes are answered with, in order; then Yes/OK.</summary>
+    Public ReadOnly Answers As New Queue(Of DialogResult)
+    Private ReadOnly Dialogs As New Dictionary(Of String, Action(Of Form))
+    Private ReadOnly Answered As New HashSet(Of Form)
+    Private ReadOnly Seen As New Dictionary(Of Form, Date)
+    Private WithEvents Clock As Timer
+
+    ''' <summary>Starts a test: forgets messages and handlers, and ticks on this thread.</summary>
+    Public Sub Reset()
+        Messages.Clear() : Answers.Clear() : Dialogs.Clear() : Answered.Clear() : Seen.Clear()
+        If Clock IsNot Nothing Then Clock.Dispose()
+        Clock = New Timer With {.Interval = 40}
+        Clock.Start()
+    End Sub
+
+    ''' <summary>Runs handler once on the modal form of that Name when it opens.</summary>
+    Public Sub OnDialog(formName As String, handler As Action(Of Form))
+        Dialogs(formName) = handler
+    End Sub
+
+    Public Function LastMessage() As String
+        Return If(Messages.Count = 0, "", Messages(Messages.Count - 1))
+    End Function
+
+    Private Sub Clock_Tick(sender As Object, e As EventArgs) Handles Clock.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Answered.Contains(f) OrElse Not f.Visible Then Continue For
+            If f.GetType().Name = "MessageBoxForm" Then
+                Answered.Add(f)
+                Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
+                Messages.Add(CStr(f.GetType().GetField("msgbox_text", flags).GetValue(f)))
+                Dim want = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.Yes)
+                Dim buttons = f.Controls.OfType(Of Button)().ToList()
+                Dim b = If(buttons.FirstOrDefault(Function(x) x.DialogResult = want),
+                           If(buttons.FirstOrDefault(Function(x) x.DialogResult = DialogResult.OK), buttons(0)))
+                b.PerformClick()
+            ElseIf f.Modal AndAlso Dialogs.ContainsKey(f.Name) Then
+                Answered.Add(f)
+                Dim h = Dialogs(f.Name)
+                Dialogs.Remove(f.Name)
+                h(f)
+            ElseIf f.Modal Then
+                ' A dialog the test did not expect: close it after a while so the test fails, not hangs.
+                If Not Seen.ContainsKey(f) Then Seen(f) = Date.Now
+                If (Date.Now - Seen(f)).TotalSeconds > 15 Then
+                    Answered.Add(f)
+                    Messages.Add("unexpected dialog " & f.Name)
+                    f.Close()
+                End If
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Lets the forms handle what is queued (timers, layout, binding).</summary>
+    Public Sub Pump(Optional milliseconds As Integer = 100)
+        Dim until = Date.Now.AddMilliseconds(milliseconds)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop While Date.Now < until
+    End Sub
+End Module
