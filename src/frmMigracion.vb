@@ -187,7 +187,7 @@ Public Class frmMigracion
 
                 ' With no column list, the VALUES order must match the column order of ARTICULO.
                 _sql = "INSERT INTO ARTICULO VALUES (@codigo,@codbarra,@descripcion,'A',
-                                        @categoria,@ubicacion,@costo,@venta,@iva,@proveedor,@deposito,'S')"
+                                        @categoria,@ubicacion,@costo,@venta,@iva,@proveedor,@deposito,'S','')"
                 _SQLCOMMAND = New SqlCommand(_sql, _Conexion)
                 _SQLCOMMAND.Parameters.AddWithValue("@codigo", COL1)
                 _SQLCOMMAND.Parameters.AddWithValue("@codbarra", COL3)
