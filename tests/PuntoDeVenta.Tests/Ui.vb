@@ -14,13 +14,40 @@ Public Module Ui
     Private ReadOnly Seen As New Dictionary(Of Form, Date)
     Private WithEvents Clock As Timer
 
-    ''' <summary>Starts a test: forgets messages and handlers, and ticks on this thread.</summary>
+    ''' <summary>Starts a test: hides the last test's windows, forgets messages and handlers, and ticks on this thread.</summary>
     Public Sub Reset()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Hide()
+        Next
         Messages.Clear() : Answers.Clear() : Dialogs.Clear() : Answered.Clear() : Seen.Clear()
         If Clock IsNot Nothing Then Clock.Dispose()
         Clock = New Timer With {.Interval = 40}
         Clock.Start()
     End Sub
+
+    ''' <summary>Logs in from frmLogin, as clsInicio starts the program behind the licence check.</summary>
+    Public Function Login(Optional user As String = "admin", Optional password As String = "admin") As frmPrincipal
+        Reset()
+        frmprincial = Nothing
+        login = New frmLogin
+        login.Show()
+        login.txtusr.Text = user
+        login.txtpass.Text = password
+        login.btnIngresar.PerformClick()
+        Return frmprincial
+    End Function
+
+    ''' <summary>Clicks a menu button of the main window and returns the screen it hosts.</summary>
+    Public Function Open(menuButton As Button) As Form
+        menuButton.PerformClick()
+        Pump()
+        Return CType(frmprincial.PanelFrm.Controls(0), Form)
+    End Function
+
+    ''' <summary>A code no other test uses.</summary>
+    Public Function Unique(prefix As String) As String
+        Return prefix & (Date.Now.Ticks \ 10000 Mod 100000000).ToString()
+    End Function
 
     ''' <summary>Runs handler once on the modal form of that Name when it opens.</summary>
     Public Sub OnDialog(formName As String, handler As Action(Of Form))
