@@ -29,11 +29,11 @@ Public Module Ui
     Public Function Login(Optional user As String = "admin", Optional password As String = "admin") As frmPrincipal
         Reset()
         frmprincial = Nothing
-        login = New frmLogin
-        login.Show()
-        login.txtusr.Text = user
-        login.txtpass.Text = password
-        login.btnIngresar.PerformClick()
+        mdlGral.login = New frmLogin
+        mdlGral.login.Show()
+        mdlGral.login.txtusr.Text = user
+        mdlGral.login.txtpass.Text = password
+        mdlGral.login.btnIngresar.PerformClick()
         Return frmprincial
     End Function
 
