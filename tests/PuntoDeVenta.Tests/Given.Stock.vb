@@ -1,0 +1,85 @@
+''' <summary>Categories, warehouses, locations, articles and goods entries, entered through the program's screens.</summary>
+Partial Public Class Given
+    ''' <summary>A new category saved through frmAdmin → frmCat; returns CATEGORIA.ID.</summary>
+    Public Shared Function Category() As Integer
+        Dim name = Ui.Unique("CAT ")
+        Dim f = CType(OpenAdmin("btncat"), frmCat)
+        f.txtCat.Text = name
+        f.btnAdd.PerformClick()
+        Return CInt(Check(Db.Scalar("SELECT MAX(ID) FROM CATEGORIA WHERE DESCRIP = @p0", name), "category"))
+    End Function
+
+    ''' <summary>A new warehouse saved through frmAdmin → frmAlm_Ubi; returns ALMACEN.ID.</summary>
+    Public Shared Function Warehouse() As Integer
+        Dim name = Ui.Unique("ALM ")
+        Dim f = CType(OpenAdmin("btnalm"), frmAlm_Ubi)
+        f.txtalm.Text = name
+        f.btnAddAlm.PerformClick()
+        Return CInt(Check(Db.Scalar("SELECT MAX(ID) FROM ALMACEN WHERE DESCRIP = @p0", name), "warehouse"))
+    End Function
+
+    ''' <summary>A new location saved through frmAdmin → frmAlm_Ubi; returns UBICACION.ID.</summary>
+    Public Shared Function Location() As Integer
+        Dim name = Ui.Unique("UBI ")
+        Dim f = CType(OpenAdmin("btnalm"), frmAlm_Ubi)
+        f.txtubi.Text = name
+        f.btnAddUbi.PerformClick()
+        Return CInt(Check(Db.Scalar("SELECT MAX(ID) FROM UBICACION WHERE DESCRIP = @p0", name), "location"))
+    End Function
+
+    ''' <summary>
+    ''' A new article (TIPO A, IVA 10, barcode from btncb) saved through frmArticulos with its first stock
+    ''' row in its default warehouse (a new one unless given); returns its code (ARTICULO.CODIGO).
+    ''' </summary>
+    Public Shared Function Article(Optional stock As Integer = 0, Optional price As Integer = 10000,
+                                   Optional cost As Integer = 6000, Optional warehouseId As Integer = 0,
+                                   Optional minimum As Integer = 0) As String
+        Dim cat = Category(), ubi = Location(), supplier = Given.Supplier()
+        If warehouseId = 0 Then warehouseId = Warehouse()
+        Dim code = Ui.Unique("")
+        Dim f = CType(OpenStock(frmprincial.Button19), frmArticulos)
+        f.txtcod.Text = code
+        f.txtdes.Text = "Articulo " & code
+        f.btncb.PerformClick()
+        f.cmbtip.SelectedValue = "A"
+        f.cmbCAT.SelectedValue = cat
+        f.cmbUB.SelectedValue = ubi
+        f.cmbPro.SelectedValue = supplier
+        f.cmbal.SelectedValue = warehouseId
+        f.cmbIVA.Text = "10"
+        f.txtPC.Text = cost.ToString()
+        f.txtPV.Text = price.ToString()
+        f.xxx.SelectedIndex = 1 ' the inventory tab builds the stock row for cmbal's warehouse
+        f.gridet.Rows(0).Cells(1).Value = stock.ToString()
+        f.gridet.Rows(0).Cells(2).Value = minimum.ToString()
+        f.btnG.PerformClick()
+        Check(Db.Scalar("SELECT CODIGO FROM ARTICULO_DETALLE WHERE CODIGO = @p0", code), "article")
+        Return code
+    End Function
+
+    ''' <summary>A goods entry of one article line saved through frmEnt_Articulos into that warehouse; returns ENTRADA_CAB.ID.</summary>
+    Public Shared Function GoodsEntry(code As String, quantity As Integer, warehouseId As Integer) As Integer
+        Dim f = CType(OpenStock(frmprincial.Button18), frmEnt_Articulos)
+        f.cmbA.SelectedValue = warehouseId
+        TypeIntoCell(f.gridDet, 0, 0, code)
+        TypeIntoCell(f.gridDet, 0, 2, quantity.ToString())
+        f.btnG.PerformClick()
+        Return CInt(Check(Db.Scalar("SELECT MAX(REF_ID) FROM ENTRADA_DET WHERE COD_ARTICULO = @p0", code), "goods entry"))
+    End Function
+
+    ''' <summary>Opens the Inventario submenu as a user does (a hidden button does not click), then one of its screens.</summary>
+    Public Shared Function OpenStock(menuButton As Button) As Form
+        If frmprincial Is Nothing Then Ui.Login()
+        If Not frmprincial.panelInv.Enabled Then frmprincial.btnInv.PerformClick()
+        Return Ui.Open(menuButton)
+    End Function
+
+    ''' <summary>Types a value into a grid cell as a user does: begin edit, text, end edit (CellEndEdit runs).</summary>
+    Public Shared Sub TypeIntoCell(grid As DataGridView, row As Integer, col As Integer, value As String)
+        grid.CurrentCell = grid.Rows(row).Cells(col)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = value
+        grid.EndEdit()
+        Ui.Pump(50)
+    End Sub
+End Class
