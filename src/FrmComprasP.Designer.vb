@@ -1141,8 +1141,8 @@ Partial Class frmcompras
         '
         'FKCOMPRASDIDFA18EBB532BindingSource
         '
-        Me.FKCOMPRASDIDFA18EBB532BindingSource.DataMember = "FK__COMPRAS_D__ID_FA__18EBB532"
         Me.FKCOMPRASDIDFA18EBB532BindingSource.DataSource = Me.COMPRASCABBindingSource
+        Me.FKCOMPRASDIDFA18EBB532BindingSource.DataMember = "FK__COMPRAS_D__ID_FA__18EBB532"
         '
         'COMPRAS_CABTableAdapter
         '

@@ -899,8 +899,8 @@ Partial Class FrmRecibos
         '
         'FKRECIBOSDIDRE30C33EC3BindingSource
         '
-        Me.FKRECIBOSDIDRE30C33EC3BindingSource.DataMember = "FK__RECIBOS_D__ID_RE__30C33EC3"
         Me.FKRECIBOSDIDRE30C33EC3BindingSource.DataSource = Me.RECIBOSCABBindingSource
+        Me.FKRECIBOSDIDRE30C33EC3BindingSource.DataMember = "FK__RECIBOS_D__ID_RE__30C33EC3"
         '
         'RECIBOS_DETTableAdapter
         '

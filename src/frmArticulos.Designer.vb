@@ -1033,8 +1033,8 @@ Partial Class frmArticulos
         '
         'FKARTICULOCODIG24927208BindingSource
         '
-        Me.FKARTICULOCODIG24927208BindingSource.DataMember = "FK__ARTICULO___CODIG__24927208"
         Me.FKARTICULOCODIG24927208BindingSource.DataSource = Me.ARTICULOBindingSource
+        Me.FKARTICULOCODIG24927208BindingSource.DataMember = "FK__ARTICULO___CODIG__24927208"
         '
         'BunifuElipse1
         '

@@ -817,8 +817,8 @@ Partial Class frmEnt_Articulos
         '
         'FKENTRADADREFI6A30C649BindingSource
         '
-        Me.FKENTRADADREFI6A30C649BindingSource.DataMember = "FK__ENTRADA_D__REF_I__6A30C649"
         Me.FKENTRADADREFI6A30C649BindingSource.DataSource = Me.ENTRADACABBindingSource
+        Me.FKENTRADADREFI6A30C649BindingSource.DataMember = "FK__ENTRADA_D__REF_I__6A30C649"
         '
         'frmEnt_Articulos
         '

@@ -862,8 +862,8 @@ Partial Class frmPedidos
         '
         'FKPEDIDODEIDFA398D8EEEBindingSource
         '
-        Me.FKPEDIDODEIDFA398D8EEEBindingSource.DataMember = "FK__PEDIDO_DE__ID_FA__398D8EEE"
         Me.FKPEDIDODEIDFA398D8EEEBindingSource.DataSource = Me.PEDIDOCABBindingSource
+        Me.FKPEDIDODEIDFA398D8EEEBindingSource.DataMember = "FK__PEDIDO_DE__ID_FA__398D8EEE"
         '
         'PEDIDO_CABTableAdapter
         '

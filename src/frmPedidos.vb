@@ -367,7 +367,7 @@ Public Class frmPedidos
         Me.gridDet.DataSource = FKPEDIDODEIDFA398D8EEEBindingSource
         Me.gridDet.Columns("ID").Visible = False
         Me.gridDet.Columns("ID_FAC").Visible = False
-        Me.gridDet.Columns("Secuencia").Visible = False
+        Me.gridDet.Columns("SECUENCIA").Visible = False
         Me.gridDet.Columns("COSTO").Visible = False
         Me.btnG.Enabled = False
         Me.nvgNew.Enabled = True

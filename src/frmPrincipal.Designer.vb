@@ -413,7 +413,6 @@ Partial Class frmPrincipal
         Me.MuestraP.SetDecoration(Me.btnCom, BunifuAnimatorNS.DecorationType.None)
         Me.OculPanel.SetDecoration(Me.btnCom, BunifuAnimatorNS.DecorationType.None)
         Me.SlideSM.SetDecoration(Me.btnCom, BunifuAnimatorNS.DecorationType.None)
-        Me.btnCom.Enabled = False
         Me.btnCom.FlatAppearance.BorderSize = 0
         Me.btnCom.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnCom.Flip = FontAwesome.Sharp.FlipOrientation.Normal
@@ -645,7 +644,6 @@ Partial Class frmPrincipal
         Me.MuestraP.SetDecoration(Me.Button10, BunifuAnimatorNS.DecorationType.None)
         Me.OculPanel.SetDecoration(Me.Button10, BunifuAnimatorNS.DecorationType.None)
         Me.SlideSM.SetDecoration(Me.Button10, BunifuAnimatorNS.DecorationType.None)
-        Me.Button10.Enabled = False
         Me.Button10.FlatAppearance.BorderSize = 0
         Me.Button10.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button10.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

@@ -165,7 +165,6 @@ Partial Class frmTimbradoProv
         '
         Me.txttimbrado.BackColor = System.Drawing.Color.White
         Me.txttimbrado.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.txttimbrado.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TIMBRADOPROVEEDORBindingSource, "TIMBRADO", True))
         Me.txttimbrado.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txttimbrado.Location = New System.Drawing.Point(123, 82)
         Me.txttimbrado.MaxLength = 10

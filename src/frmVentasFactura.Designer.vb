@@ -804,7 +804,6 @@ Partial Class frmVentasFactura
         Me.gridDet.ColumnHeadersHeight = 25
         Me.gridDet.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
         Me.gridDet.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Secuencia, Me.CODARTICULODataGridViewTextBoxColumn, Me.CANTIDADDataGridViewTextBoxColumn, Me.PRECIODataGridViewTextBoxColumn, Me.DESCUENTODataGridViewTextBoxColumn, Me.IVADataGridViewTextBoxColumn, Me.SUBTOTALDataGridViewTextBoxColumn})
-        Me.gridDet.DataSource = Me.FKVENTADETIDFA123EB7A3BindingSource
         DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle3.BackColor = System.Drawing.Color.White
         DataGridViewCellStyle3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -884,8 +883,8 @@ Partial Class frmVentasFactura
         '
         'FKVENTADETIDFA123EB7A3BindingSource
         '
-        Me.FKVENTADETIDFA123EB7A3BindingSource.DataMember = "FK__VENTA_DET__ID_FA__123EB7A3"
         Me.FKVENTADETIDFA123EB7A3BindingSource.DataSource = Me.VENTACABBindingSource
+        Me.FKVENTADETIDFA123EB7A3BindingSource.DataMember = "FK__VENTA_DET__ID_FA__123EB7A3"
         '
         'navigatorArt
         '

@@ -70,6 +70,7 @@ Public Class frmVentasFactura
 
             VENTA_DETTableAdapter.Fill(DatasetVentasClientes.VENTA_DET)
             VENTA_CABTableAdapter.Fill(DatasetVentasClientes.VENTA_CAB)
+            gridDet.DataSource = FKVENTADETIDFA123EB7A3BindingSource
 
             nvgdel.Enabled = True
             nvgList.Enabled = False

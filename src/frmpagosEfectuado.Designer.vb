@@ -830,8 +830,8 @@ Partial Class frmpagosEfectuado
         '
         'FKPAGOSDETIDRE76969D2EBindingSource
         '
-        Me.FKPAGOSDETIDRE76969D2EBindingSource.DataMember = "FK__PAGOS_DET__ID_RE__76969D2E"
         Me.FKPAGOSDETIDRE76969D2EBindingSource.DataSource = Me.PAGOSCABBindingSource
+        Me.FKPAGOSDETIDRE76969D2EBindingSource.DataMember = "FK__PAGOS_DET__ID_RE__76969D2E"
         '
         'PAGOS_DETTableAdapter
         '

@@ -75,8 +75,8 @@ Partial Public Class Given
         Return Saved(f)
     End Function
 
-    ''' <summary>An order (frmPedidos, from the menu) for that customer, picked with listacliente, of one unit of each article; returns PEDIDO_CAB.ID.</summary>
-    Public Shared Function Order(customer As String, ParamArray articles() As String) As Integer
+    ''' <summary>An order (frmPedidos, from the menu) for that customer, picked with listacliente, under that condition, of one unit of each article; returns PEDIDO_CAB.ID.</summary>
+    Public Shared Function Order(customer As String, condition As Integer, ParamArray articles() As String) As Integer
         Dim f = CType(Ui.Open(SalesMenu(frmprincial.Button4)), frmPedidos)
         Ui.OnDialog("listacliente", Sub(d)
                                         Dim l = CType(d, listacliente)
@@ -85,6 +85,7 @@ Partial Public Class Given
                                         l.btnG.PerformClick()
                                     End Sub)
         f.btnbusca.PerformClick()
+        f.cmbcond.SelectedValue = condition
         For Each a In articles
             f.txtcod.Text = a
             PressKey(f.txtcod, Keys.Enter)

@@ -50,8 +50,9 @@ Partial Public Class Given
         f.txtPC.Text = cost.ToString()
         f.txtPV.Text = price.ToString()
         f.xxx.SelectedIndex = 1 ' the inventory tab builds the stock row for cmbal's warehouse
-        f.gridet.Rows(0).Cells(1).Value = stock.ToString()
-        f.gridet.Rows(0).Cells(2).Value = minimum.ToString()
+        TypeIntoCell(f.gridet, 0, 0, warehouseId.ToString()) ' under Mono the cell opens for editing empty
+        TypeIntoCell(f.gridet, 0, 1, stock.ToString())
+        TypeIntoCell(f.gridet, 0, 2, minimum.ToString())
         f.btnG.PerformClick()
         Check(Db.Scalar("SELECT CODIGO FROM ARTICULO_DETALLE WHERE CODIGO = @p0", code), "article")
         Return code

@@ -1,0 +1,57 @@
+Imports System.Reflection
+
+''' <summary>The program's own queries as the database server answers them: rights, searches, errors.</summary>
+Public Class ServerTests
+    <Fact>
+    Public Sub RightsAreReadForTheLoggedInUserAndAreNoneForAnUnknownOne()
+        Ui.Login()
+        Try
+            Assert.Equal({"Y", "Y", "Y"}, Rights("frmVentasC"))
+            Usuario = Ui.Unique("nadie")
+            Assert.Equal({"N", "N", "N"}, Rights("frmVentasC"))
+            Assert.Empty(Ui.Messages)
+        Finally
+            Usuario = "admin"
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PartnerSearchFindsAnyPartOfNameOrCodeWhateverTheCase()
+        Ui.Login()
+        Dim code = Given.Customer("Juan PEÑA Benítez")
+        Dim f = CType(Ui.Open(frmprincial.btnSN), frmSocioNegocio)
+        f.nvgList.PerformClick() ' the search button shows in list mode
+        Dim found As New List(Of Boolean)
+        Ui.OnDialog("listacliente", Sub(d)
+                                        Dim l = CType(d, listacliente)
+                                        For Each typed In {"peña benÍtez", code.Substring(0, 6).ToLower(), Ui.Unique("Ninguno")}
+                                            l.txtbus.Text = typed
+                                            GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l.txtbus, {New KeyEventArgs(Keys.Z)})
+                                            found.Add(l.gridDet.Rows.Cast(Of DataGridViewRow)().Any(Function(r) CStr(r.Cells(0).Value) = code))
+                                        Next
+                                        l.closep.PerformClick()
+                                    End Sub)
+        f.btnbus.PerformClick()
+        Assert.Equal({True, True, False}, found)
+        Assert.Empty(Ui.Messages)
+    End Sub
+
+    <Fact>
+    Public Sub FailingStatementShowsTheServersMessage()
+        Ui.Login()
+        Dim adm = CType(Ui.Open(frmprincial.btnAdm), frmAdmin)
+        Ui.Pump(300)
+        adm.btnTimE.PerformClick()
+        Dim f = CType(adm.pnlP.Controls(0), frmTimEmpresa)
+        Dim serie = Ui.Unique("E")
+        f.griTimbrado.Rows.Add(Nothing, "FC", serie, "123", "001", "001", "31/02/" & Today.Year, "31/12/" & Today.Year, "1", "999", Nothing)
+        f.btnG.PerformClick()
+        Assert.Single(Ui.Messages)
+        Assert.StartsWith("Error ObtenidoConversion failed when converting date and/or time from character string.", Ui.LastMessage())
+        Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM SERIES_TIMBRADO WHERE SERIES = @p0", serie)))
+    End Sub
+
+    Private Shared Function Rights(form As String) As String()
+        Return CType(PERMISOS(form), ArrayList).Cast(Of Object)().Select(Function(v) CStr(v)).ToArray()
+    End Function
+End Class
