@@ -3,17 +3,21 @@ Imports System.Reflection
 ''' <summary>D1-D3: the dashboard's cards, charts and drill-downs (frmDashboard, frmQuerys).</summary>
 Public Class DashboardTests
     <Fact>
-    Public Sub CardsAddUpTodaysReceiptsProfitLowStockAndReceivables()
+    Public Sub CardsAddUpTodaysReceiptsProfitLowStockPayablesAndReceivables()
         Ui.Login()
         Dim customer = Given.Customer()
         Dim condition = Given.Condition(30)
+        Dim supplier = Given.Supplier()
+        Given.SupplierStamp(supplier)
+        Dim bought = Given.Article(stock:=1, tipo:="C")
         Dim before = Cards()
         Dim a = Given.Article(stock:=3, price:=10000, cost:=6000, minimum:=2)
         Given.CashSale(customer, a)
         Given.CreditSale(customer, condition, a)
+        Given.PurchaseInvoice(supplier, (bought, 2, 5000))
         Dim after = Cards()
         ' income, profit, payments, low stock, payables, receivables
-        Assert.Equal({10000.0, 4000, 0, 1, 0, 10000}, after.Zip(before, Function(x, y) x - y))
+        Assert.Equal({10000.0, 4000, 0, 1, 10000, 10000}, after.Zip(before, Function(x, y) x - y))
     End Sub
 
     <Fact>
@@ -63,9 +67,12 @@ Public Class DashboardTests
         Ui.Login()
         Dim customer = Given.Customer()
         Dim condition = Given.Condition(15)
+        Dim supplier = Given.Supplier()
+        Given.SupplierStamp(supplier)
         Dim a = Given.Article(stock:=2, price:=7000, minimum:=1)
         Given.CashSale(customer, a)
         Dim invoice = Given.CreditSale(customer, condition, a)
+        Dim purchase = Given.PurchaseInvoice(supplier, (Given.Article(stock:=1, tipo:="C"), 3, 1500))
         Dim d = Dashboard()
 
         Dim income = Drill(d, d.LinkIng)
@@ -80,6 +87,10 @@ Public Class DashboardTests
         row = unpaid.Rows.Cast(Of DataRow)().Single(Function(r) CStr(r("CLIENTE")) = customer)
         Assert.Equal({CDec(invoice), 7000D, 0D, 7000D}, {CDec(row("ID")), CDec(row("TOTAL_FACTURA")), CDec(row("PAGADO")), CDec(row("DEUDA"))})
         Assert.Equal(Today.AddDays(14), CDate(row("FECHA_VENCIMIENTO")))
+
+        Dim payable = Drill(d, d.LinkApagar)
+        row = payable.Rows.Cast(Of DataRow)().Single(Function(r) CStr(r("CLIENTE")) = supplier)
+        Assert.Equal({CDec(purchase), 4500D, 0D, 4500D}, {CDec(row("ID")), CDec(row("TOTAL_FACTURA")), CDec(row("PAGADO")), CDec(row("DEUDA"))})
     End Sub
 
     ''' <summary>Opens the dashboard from the menu and lets its charts bind.</summary>
