@@ -616,7 +616,7 @@ Public Class frmVentasC
                 ' overwritten each time.
                 txtcli.Text = _sqlreaderPed(0).ToString
                 txtNom.Text = _sqlreaderPed(1).ToString
-                cmbcond.SelectedValue = _sqlreaderPed(2).ToString
+                cmbcond.SelectedValue = _sqlreaderPed(2)
                 Dim codigoart As String = _sqlreaderPed(3)
                 Dim descrip As String = _sqlreaderPed(4)
                 Dim CANTIDADart As Decimal = _sqlreaderPed(5)

@@ -48,7 +48,7 @@ Public Class SalesTests
     End Sub
 
     <Fact>
-    Public Sub CustomerIsTakenByCodeOrFromPickerAndNewOneOpensModal()
+    Public Sub CustomerIsTakenByCodeOrFromPickerOrCreatedInTheModalForm()
         Ui.Login()
         Dim name = Ui.Unique("Cliente ")
         Dim cli = Given.Customer(name)
@@ -67,13 +67,18 @@ Public Class SalesTests
         f.btnbusca.PerformClick()
         Assert.Equal(cli, f.txtcli.Text)
         Assert.Equal(name, f.txtNom.Text)
-        Dim opened = False
+        Dim code = Ui.Unique("C")
         Dialog(Of frmSocioNegocio)("frmSocioNegocio", Sub(s)
-                                                          opened = True
-                                                          s.Close()
+                                                          s.txtcod.Text = code
+                                                          s.txtnom.Text = "Nuevo " & code
+                                                          s.cmbTIP.SelectedValue = "C"
+                                                          s.btnG.PerformClick()
+                                                          s.closep.PerformClick()
                                                       End Sub)
         f.btnC.PerformClick()
-        Assert.True(opened)
+        f.txtcli.Text = code
+        Key(f.txtcli, Keys.Enter)
+        Assert.Equal("Nuevo " & code, f.txtNom.Text)
     End Sub
 
     <Fact>
