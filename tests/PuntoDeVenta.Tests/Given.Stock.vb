@@ -1,5 +1,8 @@
 ''' <summary>Categories, warehouses, locations, articles and goods entries, entered through the program's screens.</summary>
 Partial Public Class Given
+    Private Shared articleCategory, articleLocation, articleWarehouse As Integer
+    Private Shared articleSupplier As String
+
     ''' <summary>A new category saved through frmAdmin → frmCat; returns CATEGORIA.ID.</summary>
     Public Shared Function Category() As Integer
         Dim name = Ui.Unique("CAT ")
@@ -28,29 +31,33 @@ Partial Public Class Given
     End Function
 
     ''' <summary>
-    ''' A new article (TIPO A, IVA 10, barcode from btncb) saved through frmArticulos with its first stock
-    ''' row in its default warehouse (a new one unless given); returns its code (ARTICULO.CODIGO).
+    ''' A new article (IVA 10, barcode from btncb, TIPO "A" for sale or "C" for purchase) saved through
+    ''' frmArticulos with its first stock row in its default warehouse (one made once per run unless given);
+    ''' category, location and supplier are made once per run. Returns its code (ARTICULO.CODIGO).
     ''' </summary>
     Public Shared Function Article(Optional stock As Integer = 0, Optional price As Integer = 10000,
                                    Optional cost As Integer = 6000, Optional warehouseId As Integer = 0,
-                                   Optional minimum As Integer = 0) As String
-        Dim cat = Category(), ubi = Location(), supplier = Given.Supplier()
-        If warehouseId = 0 Then warehouseId = Warehouse()
+                                   Optional minimum As Integer = 0, Optional tipo As String = "A") As String
+        If articleCategory = 0 Then
+            articleCategory = Category() : articleLocation = Location()
+            articleSupplier = Supplier() : articleWarehouse = Warehouse()
+        End If
+        If warehouseId = 0 Then warehouseId = articleWarehouse
         Dim code = Ui.Unique("")
         Dim f = CType(OpenStock(frmprincial.Button19), frmArticulos)
         f.txtcod.Text = code
         f.txtdes.Text = "Articulo " & code
         f.btncb.PerformClick()
-        f.cmbtip.SelectedValue = "A"
-        f.cmbCAT.SelectedValue = cat
-        f.cmbUB.SelectedValue = ubi
-        f.cmbPro.SelectedValue = supplier
+        f.cmbtip.SelectedValue = tipo
+        f.cmbCAT.SelectedValue = articleCategory
+        f.cmbUB.SelectedValue = articleLocation
+        f.cmbPro.SelectedValue = articleSupplier
         f.cmbal.SelectedValue = warehouseId
         f.cmbIVA.Text = "10"
         f.txtPC.Text = cost.ToString()
         f.txtPV.Text = price.ToString()
         f.xxx.SelectedIndex = 1 ' the inventory tab builds the stock row for cmbal's warehouse
-        TypeIntoCell(f.gridet, 0, 0, warehouseId.ToString()) ' under Mono the cell opens for editing empty
+        TypeIntoCell(f.gridet, 0, 0, warehouseId.ToString()) ' under Mono that cell opens for editing empty
         TypeIntoCell(f.gridet, 0, 1, stock.ToString())
         TypeIntoCell(f.gridet, 0, 2, minimum.ToString())
         f.btnG.PerformClick()
@@ -58,7 +65,7 @@ Partial Public Class Given
         Return code
     End Function
 
-    ''' <summary>A goods entry of one article line saved through frmEnt_Articulos into that warehouse; returns ENTRADA_CAB.ID.</summary>
+    ''' <summary>A goods entry of one article line (by code) saved through frmEnt_Articulos into that warehouse; returns ENTRADA_CAB.ID.</summary>
     Public Shared Function GoodsEntry(code As String, quantity As Integer, warehouseId As Integer) As Integer
         Dim f = CType(OpenStock(frmprincial.Button18), frmEnt_Articulos)
         f.cmbA.SelectedValue = warehouseId
@@ -68,14 +75,14 @@ Partial Public Class Given
         Return CInt(Check(Db.Scalar("SELECT MAX(REF_ID) FROM ENTRADA_DET WHERE COD_ARTICULO = @p0", code), "goods entry"))
     End Function
 
-    ''' <summary>Opens the Inventario submenu as a user does (a hidden button does not click), then one of its screens.</summary>
+    ''' <summary>Opens the Inventario submenu as a user does (a hidden button does not click), then one of its screens (Button19 articles, Button18 goods entry).</summary>
     Public Shared Function OpenStock(menuButton As Button) As Form
         If frmprincial Is Nothing Then Ui.Login()
         If Not frmprincial.panelInv.Enabled Then frmprincial.btnInv.PerformClick()
         Return Ui.Open(menuButton)
     End Function
 
-    ''' <summary>Types a value into a grid cell as a user does: begin edit, text, end edit (CellEndEdit runs).</summary>
+    ''' <summary>Types a value into a grid cell as a user does: make it current, edit, type, end the edit (CellEndEdit runs).</summary>
     Public Shared Sub TypeIntoCell(grid As DataGridView, row As Integer, col As Integer, value As String)
         grid.CurrentCell = grid.Rows(row).Cells(col)
         grid.BeginEdit(True)

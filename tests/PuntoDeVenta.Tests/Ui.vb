@@ -66,9 +66,9 @@ Public Module Ui
                 Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", flags).GetValue(f)))
                 Dim want = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.Yes)
+                ' Mono's message box buttons carry no DialogResult of their own: they are told by their text.
                 Dim buttons = f.Controls.OfType(Of Button)().ToList()
-                Dim b = If(buttons.FirstOrDefault(Function(x) x.DialogResult = want),
-                           If(buttons.FirstOrDefault(Function(x) x.DialogResult = DialogResult.OK), buttons(0)))
+                Dim b = If(buttons.FirstOrDefault(Function(x) x.Text = want.ToString()), buttons(0))
                 b.PerformClick()
             ElseIf f.Modal AndAlso Dialogs.ContainsKey(f.Name) Then
                 Answered.Add(f)
