@@ -31,10 +31,11 @@ Public Class FormsTests
                 Hosted(p.PanelFrm, c.Item2, fails)
             End If
         Next
-        ' The sales screen needs an invoice series to load.
-        If CInt(Db.Scalar("SELECT COUNT(*) FROM SERIES_TIMBRADO")) = 0 Then Given.Series()
-        Click(p.Button3, fails)
+        ' The sales screen (Button3) needs an invoice series to load.
+        Ui.Messages.Clear()
+        Given.SalesScreen()
         Hosted(p.PanelFrm, "frmVentasC", fails)
+        If Ui.Messages.Count > 0 Then fails.Add("Button3: " & String.Join(" | ", Ui.Messages))
         Assert.True(fails.Count = 0, String.Join(vbLf, fails))
     End Sub
 

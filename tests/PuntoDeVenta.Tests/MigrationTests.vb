@@ -7,6 +7,7 @@ Public Class MigrationTests
 
     <Fact>
     Public Sub TemplateHoldsTheHeaderAndTheCategoryLocationAndSupplierLists()
+        Ui.Login()
         Dim cat = Descrip("CATEGORIA", Given.Category()), ubi = Descrip("UBICACION", Given.Location())
         Dim supplier = Ui.Unique("Prov Mig ")
         Given.Supplier(supplier)
@@ -27,6 +28,7 @@ Public Class MigrationTests
 
     <Fact>
     Public Sub ImportNeedsAnOptionThenRegistersTheGoodRowsAndWritesTheBadOneToAnErrorWorkbook()
+        Ui.Login()
         Dim catId = Given.Category(), ubiId = Given.Location(), warehouse = Given.Warehouse()
         Dim supplierName = Ui.Unique("Prov Mig ")
         Dim supplier = Given.Supplier(supplierName)
@@ -70,9 +72,8 @@ Public Class MigrationTests
         IO.File.Delete(file)
     End Sub
 
-    ''' <summary>Logs in and opens frmMigracion from frmAdmin's "Migración de Datos".</summary>
+    ''' <summary>Opens frmMigracion from frmAdmin's "Migración de Datos".</summary>
     Private Shared Function Migration() As frmMigracion
-        If frmprincial Is Nothing OrElse Not frmprincial.Visible Then Ui.Login()
         Dim adm = CType(Ui.Open(frmprincial.btnAdm), frmAdmin)
         Ui.Pump(300) ' frmAdmin's timer brings its button panel into view
         adm.btnMI.PerformClick()

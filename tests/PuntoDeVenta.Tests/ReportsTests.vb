@@ -6,6 +6,7 @@ Imports CrystalDecisions.Windows.Forms
 Public Class ReportsTests
     <Fact>
     Public Sub CashControlShowsTheBoxTypedAndRefusesAnEmptyOne()
+        Ui.Login()
         Dim box = Given.CashBox()
         Dim lista = Reports()
         Assert.Equal("control_ingreso_dia|caja = " & box, Shown(lista.Button1, "frmreimpresion", Sub(d) CType(d, frmreimpresion).txtcaj.Text = box))
@@ -15,6 +16,7 @@ Public Class ReportsTests
 
     <Fact>
     Public Sub TicketReprintPrintsTheSaleByNumberAndRefusesAnEmptyOne()
+        Ui.Login()
         Dim sale = Given.CashSale("X", Given.Article(stock:=5))
         Dim lista = Reports()
         Dim printed = ReportDocument.PrintedReports.Count
@@ -28,6 +30,7 @@ Public Class ReportsTests
 
     <Fact>
     Public Sub ArticleListTakesTheCategoryOrAllAndTheLowStockFlag()
+        Ui.Login()
         Dim cat = Given.Category()
         Dim lista = Reports()
         Assert.Equal("ListadoArticulo|CATEGORIA = " & cat & "|Sbajo = F",
@@ -42,6 +45,7 @@ Public Class ReportsTests
 
     <Fact>
     Public Sub BalancesTakeThePickedCustomerOrSupplierOrAll()
+        Ui.Login()
         Dim customer = Given.Customer(Ui.Unique("Saldo C "))
         Dim supplier = Given.Supplier(Ui.Unique("Saldo P "))
         Dim lista = Reports()
@@ -52,6 +56,7 @@ Public Class ReportsTests
 
     <Fact>
     Public Sub PeriodReportsTakeThePickedDatesAndRefuseAMissingOne()
+        Ui.Login()
         Dim lista = Reports()
         Dim desde = Today.AddDays(-30), hasta = Today
         Dim shows As New Dictionary(Of Button, String) From {
@@ -67,9 +72,8 @@ Public Class ReportsTests
         Assert.Equal("Periodo de fecha es obligatorio", frmprincial.lblmsg.Text)
     End Sub
 
-    ''' <summary>Logs in and opens the report list from the menu.</summary>
+    ''' <summary>Opens the report list from the menu.</summary>
     Private Shared Function Reports() As frmListaReport
-        If frmprincial Is Nothing OrElse Not frmprincial.Visible Then Ui.Login()
         Return CType(Ui.Open(frmprincial.btnrep), frmListaReport)
     End Function
 

@@ -39,10 +39,7 @@ Public Class ServerTests
     <Fact>
     Public Sub FailingStatementShowsTheServersMessage()
         Ui.Login()
-        Dim adm = CType(Ui.Open(frmprincial.btnAdm), frmAdmin)
-        Ui.Pump(300)
-        adm.btnTimE.PerformClick()
-        Dim f = CType(adm.pnlP.Controls(0), frmTimEmpresa)
+        Dim f = CType(Steps.Admin(Function(a) a.btnTimE), frmTimEmpresa)
         Dim serie = Ui.Unique("E")
         f.griTimbrado.Rows.Add(Nothing, "FC", serie, "123", "001", "001", "31/02/" & Today.Year, "31/12/" & Today.Year, "1", "999", Nothing)
         f.btnG.PerformClick()

@@ -74,7 +74,9 @@ Public Module Ui
                 Answered.Add(f)
                 Dim h = Dialogs(f.Name)
                 Dialogs.Remove(f.Name)
-                h(f)
+                ' Run after this tick, so that a message box the handler opens is answered by the next ones.
+                Dim dialog = f
+                f.BeginInvoke(New MethodInvoker(Sub() h(dialog)))
             ElseIf f.Modal Then
                 ' A dialog the test did not expect: close it after a while so the test fails, not hangs.
                 If Not Seen.ContainsKey(f) Then Seen(f) = Date.Now
