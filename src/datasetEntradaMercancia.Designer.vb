@@ -52,7 +52,7 @@ Public Class datasetEntradaMercancia
     '''Represents the strongly named DataTable class.
     '''</summary>
     Public Class ENTRADA_CABDataTable
-        Inherits Global.System.Data.TypedTableBase(Of ENTRADA_CABRow)
+        Inherits Global.System.Data.DataTable
         
         Private columnID As Global.System.Data.DataColumn
         
@@ -89,74 +89,6 @@ Public Class datasetEntradaMercancia
                 Return Me.columnID
             End Get
         End Property
-        
-        Public ReadOnly Property FECHAColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnFECHA
-            End Get
-        End Property
-        
-        Public ReadOnly Property REF_FACTURAColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnREF_FACTURA
-            End Get
-        End Property
-        
-        Public ReadOnly Property USR_IDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnUSR_ID
-            End Get
-        End Property
-        
-        Public ReadOnly Property USR_UPDATEColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnUSR_UPDATE
-            End Get
-        End Property
-        
-        Public ReadOnly Property UPDATE_DATEColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnUPDATE_DATE
-            End Get
-        End Property
-        
-        Public ReadOnly Property ALMACENColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnALMACEN
-            End Get
-        End Property
-        
-        Public ReadOnly Property COMENTARIOColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCOMENTARIO
-            End Get
-        End Property
-        
-        Public ReadOnly Property ESTADOColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnESTADO
-            End Get
-        End Property
-        
-        Public ReadOnly Property CANCELADOColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCANCELADO
-            End Get
-        End Property
-        
-        Public ReadOnly Property TOTALColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTOTAL
-            End Get
-        End Property
-        
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New ENTRADA_CABRow(builder)
-        End Function
-        
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(ENTRADA_CABRow)
-        End Function
         
         Private Sub InitClass()
             Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
@@ -200,7 +132,7 @@ Public Class datasetEntradaMercancia
     '''Represents the strongly named DataTable class.
     '''</summary>
     Public Class ENTRADA_DETDataTable
-        Inherits Global.System.Data.TypedTableBase(Of ENTRADA_DETRow)
+        Inherits Global.System.Data.DataTable
         
         Private columnID As Global.System.Data.DataColumn
         
@@ -226,61 +158,11 @@ Public Class datasetEntradaMercancia
             Me.EndInit
         End Sub
         
-        Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnID
-            End Get
-        End Property
-        
         Public ReadOnly Property REF_IDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnREF_ID
             End Get
         End Property
-        
-        Public ReadOnly Property SecuenciaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnSecuencia
-            End Get
-        End Property
-        
-        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCodigo
-            End Get
-        End Property
-        
-        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDescripcion
-            End Get
-        End Property
-        
-        Public ReadOnly Property CantidadColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCantidad
-            End Get
-        End Property
-        
-        Public ReadOnly Property CostoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCosto
-            End Get
-        End Property
-        
-        Public ReadOnly Property TotalColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTotal
-            End Get
-        End Property
-        
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New ENTRADA_DETRow(builder)
-        End Function
-        
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(ENTRADA_DETRow)
-        End Function
         
         Private Sub InitClass()
             Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
@@ -309,204 +191,5 @@ Public Class datasetEntradaMercancia
             Me.columnCodigo.MaxLength = 50
             Me.columnDescripcion.MaxLength = 100
         End Sub
-    End Class
-    
-    '''<summary>
-    '''Represents strongly named DataRow class.
-    '''</summary>
-    Public Class ENTRADA_CABRow
-        Inherits Global.System.Data.DataRow
-        
-        Private tableENTRADA_CAB As ENTRADA_CABDataTable
-        
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tableENTRADA_CAB = CType(Me.Table,ENTRADA_CABDataTable)
-        End Sub
-        
-        Public Property ID() As Integer
-            Get
-                Return CType(Me(Me.tableENTRADA_CAB.IDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableENTRADA_CAB.IDColumn) = value
-            End Set
-        End Property
-        
-        Public Property FECHA() As Date
-            Get
-                Return CType(Me(Me.tableENTRADA_CAB.FECHAColumn),Date)
-            End Get
-            Set
-                Me(Me.tableENTRADA_CAB.FECHAColumn) = value
-            End Set
-        End Property
-        
-        Public Property REF_FACTURA() As Integer
-            Get
-                Return CType(Me(Me.tableENTRADA_CAB.REF_FACTURAColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableENTRADA_CAB.REF_FACTURAColumn) = value
-            End Set
-        End Property
-        
-        Public Property USR_ID() As String
-            Get
-                Return CType(Me(Me.tableENTRADA_CAB.USR_IDColumn),String)
-            End Get
-            Set
-                Me(Me.tableENTRADA_CAB.USR_IDColumn) = value
-            End Set
-        End Property
-        
-        Public Property USR_UPDATE() As String
-            Get
-                Return CType(Me(Me.tableENTRADA_CAB.USR_UPDATEColumn),String)
-            End Get
-            Set
-                Me(Me.tableENTRADA_CAB.USR_UPDATEColumn) = value
-            End Set
-        End Property
-        
-        Public Property UPDATE_DATE() As Date
-            Get
-                Return CType(Me(Me.tableENTRADA_CAB.UPDATE_DATEColumn),Date)
-            End Get
-            Set
-                Me(Me.tableENTRADA_CAB.UPDATE_DATEColumn) = value
-            End Set
-        End Property
-        
-        Public Property ALMACEN() As Integer
-            Get
-                Return CType(Me(Me.tableENTRADA_CAB.ALMACENColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableENTRADA_CAB.ALMACENColumn) = value
-            End Set
-        End Property
-        
-        Public Property COMENTARIO() As String
-            Get
-                Return CType(Me(Me.tableENTRADA_CAB.COMENTARIOColumn),String)
-            End Get
-            Set
-                Me(Me.tableENTRADA_CAB.COMENTARIOColumn) = value
-            End Set
-        End Property
-        
-        Public Property ESTADO() As String
-            Get
-                Return CType(Me(Me.tableENTRADA_CAB.ESTADOColumn),String)
-            End Get
-            Set
-                Me(Me.tableENTRADA_CAB.ESTADOColumn) = value
-            End Set
-        End Property
-        
-        Public Property CANCELADO() As String
-            Get
-                Return CType(Me(Me.tableENTRADA_CAB.CANCELADOColumn),String)
-            End Get
-            Set
-                Me(Me.tableENTRADA_CAB.CANCELADOColumn) = value
-            End Set
-        End Property
-        
-        Public Property TOTAL() As Decimal
-            Get
-                Return CType(Me(Me.tableENTRADA_CAB.TOTALColumn),Decimal)
-            End Get
-            Set
-                Me(Me.tableENTRADA_CAB.TOTALColumn) = value
-            End Set
-        End Property
-    End Class
-    
-    '''<summary>
-    '''Represents strongly named DataRow class.
-    '''</summary>
-    Public Class ENTRADA_DETRow
-        Inherits Global.System.Data.DataRow
-        
-        Private tableENTRADA_DET As ENTRADA_DETDataTable
-        
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tableENTRADA_DET = CType(Me.Table,ENTRADA_DETDataTable)
-        End Sub
-        
-        Public Property ID() As Integer
-            Get
-                Return CType(Me(Me.tableENTRADA_DET.IDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableENTRADA_DET.IDColumn) = value
-            End Set
-        End Property
-        
-        Public Property REF_ID() As Integer
-            Get
-                Return CType(Me(Me.tableENTRADA_DET.REF_IDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableENTRADA_DET.REF_IDColumn) = value
-            End Set
-        End Property
-        
-        Public Property Secuencia() As Integer
-            Get
-                Return CType(Me(Me.tableENTRADA_DET.SecuenciaColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableENTRADA_DET.SecuenciaColumn) = value
-            End Set
-        End Property
-        
-        Public Property Codigo() As String
-            Get
-                Return CType(Me(Me.tableENTRADA_DET.CodigoColumn),String)
-            End Get
-            Set
-                Me(Me.tableENTRADA_DET.CodigoColumn) = value
-            End Set
-        End Property
-        
-        Public Property Descripcion() As String
-            Get
-                Return CType(Me(Me.tableENTRADA_DET.DescripcionColumn),String)
-            End Get
-            Set
-                Me(Me.tableENTRADA_DET.DescripcionColumn) = value
-            End Set
-        End Property
-        
-        Public Property Cantidad() As Decimal
-            Get
-                Return CType(Me(Me.tableENTRADA_DET.CantidadColumn),Decimal)
-            End Get
-            Set
-                Me(Me.tableENTRADA_DET.CantidadColumn) = value
-            End Set
-        End Property
-        
-        Public Property Costo() As Decimal
-            Get
-                Return CType(Me(Me.tableENTRADA_DET.CostoColumn),Decimal)
-            End Get
-            Set
-                Me(Me.tableENTRADA_DET.CostoColumn) = value
-            End Set
-        End Property
-        
-        Public Property Total() As Decimal
-            Get
-                Return CType(Me(Me.tableENTRADA_DET.TotalColumn),Decimal)
-            End Get
-            Set
-                Me(Me.tableENTRADA_DET.TotalColumn) = value
-            End Set
-        End Property
     End Class
 End Class

@@ -38,7 +38,7 @@ Public Class datasetTimbradoProv
     '''Represents the strongly named DataTable class.
     '''</summary>
     Public Class TIMBRADO_PROVEEDORDataTable
-        Inherits Global.System.Data.TypedTableBase(Of TIMBRADO_PROVEEDORRow)
+        Inherits Global.System.Data.DataTable
         
         Private columnPROVEEDOR As Global.System.Data.DataColumn
         
@@ -61,56 +61,6 @@ Public Class datasetTimbradoProv
             Me.InitClass
             Me.EndInit
         End Sub
-        
-        Public ReadOnly Property PROVEEDORColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPROVEEDOR
-            End Get
-        End Property
-        
-        Public ReadOnly Property NOMBREColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNOMBRE
-            End Get
-        End Property
-        
-        Public ReadOnly Property TIMBRADOColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTIMBRADO
-            End Get
-        End Property
-        
-        Public ReadOnly Property ESTABLECIMIENTOColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnESTABLECIMIENTO
-            End Get
-        End Property
-        
-        Public ReadOnly Property P_EMISIONColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnP_EMISION
-            End Get
-        End Property
-        
-        Public ReadOnly Property FEC_INICIOColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnFEC_INICIO
-            End Get
-        End Property
-        
-        Public ReadOnly Property FEC_VENCEColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnFEC_VENCE
-            End Get
-        End Property
-        
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New TIMBRADO_PROVEEDORRow(builder)
-        End Function
-        
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(TIMBRADO_PROVEEDORRow)
-        End Function
         
         Private Sub InitClass()
             Me.columnPROVEEDOR = New Global.System.Data.DataColumn("PROVEEDOR", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -135,82 +85,5 @@ Public Class datasetTimbradoProv
             Me.columnESTABLECIMIENTO.MaxLength = 10
             Me.columnP_EMISION.MaxLength = 10
         End Sub
-    End Class
-    
-    '''<summary>
-    '''Represents strongly named DataRow class.
-    '''</summary>
-    Public Class TIMBRADO_PROVEEDORRow
-        Inherits Global.System.Data.DataRow
-        
-        Private tableTIMBRADO_PROVEEDOR As TIMBRADO_PROVEEDORDataTable
-        
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tableTIMBRADO_PROVEEDOR = CType(Me.Table,TIMBRADO_PROVEEDORDataTable)
-        End Sub
-        
-        Public Property PROVEEDOR() As String
-            Get
-                Return CType(Me(Me.tableTIMBRADO_PROVEEDOR.PROVEEDORColumn),String)
-            End Get
-            Set
-                Me(Me.tableTIMBRADO_PROVEEDOR.PROVEEDORColumn) = value
-            End Set
-        End Property
-        
-        Public Property NOMBRE() As String
-            Get
-                Return CType(Me(Me.tableTIMBRADO_PROVEEDOR.NOMBREColumn),String)
-            End Get
-            Set
-                Me(Me.tableTIMBRADO_PROVEEDOR.NOMBREColumn) = value
-            End Set
-        End Property
-        
-        Public Property TIMBRADO() As Integer
-            Get
-                Return CType(Me(Me.tableTIMBRADO_PROVEEDOR.TIMBRADOColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableTIMBRADO_PROVEEDOR.TIMBRADOColumn) = value
-            End Set
-        End Property
-        
-        Public Property ESTABLECIMIENTO() As String
-            Get
-                Return CType(Me(Me.tableTIMBRADO_PROVEEDOR.ESTABLECIMIENTOColumn),String)
-            End Get
-            Set
-                Me(Me.tableTIMBRADO_PROVEEDOR.ESTABLECIMIENTOColumn) = value
-            End Set
-        End Property
-        
-        Public Property P_EMISION() As String
-            Get
-                Return CType(Me(Me.tableTIMBRADO_PROVEEDOR.P_EMISIONColumn),String)
-            End Get
-            Set
-                Me(Me.tableTIMBRADO_PROVEEDOR.P_EMISIONColumn) = value
-            End Set
-        End Property
-        
-        Public Property FEC_INICIO() As Date
-            Get
-                Return CType(Me(Me.tableTIMBRADO_PROVEEDOR.FEC_INICIOColumn),Date)
-            End Get
-            Set
-                Me(Me.tableTIMBRADO_PROVEEDOR.FEC_INICIOColumn) = value
-            End Set
-        End Property
-        
-        Public Property FEC_VENCE() As Date
-            Get
-                Return CType(Me(Me.tableTIMBRADO_PROVEEDOR.FEC_VENCEColumn),Date)
-            End Get
-            Set
-                Me(Me.tableTIMBRADO_PROVEEDOR.FEC_VENCEColumn) = value
-            End Set
-        End Property
     End Class
 End Class

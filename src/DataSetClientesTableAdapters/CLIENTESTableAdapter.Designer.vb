@@ -61,27 +61,6 @@ Namespace DataSetClientesTableAdapters
         
         Private Sub InitAdapter()
             Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter()
-            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
-            tableMapping.SourceTable = "Table"
-            tableMapping.DataSetTable = "CLIENTES"
-            tableMapping.ColumnMappings.Add("ID", "ID")
-            tableMapping.ColumnMappings.Add("NOMBRE", "NOMBRE")
-            tableMapping.ColumnMappings.Add("DIRECCION", "DIRECCION")
-            tableMapping.ColumnMappings.Add("CIUDAD", "CIUDAD")
-            tableMapping.ColumnMappings.Add("TELEFONO", "TELEFONO")
-            tableMapping.ColumnMappings.Add("ID_VEND", "ID_VEND")
-            tableMapping.ColumnMappings.Add("USR_ID", "USR_ID")
-            tableMapping.ColumnMappings.Add("USR_UPDATE", "USR_UPDATE")
-            tableMapping.ColumnMappings.Add("LIMITE_CREDITO", "LIMITE_CREDITO")
-            tableMapping.ColumnMappings.Add("SALDO", "SALDO")
-            tableMapping.ColumnMappings.Add("LATITUD", "LATITUD")
-            tableMapping.ColumnMappings.Add("LONGITUD", "LONGITUD")
-            tableMapping.ColumnMappings.Add("TIPO", "TIPO")
-            tableMapping.ColumnMappings.Add("ACTIVO", "ACTIVO")
-            tableMapping.ColumnMappings.Add("CORREO", "CORREO")
-            tableMapping.ColumnMappings.Add("FECHA_ALTA", "FECHA_ALTA")
-            tableMapping.ColumnMappings.Add("FECHA_UPDATE", "FECHA_UPDATE")
-            Me._adapter.TableMappings.Add(tableMapping)
         End Sub
         
         Private Sub InitConnection()

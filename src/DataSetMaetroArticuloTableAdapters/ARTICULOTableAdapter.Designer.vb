@@ -61,23 +61,6 @@ Namespace DataSetMaetroArticuloTableAdapters
         
         Private Sub InitAdapter()
             Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter()
-            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
-            tableMapping.SourceTable = "Table"
-            tableMapping.DataSetTable = "ARTICULO"
-            tableMapping.ColumnMappings.Add("CODIGO", "CODIGO")
-            tableMapping.ColumnMappings.Add("COD_BARRA", "COD_BARRA")
-            tableMapping.ColumnMappings.Add("DESCRIP", "DESCRIP")
-            tableMapping.ColumnMappings.Add("TIPO", "TIPO")
-            tableMapping.ColumnMappings.Add("ID_CAT", "ID_CAT")
-            tableMapping.ColumnMappings.Add("ID_UBIC", "ID_UBIC")
-            tableMapping.ColumnMappings.Add("PRECIO_COSTO", "PRECIO_COSTO")
-            tableMapping.ColumnMappings.Add("PRECIO_VENTA", "PRECIO_VENTA")
-            tableMapping.ColumnMappings.Add("IND_IVA", "IND_IVA")
-            tableMapping.ColumnMappings.Add("PROVEEDOR", "PROVEEDOR")
-            tableMapping.ColumnMappings.Add("ALMACEN_DEFAULT", "ALMACEN_DEFAULT")
-            tableMapping.ColumnMappings.Add("ESTADO", "ESTADO")
-            tableMapping.ColumnMappings.Add("IMG", "IMG")
-            Me._adapter.TableMappings.Add(tableMapping)
         End Sub
         
         Private Sub InitConnection()

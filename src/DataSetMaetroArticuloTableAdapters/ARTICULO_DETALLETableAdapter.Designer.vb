@@ -61,14 +61,6 @@ Namespace DataSetMaetroArticuloTableAdapters
         
         Private Sub InitAdapter()
             Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter()
-            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
-            tableMapping.SourceTable = "Table"
-            tableMapping.DataSetTable = "ARTICULO_DETALLE"
-            tableMapping.ColumnMappings.Add("CODIGO", "CODIGO")
-            tableMapping.ColumnMappings.Add("ALMACEN_ID", "ALMACEN_ID")
-            tableMapping.ColumnMappings.Add("STOCK", "STOCK")
-            tableMapping.ColumnMappings.Add("STOC_MINI", "STOC_MINI")
-            Me._adapter.TableMappings.Add(tableMapping)
         End Sub
         
         Private Sub InitConnection()

@@ -61,31 +61,6 @@ Namespace dataComprasTableAdapters
         
         Private Sub InitAdapter()
             Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter()
-            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
-            tableMapping.SourceTable = "Table"
-            tableMapping.DataSetTable = "COMPRAS_CAB"
-            tableMapping.ColumnMappings.Add("ID", "ID")
-            tableMapping.ColumnMappings.Add("CLIENTE", "CLIENTE")
-            tableMapping.ColumnMappings.Add("NOMBRE", "NOMBRE")
-            tableMapping.ColumnMappings.Add("RUC", "RUC")
-            tableMapping.ColumnMappings.Add("FECHA_CREACION", "FECHA_CREACION")
-            tableMapping.ColumnMappings.Add("FECHA_VENCIMIENTO", "FECHA_VENCIMIENTO")
-            tableMapping.ColumnMappings.Add("CONDICION_PAGO", "CONDICION_PAGO")
-            tableMapping.ColumnMappings.Add("USR_ID", "USR_ID")
-            tableMapping.ColumnMappings.Add("USR_ID_UPDATE", "USR_ID_UPDATE")
-            tableMapping.ColumnMappings.Add("UPDATE_FECH", "UPDATE_FECH")
-            tableMapping.ColumnMappings.Add("TIMBRADO", "TIMBRADO")
-            tableMapping.ColumnMappings.Add("PUNTO_EMISION", "PUNTO_EMISION")
-            tableMapping.ColumnMappings.Add("PUNTO_EXPED", "PUNTO_EXPED")
-            tableMapping.ColumnMappings.Add("TIMBRADO_INICIO", "TIMBRADO_INICIO")
-            tableMapping.ColumnMappings.Add("TIMBRADO_FINAL", "TIMBRADO_FINAL")
-            tableMapping.ColumnMappings.Add("TOTAL_FACTURA", "TOTAL_FACTURA")
-            tableMapping.ColumnMappings.Add("ESTADO", "ESTADO")
-            tableMapping.ColumnMappings.Add("TOTPAGO", "TOTPAGO")
-            tableMapping.ColumnMappings.Add("CANCELADO", "CANCELADO")
-            tableMapping.ColumnMappings.Add("MONEDA", "MONEDA")
-            tableMapping.ColumnMappings.Add("COMENTARIO", "COMENTARIO")
-            Me._adapter.TableMappings.Add(tableMapping)
         End Sub
         
         Private Sub InitConnection()

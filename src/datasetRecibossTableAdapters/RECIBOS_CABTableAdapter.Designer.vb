@@ -61,27 +61,6 @@ Namespace datasetRecibossTableAdapters
         
         Private Sub InitAdapter()
             Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter()
-            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
-            tableMapping.SourceTable = "Table"
-            tableMapping.DataSetTable = "RECIBOS_CAB"
-            tableMapping.ColumnMappings.Add("ID", "ID")
-            tableMapping.ColumnMappings.Add("CLIENTE", "CLIENTE")
-            tableMapping.ColumnMappings.Add("NOMBRE", "NOMBRE")
-            tableMapping.ColumnMappings.Add("FECHA_CREACION", "FECHA_CREACION")
-            tableMapping.ColumnMappings.Add("FECHA_VENCE", "FECHA_VENCE")
-            tableMapping.ColumnMappings.Add("CAJA_ID", "CAJA_ID")
-            tableMapping.ColumnMappings.Add("USR_ID", "USR_ID")
-            tableMapping.ColumnMappings.Add("USR_ID_UPDATE", "USR_ID_UPDATE")
-            tableMapping.ColumnMappings.Add("UPDATE_FECH", "UPDATE_FECH")
-            tableMapping.ColumnMappings.Add("SERIE", "SERIE")
-            tableMapping.ColumnMappings.Add("TIMBRADO", "TIMBRADO")
-            tableMapping.ColumnMappings.Add("NRO_RECIBO", "NRO_RECIBO")
-            tableMapping.ColumnMappings.Add("TOTAL", "TOTAL")
-            tableMapping.ColumnMappings.Add("CANCELADO", "CANCELADO")
-            tableMapping.ColumnMappings.Add("MONEDA", "MONEDA")
-            tableMapping.ColumnMappings.Add("ESTADO", "ESTADO")
-            tableMapping.ColumnMappings.Add("COMENTARIO", "COMENTARIO")
-            Me._adapter.TableMappings.Add(tableMapping)
         End Sub
         
         Private Sub InitConnection()
