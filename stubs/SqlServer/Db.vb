@@ -13,8 +13,8 @@ Class ColDef
     Public Identity As Boolean
 End Class
 
-' One result column as the client sees it: Type is INT, BIGINT, SMALLINT, TINYINT, BIT, FLOAT,
-' DECIMAL, DATE, DATETIME, NVARCHAR or VARBINARY.
+' One result column as the client sees it: Type is INT, BIGINT, BIT, FLOAT, DECIMAL, DATE, DATETIME,
+' NVARCHAR or VARBINARY.
 Class Col
     Public Name As String
     Public Type As String
@@ -35,7 +35,6 @@ Module Db
     Private ReadOnly Tables As New Dictionary(Of String, List(Of ColDef))(StringComparer.OrdinalIgnoreCase)
     Private ReadOnly Kinds As New Dictionary(Of String, Char)(StringComparer.OrdinalIgnoreCase)
     ReadOnly Inv As CultureInfo = CultureInfo.InvariantCulture
-    ReadOnly Trace As Boolean = Environment.GetEnvironmentVariable("SQLSERVER_TRACE") = "1"   ' prints each translated statement
 
     Sub Open(folder As String)
         Directory.CreateDirectory(folder)
@@ -47,16 +46,9 @@ Module Db
         Exec("PRAGMA journal_mode=WAL", Nothing, "")
         Reload()
         If Not isNew Then Return
-        Try
-            Dim dir = SqlFolder()
-            RunScript(Path.Combine(dir, "braretecVentas.sql"))
-            RunScript(Path.Combine(dir, "datos.sql"))
-        Catch
-            Conn.Close()
-            SqliteConnection.ClearAllPools()
-            For Each f In Directory.GetFiles(folder, "braretecVentas.db*") : IO.File.Delete(f) : Next
-            Throw
-        End Try
+        Dim dir = SqlFolder()
+        RunScript(Path.Combine(dir, "braretecVentas.sql"))
+        RunScript(Path.Combine(dir, "datos.sql"))
     End Sub
 
     ' The sql/ folder: walks up from the current directory and from the program's own folder.
@@ -84,11 +76,8 @@ Module Db
         SyncLock Conn
             Try
                 For Each st In Translate.Statements(Translate.Tokenize(sql))
-                    Dim text = Translate.Statement(st, prms)
-                    If text Is Nothing Then Continue For
-                    If Trace Then Console.Error.WriteLine("sql: " & text)
-                    res.Add(Exec(text, prms, st(0).Text.ToUpperInvariant()))
-                    If st(0).Iz("CREATE") OrElse st(0).Iz("DROP") OrElse st(0).Iz("ALTER") Then Reload()
+                    res.Add(Exec(Translate.Statement(st, prms), prms, st(0).Text.ToUpperInvariant()))
+                    If st(0).Iz("CREATE") Then Reload()
                 Next
             Catch ex As Exception
                 Dim m = Regex.Match(ex.Message, "^SQLite Error \d+: '(.*)'\.?$", RegexOptions.Singleline)
@@ -144,9 +133,8 @@ Module Db
     Function ToSqlite(v As Object) As Object
         If v Is Nothing OrElse TypeOf v Is DBNull Then Return DBNull.Value
         If TypeOf v Is Boolean Then Return If(CBool(v), 1L, 0L)
-        If TypeOf v Is Decimal OrElse TypeOf v Is Single Then Return CDbl(v)
+        If TypeOf v Is Decimal Then Return CDbl(v)
         If TypeOf v Is DateTime Then Return CDate(v).ToString("yyyy-MM-dd HH:mm:ss.fff", Inv)
-        If TypeOf v Is TimeSpan OrElse TypeOf v Is Guid OrElse TypeOf v Is DateTimeOffset Then Return v.ToString()
         Return v
     End Function
 
@@ -194,12 +182,11 @@ Module Db
     ' S text, D date, T date and time, N number, B binary, ? other
     Function TypeClass(decl As String) As Char
         Dim d = decl.ToUpperInvariant()
-        If d.Contains("CHAR") OrElse d.Contains("TEXT") Then Return "S"c
+        If d.Contains("CHAR") Then Return "S"c
         If d.Contains("DATETIME") Then Return "T"c
         If d.Contains("DATE") Then Return "D"c
-        If d.Contains("BINARY") OrElse d.Contains("IMAGE") OrElse d.Contains("BLOB") Then Return "B"c
-        If d.Contains("INT") OrElse d.Contains("DEC") OrElse d.Contains("NUM") OrElse d.Contains("MONEY") OrElse
-           d.Contains("FLOAT") OrElse d.Contains("REAL") OrElse d.Contains("DOUB") OrElse d.Contains("BIT") Then Return "N"c
+        If d.Contains("BINARY") Then Return "B"c
+        If d.Contains("INT") OrElse d.Contains("DEC") OrElse d.Contains("NUM") OrElse d.Contains("FLOAT") OrElse d.Contains("BIT") Then Return "N"c
         Return "?"c
     End Function
 
@@ -208,10 +195,6 @@ Module Db
         Dim c As New Col With {.Type = "NVARCHAR"}
         If d.Contains("BIGINT") Then
             c.Type = "BIGINT"
-        ElseIf d.Contains("SMALLINT") Then
-            c.Type = "SMALLINT"
-        ElseIf d.Contains("TINYINT") Then
-            c.Type = "TINYINT"
         ElseIf d.Contains("INT") Then
             c.Type = "INT"
         ElseIf d.Contains("BIT") Then
@@ -220,9 +203,7 @@ Module Db
             c.Type = "DECIMAL"
             Dim m = Regex.Match(d, "\(\s*(\d+)\s*(?:,\s*(\d+))?")
             If m.Success Then c.Prec = CByte(m.Groups(1).Value) : c.Scale = If(m.Groups(2).Success, CByte(m.Groups(2).Value), 0)
-        ElseIf d.Contains("MONEY") Then
-            c.Type = "DECIMAL" : c.Prec = 19 : c.Scale = 4
-        ElseIf d.Contains("FLOAT") OrElse d.Contains("REAL") OrElse d.Contains("DOUB") Then
+        ElseIf d.Contains("FLOAT") Then
             c.Type = "FLOAT"
         ElseIf TypeClass(d) = "T"c Then
             c.Type = "DATETIME"
@@ -257,7 +238,6 @@ Module Db
         Conn.CreateCollation("CI", Function(a As String, b As String) String.Compare(a, b, Inv, CompareOptions.IgnoreCase))
         Conn.CreateCollation("SQLDATE", Function(a As String, b As String) String.CompareOrdinal(DateKey(a), DateKey(b)))
         Conn.CreateFunction(Of Object)("sysdatetime", Function() DateTime.Now.ToString("yyyy-MM-dd HH:mm:ss.fffffff", Inv), False)
-        Conn.CreateFunction(Of Object)("getdate", Function() DateTime.Now.ToString("yyyy-MM-dd HH:mm:ss.fff", Inv), False)
         Conn.CreateFunction(Of Object, Object)("tdate", Function(v) ToDateText(v, "yyyy-MM-dd"), True)
         Conn.CreateFunction(Of Object, Object)("tdatetime", Function(v) ToDateText(v, "yyyy-MM-dd HH:mm:ss.fff"), True)
         Conn.CreateFunction(Of Object, String, Object)("tnum", AddressOf ToNumber, True)
@@ -344,28 +324,18 @@ Module Db
         Return CDbl(Math.Round(CDec(d), If(m.Groups(1).Success, CInt(m.Groups(1).Value), 0), MidpointRounding.AwayFromZero))
     End Function
 
-    ' CONVERT(type, v[, style]) and CAST(v AS type)
+    ' CONVERT(VARCHAR, date, 103|105) and CONVERT(date, v)
     Function Convert(typ As String, v As Object, style As Object) As Object
         If IsNull(v) Then Return Nothing
-        Dim t = Regex.Replace(typ.ToUpperInvariant(), "\(.*", "").Trim()
         Dim d As DateTime
-        Select Case TypeClass(t)
-            Case "S"c
-                If Not IsNull(style) AndAlso ParseDate(v, d) Then
-                    Select Case CInt(style)
-                        Case 103 : Return d.ToString("dd/MM/yyyy", Inv)
-                        Case 105 : Return d.ToString("dd-MM-yyyy", Inv)
-                    End Select
-                End If
-                Return If(TypeOf v Is Double, CDbl(v).ToString(Inv), If(TypeOf v Is Byte(), Encoding.UTF8.GetString(CType(v, Byte())), v.ToString()))
-            Case "D"c : Return ToDateText(v, "yyyy-MM-dd")
-            Case "T"c : Return ToDateText(v, "yyyy-MM-dd HH:mm:ss.fff")
-            Case "N"c
-                Dim n = ToNumber(v, t)
-                If (t.Contains("INT") OrElse t = "BIT") AndAlso TypeOf n Is Double Then Return CLng(Math.Truncate(CDbl(n)))
-                Return n
-        End Select
-        Return v
+        If TypeClass(typ) = "D"c Then Return ToDateText(v, "yyyy-MM-dd")
+        If Not IsNull(style) AndAlso ParseDate(v, d) Then
+            Select Case CInt(style)
+                Case 103 : Return d.ToString("dd/MM/yyyy", Inv)
+                Case 105 : Return d.ToString("dd-MM-yyyy", Inv)
+            End Select
+        End If
+        Return v.ToString()
     End Function
 
     Function DateDiff(part As String, a As Object, b As Object) As Object

@@ -37,7 +37,7 @@ Module Program
         Do
             Dim c = l.AcceptTcpClient()
             c.NoDelay = True
-            Dim s As New Session(c)
+            Dim s As New Connection(c)
             Dim t As New Thread(AddressOf s.Run) With {.IsBackground = True}
             t.Start()
         Loop

@@ -4,7 +4,7 @@ Imports System.IO
 Imports System.Net.Sockets
 Imports System.Text
 
-Class Session
+Class Connection
     Private ReadOnly Net As NetworkStream
     Private PacketSize As Integer = 4096
     Private Shared ReadOnly Collation As Byte() = {&H9, &H4, &HD0, &H0, &H34}   ' Latin1 general, case-insensitive, code page 1252
@@ -25,7 +25,7 @@ Class Session
                 Dim type As Byte
                 Dim msg = ReadMessage(type)
                 If msg Is Nothing Then Exit Do
-                ' A pooled connection's reset (status flag 0x08) needs nothing here: sessions keep no state.
+                ' A pooled connection's reset (status flag 0x08) needs nothing here: connections keep no state.
                 Select Case type
                     Case &H12 : Send(Prelogin())
                     Case &H10 : Send(Login(msg))
@@ -169,16 +169,7 @@ Class Session
     Function ReadValue(r As BinaryReader) As Object
         Dim t = r.ReadByte()
         Select Case t
-            Case &H30 : Return CLng(r.ReadByte())
-            Case &H34 : Return CLng(r.ReadInt16())
-            Case &H38 : Return CLng(r.ReadInt32())
-            Case &H7F : Return r.ReadInt64()
-            Case &H32 : Return r.ReadByte() <> 0
-            Case &H3E : Return r.ReadDouble()
-            Case &H3B : Return CDbl(r.ReadSingle())
-            Case &H3D : Return Fixed(&H6F, r.ReadBytes(8))
-            Case &H3C : Return Fixed(&H6E, r.ReadBytes(8))
-            Case &H26, &H68, &H6D, &H6E, &H6F, &H24
+            Case &H26, &H68, &H6D, &H6E, &H6F
                 r.ReadByte()
                 Dim n = r.ReadByte()
                 Return If(n = 0, DBNull.Value, Fixed(t, r.ReadBytes(n)))
@@ -195,20 +186,9 @@ Class Session
             Case &H28
                 Dim n = r.ReadByte()
                 Return If(n = 0, DBNull.Value, DateFrom3(r.ReadBytes(3)))
-            Case &H29, &H2A, &H2B
-                Dim scale = r.ReadByte()
-                Dim n = r.ReadByte()
-                If n = 0 Then Return DBNull.Value
-                Dim b = r.ReadBytes(n)
-                Dim tl = If(scale <= 2, 3, If(scale <= 4, 4, 5))
-                Dim units As Long = 0
-                For k = tl - 1 To 0 Step -1 : units = units * 256 + b(k) : Next
-                Dim time = TimeSpan.FromTicks(units * CLng(Math.Pow(10, 7 - scale)))
-                If t = &H29 Then Return time
-                Return DateFrom3(b.Skip(tl).Take(3).ToArray()).Add(time)
-            Case &HE7, &HEF, &HA7, &HAF, &HA5, &HAD
+            Case &HE7, &HA7, &HA5
                 Dim max = r.ReadUInt16()
-                If t <> &HA5 AndAlso t <> &HAD Then r.ReadBytes(5)
+                If t <> &HA5 Then r.ReadBytes(5)
                 Dim data As Byte()
                 If max = &HFFFF Then
                     data = ReadPlp(r)
@@ -217,33 +197,20 @@ Class Session
                     data = If(n = &HFFFF, Nothing, r.ReadBytes(n))
                 End If
                 If data Is Nothing Then Return DBNull.Value
-                If t = &HE7 OrElse t = &HEF Then Return Encoding.Unicode.GetString(data)
-                If t = &HA7 OrElse t = &HAF Then Return Ansi.GetString(data)
+                If t = &HE7 Then Return Encoding.Unicode.GetString(data)
+                If t = &HA7 Then Return Ansi.GetString(data)
                 Return data
-            Case &H63, &H23, &H22
-                r.ReadInt32()
-                If t <> &H22 Then r.ReadBytes(5)
-                Dim n = r.ReadInt32()
-                If n = -1 Then Return DBNull.Value
-                Dim data = r.ReadBytes(n)
-                Return If(t = &H63, Encoding.Unicode.GetString(data), If(t = &H23, CObj(Ansi.GetString(data)), data))
         End Select
         Throw New IOException("parameter type " & t & " not supported")
     End Function
 
     Function Fixed(t As Byte, b As Byte()) As Object
         Select Case t
-            Case &H26
-                Return If(b.Length = 1, CLng(b(0)), If(b.Length = 2, CLng(BitConverter.ToInt16(b, 0)), If(b.Length = 4, CLng(BitConverter.ToInt32(b, 0)), BitConverter.ToInt64(b, 0))))
+            Case &H26 : Return If(b.Length = 4, CLng(BitConverter.ToInt32(b, 0)), BitConverter.ToInt64(b, 0))
             Case &H68 : Return b(0) <> 0
-            Case &H6D : Return If(b.Length = 4, CDbl(BitConverter.ToSingle(b, 0)), BitConverter.ToDouble(b, 0))
-            Case &H6E
-                If b.Length = 4 Then Return BitConverter.ToInt32(b, 0) / 10000D
-                Return ((CLng(BitConverter.ToInt32(b, 0)) << 32) Or BitConverter.ToUInt32(b, 4)) / 10000D
-            Case &H6F
-                If b.Length = 4 Then Return New DateTime(1900, 1, 1).AddDays(BitConverter.ToUInt16(b, 0)).AddMinutes(BitConverter.ToUInt16(b, 2))
-                Return New DateTime(1900, 1, 1).AddDays(BitConverter.ToInt32(b, 0)).AddTicks(CLng(BitConverter.ToUInt32(b, 4)) * 100000 \ 3)
-            Case Else : Return New Guid(b)
+            Case &H6D : Return BitConverter.ToDouble(b, 0)
+            Case &H6E : Return ((CLng(BitConverter.ToInt32(b, 0)) << 32) Or BitConverter.ToUInt32(b, 4)) / 10000D
+            Case Else : Return New DateTime(1900, 1, 1).AddDays(BitConverter.ToInt32(b, 0)).AddTicks(CLng(BitConverter.ToUInt32(b, 4)) * 100000 \ 3)
         End Select
     End Function
 
@@ -326,8 +293,6 @@ Class Session
             Select Case c.Type
                 Case "INT" : w.Write(New Byte() {&H26, 4})
                 Case "BIGINT" : w.Write(New Byte() {&H26, 8})
-                Case "SMALLINT" : w.Write(New Byte() {&H26, 2})
-                Case "TINYINT" : w.Write(New Byte() {&H26, 1})
                 Case "BIT" : w.Write(New Byte() {&H68, 1})
                 Case "FLOAT" : w.Write(New Byte() {&H6D, 8})
                 Case "DECIMAL" : w.Write(New Byte() {&H6A, DecLen(c), c.Prec, c.Scale})
@@ -354,9 +319,9 @@ Class Session
                 Return
             End If
             Select Case c.Type
-                Case "INT", "BIGINT", "SMALLINT", "TINYINT"
+                Case "INT", "BIGINT"
                     Dim n = CLng(Math.Truncate(CDbl(Db.ToNumber(v, "FLOAT"))))
-                    Dim size = If(c.Type = "INT", 4, If(c.Type = "BIGINT", 8, If(c.Type = "SMALLINT", 2, 1)))
+                    Dim size = If(c.Type = "INT", 4, 8)
                     w.Write(CByte(size))
                     w.Write(BitConverter.GetBytes(n), 0, size)
                 Case "BIT"

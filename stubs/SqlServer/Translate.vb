@@ -3,7 +3,7 @@
 Imports System.Text
 
 Class Tok
-    Public Kind As Char   ' S string, N number, I identifier, P @parameter, G @@variable, O operator
+    Public Kind As Char   ' S string, N number, I identifier, P @parameter, O operator
     Public Text As String
     Public Quoted As Boolean
 
@@ -62,16 +62,15 @@ Module Translate
                 Dim s = i
                 While i < sql.Length AndAlso (Char.IsDigit(sql(i)) OrElse sql(i) = "."c) : i += 1 : End While
                 r.Add(New Tok With {.Kind = "N"c, .Text = sql.Substring(s, i - s)})
-            ElseIf Char.IsLetter(c) OrElse c = "_"c OrElse c = "@"c OrElse c = "#"c Then
+            ElseIf Char.IsLetter(c) OrElse c = "_"c OrElse c = "@"c Then
                 Dim s = i
                 i += 1
-                While i < sql.Length AndAlso (Char.IsLetterOrDigit(sql(i)) OrElse sql(i) = "_"c OrElse sql(i) = "@"c OrElse sql(i) = "#"c OrElse sql(i) = "$"c) : i += 1 : End While
+                While i < sql.Length AndAlso (Char.IsLetterOrDigit(sql(i)) OrElse sql(i) = "_"c) : i += 1 : End While
                 Dim w = sql.Substring(s, i - s)
-                Dim k = If(w.StartsWith("@@"), "G"c, If(w.StartsWith("@"), "P"c, "I"c))
-                r.Add(New Tok With {.Kind = k, .Text = w})
+                r.Add(New Tok With {.Kind = If(c = "@"c, "P"c, "I"c), .Text = w})
             Else
                 Dim two = If(i + 1 < sql.Length, sql.Substring(i, 2), "")
-                If two = "<=" OrElse two = ">=" OrElse two = "<>" OrElse two = "!=" OrElse two = "||" Then
+                If two = "<=" OrElse two = ">=" OrElse two = "<>" Then
                     r.Add(New Tok With {.Kind = "O"c, .Text = two}) : i += 2
                 Else
                     r.Add(New Tok With {.Kind = "O"c, .Text = c.ToString()}) : i += 1
@@ -100,12 +99,9 @@ Module Translate
                 cur = New List(Of Tok)
                 Continue For
             End If
-            If depth = 0 AndAlso cur.Count > 0 AndAlso (x.Iz("INSERT") OrElse x.Iz("UPDATE") OrElse x.Iz("DELETE") OrElse x.Iz("CREATE") OrElse x.Iz("DROP")) Then
-                Dim p = cur(cur.Count - 1)
-                If Not (p.Iz("ON") OrElse p.Iz("FOR") OrElse p.Iz("AFTER") OrElse p.Iz("OF") OrElse p.Text = ",") Then
-                    res.Add(cur)
-                    cur = New List(Of Tok)
-                End If
+            If depth = 0 AndAlso cur.Count > 0 AndAlso (x.Iz("INSERT") OrElse x.Iz("UPDATE") OrElse x.Iz("DELETE") OrElse x.Iz("CREATE")) Then
+                res.Add(cur)
+                cur = New List(Of Tok)
             End If
             cur.Add(x)
         Next
@@ -164,9 +160,8 @@ Module Translate
 
     ' ---------- one statement ----------
 
-    ' Returns the SQLite text of one T-SQL statement, or Nothing for a statement that does nothing here.
+    ' Returns the SQLite text of one T-SQL statement.
     Function Statement(t As List(Of Tok), prms As Dictionary(Of String, Object)) As String
-        If t.Count = 0 OrElse t(0).Iz("SET") OrElse t(0).Iz("USE") OrElse t(0).Iz("PRINT") Then Return Nothing
         If t(0).Iz("CREATE") AndAlso t.Count > 1 Then
             If t(1).Iz("TABLE") Then Return CreateTable(t, prms)
             If t(1).Iz("TRIGGER") Then Return CreateTrigger(t, prms)
@@ -197,34 +192,24 @@ Module Translate
         Else
             cols = Db.Columns(table).Where(Function(c) Not c.Identity).Select(Function(c) c.Name).ToList()
         End If
-        Dim sb As New StringBuilder("INSERT INTO """ & table & """ (" & String.Join(", ", cols.Select(Function(c) """" & c & """")) & ") ")
-        If Not t(i).Iz("VALUES") Then Return sb.ToString() & Emit(t, i, t.Count, prms)
-        sb.Append("VALUES ")
-        i += 1
-        While i < t.Count AndAlso IsOp(t(i), "(")
-            Dim e = Match(t, i)
-            Dim vals = SplitCommas(t, i + 1, e)
-            sb.Append("(")
-            For k = 0 To vals.Count - 1
-                If k > 0 Then sb.Append(", ")
-                Dim v = Emit(t, vals(k)(0), vals(k)(1), prms)
-                sb.Append(If(k < cols.Count, Coerce(table, cols(k), v), v))
-            Next
-            sb.Append(")")
-            i = e + 1
-            If i < t.Count AndAlso IsOp(t(i), ",") Then sb.Append(", ") : i += 1
-        End While
-        Return sb.ToString()
+        Dim sb As New StringBuilder("INSERT INTO """ & table & """ (" & String.Join(", ", cols.Select(Function(c) """" & c & """")) & ") VALUES (")
+        i += 1 ' VALUES
+        Dim vals = SplitCommas(t, i + 1, Match(t, i))
+        For k = 0 To vals.Count - 1
+            If k > 0 Then sb.Append(", ")
+            Dim v = Emit(t, vals(k)(0), vals(k)(1), prms)
+            sb.Append(If(k < cols.Count, Coerce(table, cols(k), v), v))
+        Next
+        Return sb.Append(")").ToString()
     End Function
 
     Function Update(t As List(Of Tok), prms As Dictionary(Of String, Object)) As String
         Dim i = 1
         Dim table = TableName(t, i)
-        If Not (i < t.Count AndAlso t(i).Iz("SET")) Then Return Emit(t, 0, t.Count, prms)
         Dim sb As New StringBuilder("UPDATE """ & table & """ SET ")
         i += 1
         Dim e = i, d = 0
-        While e < t.Count AndAlso Not (d = 0 AndAlso (t(e).Iz("FROM") OrElse t(e).Iz("WHERE")))
+        While e < t.Count AndAlso Not (d = 0 AndAlso t(e).Iz("WHERE"))
             If IsOp(t(e), "(") Then d += 1
             If IsOp(t(e), ")") Then d -= 1
             e += 1
@@ -266,19 +251,7 @@ Module Translate
         Next
         Dim parts As New List(Of String)
         For Each r In defs
-            Dim a = r(0), b = r(1)
-            Dim keep = t.GetRange(a, b - a).Where(Function(x) Not (x.Iz("CLUSTERED") OrElse x.Iz("NONCLUSTERED"))).ToList()
-            If keep(0).Iz("CONSTRAINT") OrElse keep(0).Iz("PRIMARY") OrElse keep(0).Iz("UNIQUE") OrElse keep(0).Iz("FOREIGN") OrElse keep(0).Iz("CHECK") Then
-                Dim pk = keep.FindIndex(Function(x) x.Iz("PRIMARY"))
-                If pk >= 0 AndAlso identity IsNot Nothing Then
-                    Dim keyCols = keep.Skip(pk + 2).Where(Function(x) x.Kind = "I"c AndAlso Not x.Iz("ASC") AndAlso Not x.Iz("DESC")).ToList()
-                    If keyCols.Count = 1 AndAlso keyCols(0).Text.Equals(identity, StringComparison.OrdinalIgnoreCase) Then Continue For
-                    keep(pk) = New Tok With {.Kind = "I"c, .Text = "UNIQUE"}
-                    keep.RemoveAt(pk + 1)
-                End If
-                parts.Add(Emit(keep, 0, keep.Count, prms))
-                Continue For
-            End If
+            Dim keep = t.GetRange(r(0), r(1) - r(0))
             ' column: name, type [(n[,m]) | (max)], then its options
             Dim name = keep(0).Text
             Dim typ = keep(1).Text.ToUpperInvariant()
@@ -307,17 +280,7 @@ Module Translate
                     If k < keep.Count AndAlso IsOp(keep(k), "(") Then k = Match(keep, k) + 1
                     Continue While
                 End If
-                If keep(k).Iz("COLLATE") Then k += 2 : Continue While
                 If name.Equals(identity, StringComparison.OrdinalIgnoreCase) AndAlso keep(k).Iz("PRIMARY") Then k += 2 : Continue While
-                If keep(k).Iz("DEFAULT") AndAlso k + 2 < keep.Count AndAlso keep(k + 1).Kind = "I"c AndAlso IsOp(keep(k + 2), "(") Then
-                    Dim fe = Match(keep, k + 2)
-                    opts.Add(keep(k))
-                    opts.Add(New Tok With {.Kind = "O"c, .Text = "("})
-                    opts.AddRange(keep.GetRange(k + 1, fe - k))
-                    opts.Add(New Tok With {.Kind = "O"c, .Text = ")"})
-                    k = fe + 1
-                    Continue While
-                End If
                 opts.Add(keep(k))
                 k += 1
             End While
@@ -327,7 +290,7 @@ Module Translate
         Return "CREATE TABLE """ & table & """ (" & String.Join(", ", parts) & ")"
     End Function
 
-    ' CREATE TRIGGER name ON table AFTER INSERT AS [BEGIN] statements [END]
+    ' CREATE TRIGGER name ON table AFTER INSERT AS statement
     Function CreateTrigger(t As List(Of Tok), prms As Dictionary(Of String, Object)) As String
         Dim i = 2
         Dim name = TableName(t, i)
@@ -336,27 +299,13 @@ Module Translate
         Dim asAt = i
         While Not t(asAt).Iz("AS") : asAt += 1 : End While
         Dim evt = String.Join(" ", t.GetRange(i, asAt - i).Select(Function(x) x.Text.ToUpperInvariant()))
-        Dim body = t.GetRange(asAt + 1, t.Count - asAt - 1)
-        If body.Count > 0 AndAlso body(0).Iz("BEGIN") AndAlso body(body.Count - 1).Iz("END") Then body = body.GetRange(1, body.Count - 2)
-        ' "inserted [AS] x" in a FROM becomes a one-row table of the new row's columns
-        Dim newRow = "(SELECT " & String.Join(", ", Db.Columns(table).Select(Function(c) "NEW.""" & c.Name & """ AS """ & c.Name & """")) & ")"
+        ' "FROM inserted" becomes a one-row table of the new row's columns
+        Dim newRow = "(SELECT " & String.Join(", ", Db.Columns(table).Select(Function(c) "NEW.""" & c.Name & """ AS """ & c.Name & """")) & ") AS inserted"
         Dim b As New List(Of Tok)
-        For k = 0 To body.Count - 1
-            Dim x = body(k)
-            If x.Iz("inserted") AndAlso k > 0 AndAlso (body(k - 1).Iz("FROM") OrElse body(k - 1).Iz("JOIN") OrElse IsOp(body(k - 1), ",")) Then
-                b.AddRange(Tokenize(newRow))
-                b.Add(New Tok With {.Kind = "I"c, .Text = "AS"})
-                If k + 1 < body.Count AndAlso body(k + 1).Iz("AS") Then k += 1
-                Dim after = If(k + 1 < body.Count, body(k + 1), Nothing)
-                If after Is Nothing OrElse after.Kind <> "I"c OrElse {"WHERE", "JOIN", "INNER", "LEFT", "ON", "GROUP", "ORDER"}.Any(Function(w) after.Iz(w)) Then
-                    b.Add(x)
-                End If
-                Continue For
-            End If
-            b.Add(x)
+        For k = asAt + 1 To t.Count - 1
+            If t(k).Iz("inserted") AndAlso t(k - 1).Iz("FROM") Then b.AddRange(Tokenize(newRow)) Else b.Add(t(k))
         Next
-        Dim stmts = Statements(b).Where(Function(s) Not s(0).Iz("SET")).Select(Function(s) Statement(s, prms) & ";")
-        Return "CREATE TRIGGER """ & name & """ " & If(evt.StartsWith("FOR"), "AFTER" & evt.Substring(3), evt) & " ON """ & table & """ FOR EACH ROW BEGIN " & String.Join(" ", stmts) & " END"
+        Return "CREATE TRIGGER """ & name & """ " & evt & " ON """ & table & """ FOR EACH ROW BEGIN " & Statement(b, prms) & "; END"
     End Function
 
     ' ---------- expressions ----------
@@ -373,12 +322,8 @@ Module Translate
             If x.Kind = "I"c AndAlso x.Text.Equals("dbo", StringComparison.OrdinalIgnoreCase) AndAlso IsOp(nxt, ".") Then
                 i += 2 : Continue While
             End If
-            If x.Iz("TOP") AndAlso prev IsNot Nothing AndAlso (prev.Iz("SELECT") OrElse prev.Iz("DISTINCT")) Then
-                If IsOp(nxt, "(") Then
-                    limits(depth) = t(i + 2).Text : i += 4
-                Else
-                    limits(depth) = nxt.Text : i += 2
-                End If
+            If x.Iz("TOP") AndAlso prev IsNot Nothing AndAlso prev.Iz("SELECT") Then
+                limits(depth) = nxt.Text : i += 2
                 Continue While
             End If
             If x.Kind = "I"c AndAlso Not x.Quoted AndAlso IsOp(nxt, "(") Then
@@ -392,15 +337,6 @@ Module Translate
                     Next
                     sb.Append(") ")
                     i = e + 1 : Continue While
-                ElseIf fn = "CAST" Then
-                    Dim asAt = i + 2, d = 0
-                    While asAt < e AndAlso Not (d = 0 AndAlso t(asAt).Iz("AS"))
-                        If IsOp(t(asAt), "(") Then d += 1
-                        If IsOp(t(asAt), ")") Then d -= 1
-                        asAt += 1
-                    End While
-                    sb.Append("tconvert('" & Plain(t, asAt + 1, e) & "', " & Emit(t, i + 2, asAt, prms) & ") ")
-                    i = e + 1 : Continue While
                 ElseIf fn = "DATEDIFF" Then
                     sb.Append("datediff('" & t(i + 2).Text & "', " & Emit(t, i + 4, e, prms) & ") ")
                     i = e + 1 : Continue While
@@ -409,9 +345,6 @@ Module Translate
                 ElseIf fn = "SCOPE_IDENTITY" Then
                     sb.Append("last_insert_rowid() ") : i = e + 1 : Continue While
                 End If
-            End If
-            If x.Kind = "G"c AndAlso x.Text.Equals("@@IDENTITY", StringComparison.OrdinalIgnoreCase) Then
-                sb.Append("last_insert_rowid() ") : i += 1 : Continue While
             End If
             If IsOp(x, "+") AndAlso prev IsNot Nothing Then
                 sb.Append(If(IsConcat(t, i, a, b, prms), "|| ", "+ ")) : i += 1 : Continue While
@@ -460,11 +393,9 @@ Module Translate
 
     Function FuncKind(t As List(Of Tok), k As Integer) As Char
         Select Case t(k).Text.ToUpperInvariant()
-            Case "CONVERT", "CAST"
-                Dim typ = If(t(k).Iz("CONVERT"), t(k + 2).Text, t(Match(t, k + 1) - 1).Text)
-                Return If(typ.ToUpperInvariant().Contains("CHAR"), "S"c, "N"c)
-            Case "SUBSTRING", "FORMAT", "UPPER", "LOWER", "LTRIM", "RTRIM", "REPLACE", "LEFT", "RIGHT" : Return "S"c
-            Case "SUM", "COUNT", "MAX", "MIN", "AVG", "YEAR", "MONTH", "DAY", "DATEDIFF", "LEN" : Return "N"c
+            Case "CONVERT" : Return If(t(k + 2).Text.ToUpperInvariant().Contains("CHAR"), "S"c, "N"c)
+            Case "SUBSTRING", "FORMAT" : Return "S"c
+            Case "SUM", "COUNT", "MAX", "MIN", "AVG", "YEAR", "MONTH", "DAY", "DATEDIFF" : Return "N"c
             Case Else : Return "?"c
         End Select
     End Function
