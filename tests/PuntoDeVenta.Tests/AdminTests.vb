@@ -1,12 +1,10 @@
-Imports System.Reflection
-
 ''' <summary>M1-M3, M5: series, conditions, supplier stamps, users, company data and barcodes (frmAdmin).</summary>
 Public Class AdminTests
     <Fact>
     Public Sub SeriesIsRegisteredFromTheGridAndUpdatedKeepingItsNextNumber()
         Ui.Login()
         Dim serie = Ui.Unique("S")
-        Dim f = CType(Steps.Admin(Function(a) a.btnTimE), frmTimEmpresa)
+        Dim f = CType(Given.OpenAdmin(Function(a) a.btnTimE), frmTimEmpresa)
         f.griTimbrado.Rows.Add(Nothing, "FC", serie, "12345678", "001", "002", "01/01/2025", "31/12/2030", "100", "900", Nothing)
         ' Not asserted: the status line. Under Mono the grid (EditOnEnter) keeps its empty new row as a row
         ' once the form loads, and btnG reports that row as "Ingrese Tipo de documento Linea: 0".
@@ -15,7 +13,7 @@ Public Class AdminTests
         Assert.Equal({"FC", "12345678", "100", "900", "100"}, {row(1), row(2), row(3), row(4), row(5)}.Select(Function(v) v.ToString()))
         Assert.Equal(New Date(2030, 12, 31), CDate(row(6)))
 
-        f = CType(Steps.Admin(Function(a) a.btnTimE), frmTimEmpresa)
+        f = CType(Given.OpenAdmin(Function(a) a.btnTimE), frmTimEmpresa)
         Dim line = f.griTimbrado.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(2).Value) = serie)
         Assert.Equal({row(0).ToString(), "01/01/2025", "31/12/2030", "100"}, {line.Cells(0).Value, line.Cells(6).Value, line.Cells(7).Value, line.Cells(10).Value})
         line.Cells(9).Value = "5000"
@@ -26,7 +24,7 @@ Public Class AdminTests
     <Fact>
     Public Sub SeriesRowWithAnEmptyFieldIsRefusedWithItsLine()
         Ui.Login()
-        Dim f = CType(Steps.Admin(Function(a) a.btnTimE), frmTimEmpresa)
+        Dim f = CType(Given.OpenAdmin(Function(a) a.btnTimE), frmTimEmpresa)
         Dim timbrado = Ui.Unique("")
         f.griTimbrado.Rows.Add(Nothing, "FC", "", timbrado, "001", "001", "01/01/2025", "31/12/2030", "1", "9", Nothing)
         Dim line = f.griTimbrado.Rows.Count - 2
@@ -38,7 +36,7 @@ Public Class AdminTests
     <Fact>
     Public Sub ConditionsAreAddedUpdatedAndDeletedFromTheTickedRows()
         Ui.Login()
-        Dim f = CType(Steps.Admin(Function(a) a.btncond), frmCondiciones)
+        Dim f = CType(Given.OpenAdmin(Function(a) a.btncond), frmCondiciones)
         f.btnAdd.PerformClick()
         Assert.Equal("Ingrese descripcion y plazo para grabar", frmprincial.lblmsg.Text)
         Dim name = Ui.Unique("30 DIAS ")
@@ -69,14 +67,14 @@ Public Class AdminTests
         Ui.Login()
         Dim customer = Given.Customer()
         Dim supplier = Given.Supplier("Distribuidora Sur")
-        Dim f = CType(Steps.Admin(Function(a) a.btntimp), frmTimbradoProv)
+        Dim f = CType(Given.OpenAdmin(Function(a) a.btntimp), frmTimbradoProv)
         f.txtpro.Text = customer
-        Steps.Press(f.txtpro, Keys.Enter)
+        Ui.PressKey(f.txtpro, Keys.Enter)
         Assert.Equal("No existe el codigo ingresado", frmprincial.lblmsg.Text)
         Assert.Equal("", f.txtpro.Text)
 
         f.txtpro.Text = supplier
-        Steps.Press(f.txtpro, Keys.Enter)
+        Ui.PressKey(f.txtpro, Keys.Enter)
         Assert.Equal("Distribuidora Sur", f.txtnom.Text)
         f.btnG.PerformClick()
         Assert.Equal("Ingrese el timbrado", frmprincial.lblmsg.Text)
@@ -85,11 +83,11 @@ Public Class AdminTests
         f.txtest.Text = "001"
         f.txtpe.Text = "003"
         f.btndateV.PerformClick()
-        Steps.PickDate(f.calendar, New Date(2025, 3, 1))
+        Ui.PickDate(f.calendar, New Date(2025, 3, 1))
         f.btnG.PerformClick()
         Assert.Equal("Ingrese fecha final", frmprincial.lblmsg.Text)
         f.IconButton1.PerformClick()
-        Steps.PickDate(f.calendar, New Date(2026, 2, 28))
+        Ui.PickDate(f.calendar, New Date(2026, 2, 28))
         f.btnG.PerformClick()
         Assert.Equal("Registro existoso..", frmprincial.lblmsg.Text)
         Assert.Equal({"Distribuidora Sur", stamp, "001", "003", "01/03/2025", "28/02/2026"},
@@ -105,7 +103,7 @@ Public Class AdminTests
     <Fact>
     Public Sub UserIsCreatedWithRightsLoadedUpdatedAndItsPasswordReset()
         Ui.Login()
-        Dim u = CType(Steps.Admin(Function(a) a.btnUser), frmUser)
+        Dim u = CType(Given.OpenAdmin(Function(a) a.btnUser), frmUser)
         Dim id = Ui.Unique("caj")
         u.txtusr.Text = id
         u.txtpass.Text = "abc"
@@ -120,7 +118,7 @@ Public Class AdminTests
         Assert.Equal("NNN", Rights(id, "frmAdmin"))
 
         u.txtusr.Text = id
-        Steps.Press(u.txtusr, Keys.Enter)
+        Ui.PressKey(u.txtusr, Keys.Enter)
         Assert.Equal({"Cajero", "Actualizar", "True"}, {u.txtNom.Text, u.btnG.Text, u.btnReset.Visible.ToString()})
         Dim line = u.gridDet.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(0).Value) = "frmVentasC")
         Assert.Equal({True, True, False}, {line.Cells(2).Value, line.Cells(3).Value, line.Cells(4).Value})
@@ -133,9 +131,9 @@ Public Class AdminTests
         Assert.Equal("Cajera", Ui.Login(id, "abc").lblnombre.Text)
 
         Ui.Login()
-        u = CType(Steps.Admin(Function(a) a.btnUser), frmUser)
+        u = CType(Given.OpenAdmin(Function(a) a.btnUser), frmUser)
         u.txtusr.Text = id
-        Steps.Press(u.txtusr, Keys.Enter)
+        Ui.PressKey(u.txtusr, Keys.Enter)
         u.txtpass.Text = "xyz"
         u.btnReset.PerformClick()
         Assert.Equal("Contraseña Actualizada", frmprincial.lblmsg.Text)
@@ -147,7 +145,7 @@ Public Class AdminTests
     <Fact>
     Public Sub CompanyHeaderIsRequiredSavedOnceAndReadBackAndTheLogoShowsInTheMainWindow()
         Ui.Login()
-        Dim f = CType(Steps.Admin(Function(a) a.btnDI), frmDatosImpr)
+        Dim f = CType(Given.OpenAdmin(Function(a) a.btnDI), frmDatosImpr)
         f.txt1.Text = ""
         f.btnUPAL.PerformClick()
         Assert.Equal("Complete los campos de cabecera..", frmprincial.lblmsg.Text)
@@ -161,18 +159,15 @@ Public Class AdminTests
         Assert.Equal("Registro correcto..", frmprincial.lblmsg.Text)
         Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM DATOS_SOCIEDAD")))
 
-        f = CType(Steps.Admin(Function(a) a.btnDI), frmDatosImpr)
+        f = CType(Given.OpenAdmin(Function(a) a.btnDI), frmDatosImpr)
         Assert.Equal({name, "RUC 80000000-1", "Tel. 021 000 000", "Comercial", "Central"}, {f.txt1.Text, f.txt2.Text, f.txt3.Text, f.txtT1.Text, f.txtT2.Text})
 
         Dim logo = IO.Path.Combine(IO.Path.GetTempPath(), Ui.Unique("logo") & ".png")
         Using b As New Bitmap(40, 20)
             b.Save(logo, Imaging.ImageFormat.Png)
         End Using
-        Ui.OnDialog("", Sub(d) ' the file dialog: file name, then Open
-                            d.Controls.OfType(Of ComboBox)().Single(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = logo
-                            d.BeginInvoke(New Action(Sub() d.Controls.OfType(Of Button)().Single(Function(b) b.Text = "Open").PerformClick()))
-                        End Sub)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.IconPictureBox1, {EventArgs.Empty})
+        Ui.AnswerFileDialog(logo)
+        Ui.Raise(f.IconPictureBox1, "OnClick", EventArgs.Empty)
         Assert.Equal(IO.Path.GetFileName(logo), PuntoDeVenta.My.MySettings.Default.logo)
         Dim p = Ui.Login()
         Ui.Pump(300)
@@ -184,7 +179,7 @@ Public Class AdminTests
         Ui.Login()
         Dim article = Given.Article()
         Dim barcode = Db.Scalar("SELECT COD_BARRA FROM ARTICULO WHERE CODIGO = @p0", article)
-        Dim f = CType(Steps.Admin(Function(a) a.btnGCB), frmCodBarras)
+        Dim f = CType(Given.OpenAdmin(Function(a) a.btnGCB), frmCodBarras)
         f.btnG.PerformClick()
         Assert.Equal("No hay articulos sin codigo de barras..", frmprincial.lblmsg.Text)
         Assert.Equal(0, f.gricb.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
@@ -198,19 +193,10 @@ End Class
 
 ''' <summary>Steps on the admin screens shared by StartTests, AdminTests and PartnersTests.</summary>
 Friend Module Steps
-    ''' <summary>Opens frmAdmin from the menu, clicks one of its buttons and returns the screen it hosts.</summary>
-    Public Function Admin(button As Func(Of frmAdmin, Button)) As Form
-        Dim adm = CType(Ui.Open(frmprincial.btnAdm), frmAdmin)
-        Ui.Pump(300) ' frmAdmin's timer brings its button panel into view
-        button(adm).PerformClick()
-        Ui.Pump()
-        Return CType(adm.pnlP.Controls(0), Form)
-    End Function
-
     ''' <summary>A new user made by admin through frmUser with that password; each right is "frmX" (all three) or "frmX:YNN".</summary>
     Public Function NewUser(password As String, ParamArray rights() As String) As String
         Ui.Login()
-        Dim u = CType(Admin(Function(a) a.btnUser), frmUser)
+        Dim u = CType(Given.OpenAdmin(Function(a) a.btnUser), frmUser)
         Dim id = Ui.Unique("u")
         u.txtusr.Text = id
         u.txtNom.Text = "Usuario " & id
@@ -230,21 +216,5 @@ Friend Module Steps
         line.Cells(2).Value = ins
         line.Cells(3).Value = upd
         line.Cells(4).Value = del
-    End Sub
-
-    ''' <summary>Raises the control's KeyDown, so the handler the program wires runs.</summary>
-    Public Sub Press(c As Control, key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(key)})
-    End Sub
-
-    ''' <summary>Raises the control's KeyUp, so the handler the program wires runs.</summary>
-    Public Sub Release(c As Control, key As Keys)
-        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(key)})
-    End Sub
-
-    ''' <summary>Picks a day on a MonthCalendar as a click does (DateSelected).</summary>
-    Public Sub PickDate(cal As MonthCalendar, d As Date)
-        cal.SetDate(d)
-        GetType(MonthCalendar).GetMethod("OnDateSelected", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cal, {New DateRangeEventArgs(d, d)})
     End Sub
 End Module

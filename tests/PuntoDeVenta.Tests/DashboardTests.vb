@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>D1-D3: the dashboard's cards, charts and drill-downs (frmDashboard, frmQuerys).</summary>
 Public Class DashboardTests
     <Fact>
@@ -36,12 +34,7 @@ Public Class DashboardTests
         Assert.Equal(12, d.Chart1.Series(0).Points.Count)
 
         Given.CashSale(customer, a)
-        Dim f = Given.SalesScreen() ' a credit sale of many units of b
-        f.txtcli.Text = customer
-        Steps.Press(f.txtcli, Keys.Enter)
-        f.cmbcond.SelectedValue = condition
-        f.txtcod.Text = b
-        Steps.Press(f.txtcod, Keys.Enter)
+        Dim f = Given.SaleLines(customer, condition, b) ' a credit sale of many units of b
         Given.TypeIntoCell(f.gridDet, 0, 3, quantity.ToString())
         Ui.Answers.Enqueue(DialogResult.No)
         f.btnfac.PerformClick()
@@ -113,7 +106,7 @@ Public Class DashboardTests
                                      rows = CType(CType(q, frmQuerys).gridDet.DataSource, DataTable)
                                      q.Close()
                                  End Sub)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+        Ui.Raise(link, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(link.Links(0)))
         Return rows
     End Function
 End Class

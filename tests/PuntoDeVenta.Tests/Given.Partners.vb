@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>Business partners, series, supplier stamps and conditions, entered through the program's screens.</summary>
 Partial Public Class Given
     ''' <summary>A new customer (TIPO C) saved through frmSocioNegocio; returns its code (CLIENTES.ID).</summary>
@@ -15,7 +13,7 @@ Partial Public Class Given
     ''' <summary>A new invoice series (type FC, numbers 1..999999, valid this year) saved through frmAdmin → frmTimEmpresa; returns SERIES_TIMBRADO.ID.</summary>
     Public Shared Function Series() As Integer
         Dim serie = Ui.Unique("S")
-        Dim f = CType(OpenAdmin("btnTimE"), frmTimEmpresa)
+        Dim f = CType(OpenAdmin(Function(a) a.btnTimE), frmTimEmpresa)
         f.griTimbrado.Rows.Add(Nothing, "FC", serie, Ui.Unique(""), "001", "001",
                                "01/01/" & Today.Year, "31/12/" & Today.Year, "1", "999999", Nothing)
         f.btnG.PerformClick()
@@ -25,16 +23,16 @@ Partial Public Class Given
     ''' <summary>The stamp of an existing supplier (TIMBRADO_PROVEEDOR, valid this year) saved through frmAdmin → frmTimbradoProv; returns the stamp number.</summary>
     Public Shared Function SupplierStamp(supplierCode As String) As Integer
         Dim stamp = CInt(Ui.Unique(""))
-        Dim f = CType(OpenAdmin("btntimp"), frmTimbradoProv)
+        Dim f = CType(OpenAdmin(Function(a) a.btntimp), frmTimbradoProv)
         f.txtpro.Text = supplierCode
-        PressKey(f.txtpro, Keys.Enter)
+        Ui.PressKey(f.txtpro, Keys.Enter)
         f.txttimbrado.Text = stamp.ToString()
         f.txtest.Text = "001"
         f.txtpe.Text = "001"
         f.btndateV.PerformClick()
-        PickDate(f.calendar, New Date(Today.Year, 1, 1))
+        Ui.PickDate(f.calendar, New Date(Today.Year, 1, 1))
         f.IconButton1.PerformClick()
-        PickDate(f.calendar, New Date(Today.Year, 12, 31))
+        Ui.PickDate(f.calendar, New Date(Today.Year, 12, 31))
         f.btnG.PerformClick()
         Check(Db.Scalar("SELECT TIMBRADO FROM TIMBRADO_PROVEEDOR WHERE PROVEEDOR = @p0 AND TIMBRADO = @p1", supplierCode, stamp), "supplier stamp")
         Return stamp
@@ -43,7 +41,7 @@ Partial Public Class Given
     ''' <summary>A new payment condition with that term in days, saved through frmAdmin → frmCondiciones; returns CONDICIONES_PAGO.ID.</summary>
     Public Shared Function Condition(days As Integer) As Integer
         Dim name = Ui.Unique("CREDITO ")
-        Dim f = CType(OpenAdmin("btncond"), frmCondiciones)
+        Dim f = CType(OpenAdmin(Function(a) a.btncond), frmCondiciones)
         f.txtdes.Text = name
         f.txtplazo.Text = days.ToString()
         f.btnAdd.PerformClick()
@@ -66,11 +64,11 @@ Partial Public Class Given
     End Function
 
     ''' <summary>Opens frmAdmin from the menu and clicks one of its buttons; returns the screen it hosts.</summary>
-    Private Shared Function OpenAdmin(button As String) As Form
+    Public Shared Function OpenAdmin(button As Func(Of frmAdmin, Button)) As Form
         If frmprincial Is Nothing Then Ui.Login()
         Dim adm = CType(Ui.Open(frmprincial.btnAdm), frmAdmin)
         Ui.Pump(300) ' frmAdmin's timer brings its button panel into view
-        CType(adm.Controls.Find(button, True)(0), Button).PerformClick()
+        button(adm).PerformClick()
         Ui.Pump()
         Return CType(adm.pnlP.Controls(0), Form)
     End Function
@@ -82,14 +80,23 @@ Partial Public Class Given
         Return value
     End Function
 
-    ''' <summary>Raises the control's KeyDown, so the handler the program wires runs.</summary>
-    Private Shared Sub PressKey(c As Control, key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(key)})
+    ''' <summary>Answers the next modal frmSocioNegocio (another screen's new-partner button) by saving that partner, then closes it.</summary>
+    Public Shared Sub NewPartnerInDialog(code As String, name As String, tipo As String)
+        Ui.OnDialog("frmSocioNegocio", Sub(d)
+                                           Dim s = CType(d, frmSocioNegocio)
+                                           s.txtcod.Text = code
+                                           s.txtnom.Text = name
+                                           s.cmbTIP.SelectedValue = tipo
+                                           s.btnG.PerformClick()
+                                           s.closep.PerformClick()
+                                       End Sub)
     End Sub
 
-    ''' <summary>Picks a day on a MonthCalendar as a click does (DateSelected).</summary>
-    Private Shared Sub PickDate(cal As MonthCalendar, d As Date)
-        cal.SetDate(d)
-        GetType(MonthCalendar).GetMethod("OnDateSelected", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cal, {New DateRangeEventArgs(d, d)})
+    ''' <summary>In a listacliente picker: types that text (its KeyUp searches), clicks the row whose first cell is firstCell when given, then "Seleccionar".</summary>
+    Public Shared Sub PickFromList(l As listacliente, typed As String, Optional firstCell As String = Nothing)
+        l.txtbus.Text = typed
+        Ui.ReleaseKey(l.txtbus)
+        If firstCell IsNot Nothing Then Ui.ClickRow(l.gridDet, firstCell)
+        l.btnG.PerformClick()
     End Sub
 End Class

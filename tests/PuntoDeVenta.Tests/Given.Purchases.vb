@@ -4,7 +4,7 @@ Partial Public Class Given
     Public Shared Function PurchaseInvoice(supplierCode As String, ParamArray lines() As (Code As String, Quantity As Integer, Cost As Integer)) As Integer
         Dim f = OpenPurchases()
         f.txtpro.Text = supplierCode
-        PressKey(f.txtpro, Keys.Enter)
+        Ui.PressKey(f.txtpro, Keys.Enter)
         For Each l In lines
             PurchaseLine(f, l.Code, l.Quantity, l.Cost)
         Next

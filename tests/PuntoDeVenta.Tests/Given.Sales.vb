@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>Today's cash box and sales, entered through frmVentasC and the dialogs it opens.</summary>
 Partial Public Class Given
     ''' <summary>The sales screen (frmVentasC) opened from the menu (Ventas → Button3); makes a series first when there is none.</summary>
@@ -25,15 +23,20 @@ Partial Public Class Given
         Dim f = SalesScreen()
         If f.txtcaj.Text <> "" Then Return f.txtcaj.Text
         CloseCashBox(f) ' a box left open on an earlier day
+        OpenBoxInDialog(amount)
+        f.btncaj.PerformClick()
+        Return CStr(Check(If(f.txtcaj.Text = "", Nothing, f.txtcaj.Text), "cash box"))
+    End Function
+
+    ''' <summary>Answers the next frmcaja (a screen's btncaj) by opening the box with that amount, then closes it.</summary>
+    Public Shared Sub OpenBoxInDialog(amount As String)
         Ui.OnDialog("frmcaja", Sub(d)
                                    Dim c = CType(d, frmcaja)
                                    c.txtm.Text = amount
                                    c.btnopen.PerformClick()
                                    c.closep.PerformClick()
                                End Sub)
-        f.btncaj.PerformClick()
-        Return CStr(Check(If(f.txtcaj.Text = "", Nothing, f.txtcaj.Text), "cash box"))
-    End Function
+    End Sub
 
     ''' <summary>Closes the user's open cash box, if any, through frmVentasC → frmcaja ("Cerrar Caja"), closing the daily report it shows; returns its ID_CAJA or "".</summary>
     Public Shared Function CloseCashBox(Optional f As frmVentasC = Nothing) As String
@@ -58,15 +61,19 @@ Partial Public Class Given
     Public Shared Function CashSale(customer As String, ParamArray articles() As String) As Integer
         CashBox()
         Dim f = SaleLines(customer, 1, articles)
-        Dim total = f.lblTotal.Text
-        Ui.OnDialog("frmMP", Sub(d)
-                                 Dim mp = CType(d, frmMP)
-                                 mp.txtefe.Text = total
-                                 KeyUp(mp.txtefe)
-                                 mp.Button1.PerformClick()
-                             End Sub)
+        PayInCash(f.lblTotal.Text)
         Return Saved(f)
     End Function
+
+    ''' <summary>Answers the next frmMP by paying that amount all in cash (Button1, no printing).</summary>
+    Public Shared Sub PayInCash(amount As String)
+        Ui.OnDialog("frmMP", Sub(d)
+                                 Dim mp = CType(d, frmMP)
+                                 mp.txtefe.Text = amount
+                                 Ui.ReleaseKey(mp.txtefe)
+                                 mp.Button1.PerformClick()
+                             End Sub)
+    End Sub
 
     ''' <summary>A credit sale to that customer under that condition (not 1) of one unit of each article, not printed; returns VENTA_CAB.ID.</summary>
     Public Shared Function CreditSale(customer As String, condition As Integer, ParamArray articles() As String) As Integer
@@ -78,31 +85,26 @@ Partial Public Class Given
     ''' <summary>An order (frmPedidos, from the menu) for that customer, picked with listacliente, under that condition, of one unit of each article; returns PEDIDO_CAB.ID.</summary>
     Public Shared Function Order(customer As String, condition As Integer, ParamArray articles() As String) As Integer
         Dim f = CType(Ui.Open(SalesMenu(frmprincial.Button4)), frmPedidos)
-        Ui.OnDialog("listacliente", Sub(d)
-                                        Dim l = CType(d, listacliente)
-                                        l.txtbus.Text = customer
-                                        KeyUp(l.txtbus)
-                                        l.btnG.PerformClick()
-                                    End Sub)
+        Ui.OnDialog("listacliente", Sub(d) PickFromList(CType(d, listacliente), customer))
         f.btnbusca.PerformClick()
         f.cmbcond.SelectedValue = condition
         For Each a In articles
             f.txtcod.Text = a
-            PressKey(f.txtcod, Keys.Enter)
+            Ui.PressKey(f.txtcod, Keys.Enter)
         Next
         f.btnG.PerformClick() ' answers "Nº de Pedido: n"
         Return CInt(Check(Db.Scalar("SELECT MAX(ID) FROM PEDIDO_CAB WHERE CLIENTE = @p0", customer), "order"))
     End Function
 
     ''' <summary>The sales screen with the customer (by code + Enter), the condition and one line per article code (by code + Enter).</summary>
-    Private Shared Function SaleLines(customer As String, condition As Integer, articles() As String) As frmVentasC
+    Public Shared Function SaleLines(customer As String, condition As Integer, ParamArray articles() As String) As frmVentasC
         Dim f = SalesScreen()
         f.txtcli.Text = customer
-        PressKey(f.txtcli, Keys.Enter)
+        Ui.PressKey(f.txtcli, Keys.Enter)
         f.cmbcond.SelectedValue = condition
         For Each a In articles
             f.txtcod.Text = a
-            PressKey(f.txtcod, Keys.Enter)
+            Ui.PressKey(f.txtcod, Keys.Enter)
         Next
         If f.gridDet.Rows.Count <> articles.Length Then Check(Nothing, "sale lines")
         Return f
@@ -116,9 +118,4 @@ Partial Public Class Given
         If Not IsDBNull(before) AndAlso CInt(id) <= CInt(before) Then Check(Nothing, "sale")
         Return CInt(id)
     End Function
-
-    ''' <summary>Raises the control's KeyUp, so the handler the program wires runs.</summary>
-    Private Shared Sub KeyUp(c As Control, Optional key As Keys = Keys.D0)
-        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(key)})
-    End Sub
 End Class

@@ -6,7 +6,7 @@ Partial Public Class Given
     ''' <summary>A new category saved through frmAdmin → frmCat; returns CATEGORIA.ID.</summary>
     Public Shared Function Category() As Integer
         Dim name = Ui.Unique("CAT ")
-        Dim f = CType(OpenAdmin("btncat"), frmCat)
+        Dim f = CType(OpenAdmin(Function(a) a.btncat), frmCat)
         f.txtCat.Text = name
         f.btnAdd.PerformClick()
         Return CInt(Check(Db.Scalar("SELECT MAX(ID) FROM CATEGORIA WHERE DESCRIP = @p0", name), "category"))
@@ -15,7 +15,7 @@ Partial Public Class Given
     ''' <summary>A new warehouse saved through frmAdmin → frmAlm_Ubi; returns ALMACEN.ID.</summary>
     Public Shared Function Warehouse() As Integer
         Dim name = Ui.Unique("ALM ")
-        Dim f = CType(OpenAdmin("btnalm"), frmAlm_Ubi)
+        Dim f = CType(OpenAdmin(Function(a) a.btnalm), frmAlm_Ubi)
         f.txtalm.Text = name
         f.btnAddAlm.PerformClick()
         Return CInt(Check(Db.Scalar("SELECT MAX(ID) FROM ALMACEN WHERE DESCRIP = @p0", name), "warehouse"))
@@ -24,7 +24,7 @@ Partial Public Class Given
     ''' <summary>A new location saved through frmAdmin → frmAlm_Ubi; returns UBICACION.ID.</summary>
     Public Shared Function Location() As Integer
         Dim name = Ui.Unique("UBI ")
-        Dim f = CType(OpenAdmin("btnalm"), frmAlm_Ubi)
+        Dim f = CType(OpenAdmin(Function(a) a.btnalm), frmAlm_Ubi)
         f.txtubi.Text = name
         f.btnAddUbi.PerformClick()
         Return CInt(Check(Db.Scalar("SELECT MAX(ID) FROM UBICACION WHERE DESCRIP = @p0", name), "location"))
@@ -81,6 +81,16 @@ Partial Public Class Given
         If Not frmprincial.panelInv.Enabled Then frmprincial.btnInv.PerformClick()
         Return Ui.Open(menuButton)
     End Function
+
+    ''' <summary>Answers the next listaArticulo by searching that description and choosing the first match.</summary>
+    Public Shared Sub PickArticle(description As String)
+        Ui.OnDialog("listaArticulo", Sub(d)
+                                         Dim l = CType(d, listaArticulo)
+                                         l.txtbus.Text = description
+                                         Ui.ReleaseKey(l.txtbus, Keys.Enter)
+                                         l.btnG.PerformClick()
+                                     End Sub)
+    End Sub
 
     ''' <summary>Types a value into a grid cell as a user does: make it current, edit, type, end the edit (CellEndEdit runs).</summary>
     Public Shared Sub TypeIntoCell(grid As DataGridView, row As Integer, col As Integer, value As String)

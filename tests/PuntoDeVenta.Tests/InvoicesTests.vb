@@ -35,13 +35,7 @@ Public Class InvoicesTests
 
     ''' <summary>Finds an invoice through the search button's picker (listacliente "F").</summary>
     Private Shared Sub Find(f As frmVentasFactura, id As Integer)
-        SalesTests.Dialog(Of listacliente)("listacliente", Sub(l)
-                                                               l.txtbus.Text = id.ToString()
-                                                               SalesTests.Up(l.txtbus)
-                                                               Dim row = l.gridDet.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(0).Value) = id)
-                                                               SalesTests.Cell(l.gridDet, "OnCellClick", 0, row.Index)
-                                                               l.btnG.PerformClick()
-                                                           End Sub)
+        SalesTests.Dialog(Of listacliente)("listacliente", Sub(l) Given.PickFromList(l, id.ToString(), id.ToString()))
         f.btnbus.PerformClick()
     End Sub
 End Class

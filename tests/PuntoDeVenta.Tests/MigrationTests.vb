@@ -11,7 +11,7 @@ Public Class MigrationTests
         Dim cat = Descrip("CATEGORIA", Given.Category()), ubi = Descrip("UBICACION", Given.Location())
         Dim supplier = Ui.Unique("Prov Mig ")
         Given.Supplier(supplier)
-        Dim m = Migration()
+        Dim m = CType(Given.OpenAdmin(Function(a) a.btnMI), frmMigracion)
         Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Ui.Unique("plantilla"))).FullName
         m.FolderBrowserDialog1.SelectedPath = folder ' the folder dialog opens on it; OK takes it
         Ui.OnDialog("", Sub(d) d.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()) ' Mono's dialog forms have no Name
@@ -40,14 +40,11 @@ Public Class MigrationTests
                                 Row(code1, "Repetido", Nothing, cat, ubi, "1", "2", 10, supplierName, warehouse, 1, 0)})
         IO.Directory.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.Desktop) ' where the error workbook goes
 
-        Dim m = Migration()
+        Dim m = CType(Given.OpenAdmin(Function(a) a.btnMI), frmMigracion)
         m.btnImp.PerformClick()
         Assert.Equal("Seleccione una opcion antes de continuar", frmprincial.lblmsg.Text)
         m.rdAr.Checked = True
-        Ui.OnDialog("", Sub(d) ' the open-file dialog: type the file's path and click Open
-                            d.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                            d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
-                        End Sub)
+        Ui.AnswerFileDialog(file)
         m.btnImp.PerformClick()
         Assert.Equal(3, m.grillaData.RowCount - 1)
         m.btnRe.PerformClick()
@@ -71,15 +68,6 @@ Public Class MigrationTests
         IO.File.Delete(errors.Substring(errors.IndexOf(": ") + 2))
         IO.File.Delete(file)
     End Sub
-
-    ''' <summary>Opens frmMigracion from frmAdmin's "Migración de Datos".</summary>
-    Private Shared Function Migration() As frmMigracion
-        Dim adm = CType(Ui.Open(frmprincial.btnAdm), frmAdmin)
-        Ui.Pump(300) ' frmAdmin's timer brings its button panel into view
-        adm.btnMI.PerformClick()
-        Ui.Pump()
-        Return CType(adm.pnlP.Controls(0), frmMigracion)
-    End Function
 
     Private Shared Function Descrip(table As String, id As Integer) As String
         Return CStr(Db.Scalar("SELECT DESCRIP FROM " & table & " WHERE ID = @p0", id))

@@ -7,15 +7,11 @@ Public Class OrdersTests
         Dim name = Ui.Unique("Cliente ")
         Dim cli = Given.Customer(name)
         Dim f = CType(Ui.Open(Given.SalesMenu(frmprincial.Button4)), frmPedidos)
-        SalesTests.Dialog(Of listacliente)("listacliente", Sub(l)
-                                                               l.txtbus.Text = name
-                                                               SalesTests.Up(l.txtbus)
-                                                               l.btnG.PerformClick()
-                                                           End Sub)
+        SalesTests.Dialog(Of listacliente)("listacliente", Sub(l) Given.PickFromList(l, name))
         f.btnbusca.PerformClick()
         For Each c In {a, b}
             f.txtcod.Text = c
-            SalesTests.Key(f.txtcod, Keys.Enter)
+            Ui.PressKey(f.txtcod, Keys.Enter)
         Next
         Given.TypeIntoCell(f.gridDet, 1, 3, "3")
         Assert.Equal("19.000", f.lblTotal.Text)
@@ -46,7 +42,7 @@ Public Class OrdersTests
         Assert.Equal("X", f.txtcli.Text)
         Assert.Equal(0, f.gridDet.Rows.Count)
         f.txtcod.Text = a
-        SalesTests.Key(f.txtcod, Keys.Enter)
+        Ui.PressKey(f.txtcod, Keys.Enter)
         f.btnG.PerformClick()
         Dim another = CInt(Db.Scalar("SELECT MAX(ID) FROM PEDIDO_CAB"))
         Assert.True(another > id)

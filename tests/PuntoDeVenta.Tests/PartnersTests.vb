@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>B1: customers and suppliers in frmSocioNegocio.</summary>
 Public Class PartnersTests
     <Fact>
@@ -23,14 +21,7 @@ Public Class PartnersTests
         Assert.Equal("Actualizar", f.btnG.Text)
         Assert.False(f.txtcod.Enabled)
         Assert.Equal(CInt(Db.Scalar("SELECT COUNT(*) FROM CLIENTES")), f.CLIENTESBindingSource.Count)
-        Ui.OnDialog("listacliente", Sub(d)
-                                        Dim l = CType(d, listacliente)
-                                        l.txtbus.Text = "Ana Gomez"
-                                        Steps.Release(l.txtbus, Keys.Z)
-                                        Dim row = l.gridDet.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(0).Value) = code).Index
-                                        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l.gridDet, {New DataGridViewCellEventArgs(0, row)})
-                                        l.btnG.PerformClick()
-                                    End Sub)
+        Ui.OnDialog("listacliente", Sub(d) Given.PickFromList(CType(d, listacliente), "Ana Gomez", code))
         f.btnbus.PerformClick()
         Assert.Equal({code, "Ana Gomez", "Luque", "1.500.000"}, {f.txtfiltro.Text, f.txtnom.Text, f.txtciu.Text, f.txtcre.Text})
         Assert.Equal(code, f.txtcod.Text)

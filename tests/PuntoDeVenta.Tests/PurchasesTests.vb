@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>C1-C3: purchase invoices (frmcompras, with frmTimbradoProv, frmSocioNegocio, listaArticulo, listacliente).</summary>
 Public Class PurchasesTests
     <Fact>
@@ -11,17 +9,20 @@ Public Class PurchasesTests
         Dim condition = Given.Condition(30)
         Dim f = Given.OpenPurchases()
         f.txtpro.Text = supplier
-        Steps.Press(f.txtpro, Keys.Enter)
+        Ui.PressKey(f.txtpro, Keys.Enter)
         Assert.Equal({stamp.ToString(), "001", "001"}, {f.txttim.Text, f.txtest.Text, f.txtpem.Text})
         Assert.False(f.txtpro.Enabled)
         f.cmbcond.SelectedValue = condition
         Assert.Equal(CStr(Today.AddDays(29)), f.txtvenc.Text)
 
         ' First line from the F1 picker, its quantity typed; second line by code with its own cost.
-        Ui.OnDialog("listaArticulo", Sub(d) Pick(CType(d, listaArticulo).gridDet, picked, CType(d, listaArticulo).btnG))
+        Ui.OnDialog("listaArticulo", Sub(d)
+                                         Ui.ClickRow(CType(d, listaArticulo).gridDet, picked)
+                                         CType(d, listaArticulo).btnG.PerformClick()
+                                     End Sub)
         f.gridDet.CurrentCell = f.gridDet.Rows(0).Cells(0)
         f.gridDet.BeginEdit(True)
-        Steps.Press(f.gridDet.EditingControl, Keys.F1)
+        Ui.PressKey(f.gridDet.EditingControl, Keys.F1)
         Given.TypeIntoCell(f.gridDet, 0, 2, "3")
         Given.PurchaseLine(f, typed, 2, 600)
         Assert.Equal("4.200", f.txttotal.Text)
@@ -52,7 +53,7 @@ Public Class PurchasesTests
                                        End Sub)
         f.btnP.PerformClick()
         f.txtpro.Text = supplier
-        Steps.Press(f.txtpro, Keys.Enter)
+        Ui.PressKey(f.txtpro, Keys.Enter)
         Assert.Equal("Proveedor nuevo", f.txtNom.Text)
         Assert.StartsWith("No existe datos de timbrado para el proveedor", frmprincial.lblmsg.Text)
         Assert.Equal(0, f.gridDet.Rows.Count)
@@ -63,18 +64,18 @@ Public Class PurchasesTests
         Ui.OnDialog("frmTimbradoProv", Sub(d)
                                            Dim t = CType(d, frmTimbradoProv)
                                            t.txtpro.Text = supplier
-                                           Steps.Press(t.txtpro, Keys.Enter)
+                                           Ui.PressKey(t.txtpro, Keys.Enter)
                                            t.txttimbrado.Text = stamp : t.txtest.Text = "002" : t.txtpe.Text = "003"
                                            t.btndateV.PerformClick()
-                                           Steps.PickDate(t.calendar, New Date(Today.Year, 1, 1))
+                                           Ui.PickDate(t.calendar, New Date(Today.Year, 1, 1))
                                            t.IconButton1.PerformClick()
-                                           Steps.PickDate(t.calendar, New Date(Today.Year, 12, 31))
+                                           Ui.PickDate(t.calendar, New Date(Today.Year, 12, 31))
                                            t.btnG.PerformClick()
                                            t.closep.PerformClick()
                                        End Sub)
         Assert.True(f.btnGT.Visible)
         f.btnGT.PerformClick()
-        Steps.Press(f.txtpro, Keys.Enter)
+        Ui.PressKey(f.txtpro, Keys.Enter)
         Assert.Equal({stamp, "002", "003"}, {f.txttim.Text, f.txtest.Text, f.txtpem.Text})
 
         Given.TypeIntoCell(f.gridDet, 0, 0, Ui.Unique("NO"))
@@ -100,12 +101,7 @@ Public Class PurchasesTests
         Assert.Equal("Actualizar", f.btnG.Text)
 
         ' Found through listacliente ("FP"): the supplier's invoices, the second one picked.
-        Ui.OnDialog("listacliente", Sub(d)
-                                        Dim l = CType(d, listacliente)
-                                        l.txtbus.Text = supplier
-                                        Steps.Release(l.txtbus, Keys.D0)
-                                        Pick(l.gridDet, id.ToString(), l.btnG)
-                                    End Sub)
+        Ui.OnDialog("listacliente", Sub(d) Given.PickFromList(CType(d, listacliente), supplier, id.ToString()))
         f.btnbus.PerformClick()
         Assert.Equal({id.ToString(), supplier, "3.500"}, {f.txtid.Text, f.txtpro.Text, f.txttotal.Text})
         Assert.Equal({a & " 2 1000 2000", b & " 5 300 1500"},
@@ -144,12 +140,7 @@ Public Class PurchasesTests
         Dim id = Given.PurchaseInvoice(supplier, (article, 1, 900))
         Dim f = Given.OpenPurchases()
         f.nvgList.PerformClick()
-        Ui.OnDialog("listacliente", Sub(d)
-                                        Dim l = CType(d, listacliente)
-                                        l.txtbus.Text = supplier
-                                        Steps.Release(l.txtbus, Keys.D0)
-                                        Pick(l.gridDet, id.ToString(), l.btnG)
-                                    End Sub)
+        Ui.OnDialog("listacliente", Sub(d) Given.PickFromList(CType(d, listacliente), supplier, id.ToString()))
         f.btnbus.PerformClick()
         Assert.Equal(id.ToString(), f.txtid.Text)
         f.txtcom.Text = "sin permiso"
@@ -165,11 +156,4 @@ Public Class PurchasesTests
     Friend Shared Function PurchaseArticle(cost As Integer) As String
         Return Given.Article(cost:=cost, tipo:="C")
     End Function
-
-    ''' <summary>Clicks the row of a lookup grid whose first cell is that code, then its select button.</summary>
-    Friend Shared Sub Pick(grid As DataGridView, code As String, selectButton As Button)
-        Dim row = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = code)
-        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, row.Index)})
-        selectButton.PerformClick()
-    End Sub
 End Class

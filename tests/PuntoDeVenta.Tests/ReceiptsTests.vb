@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>R1-R2: customer receipts (FrmRecibos with frmcaja and frmMP); E1: supplier payments (frmpagosEfectuado).</summary>
 Public Class ReceiptsTests
     <Fact>
@@ -16,7 +14,7 @@ Public Class ReceiptsTests
         Dim f = OpenReceipts()
         Assert.Equal(box, f.txtcaj.Text)
         f.txtcli.Text = customer
-        Steps.Press(f.txtcli, Keys.Enter)
+        Ui.PressKey(f.txtcli, Keys.Enter)
         Assert.Equal({Line(paid, total), Line(part, total), Line(open, total)}, Listed(f.gridDet))
 
         Tick(f.gridDet, 0)
@@ -37,7 +35,7 @@ Public Class ReceiptsTests
 
         ' Listed again: the paid invoice is gone, the part-paid one shows what is left.
         f.txtcli.Text = customer
-        Steps.Press(f.txtcli, Keys.Enter)
+        Ui.PressKey(f.txtcli, Keys.Enter)
         Assert.Equal({Line(part, total - 4000), Line(open, total)}, Listed(f.gridDet))
     End Sub
 
@@ -51,7 +49,7 @@ Public Class ReceiptsTests
         Dim id = PayFirstInFull(f.txtcli, f.gridDet, f.txttotal, f.btnG, customer, "RECIBOS_CAB")
 
         f.nvgList.PerformClick()
-        Ui.OnDialog("listacliente", Sub(d) Find(CType(d, listacliente), customer, id))
+        Ui.OnDialog("listacliente", Sub(d) Given.PickFromList(CType(d, listacliente), customer, id))
         f.btnbus.PerformClick()
         Assert.Equal({id, customer, "C"}, {f.txtid.Text, f.txtcli.Text, CStr(f.cmbest.SelectedValue)})
         Assert.Equal(invoice.ToString(), CStr(f.gridDet.Rows(0).Cells("ID_FACT").Value))
@@ -84,18 +82,13 @@ Public Class ReceiptsTests
         Dim f = OpenReceipts()
         Assert.Equal("", f.txtcaj.Text)
         f.txtcli.Text = customer
-        Steps.Press(f.txtcli, Keys.Enter)
+        Ui.PressKey(f.txtcli, Keys.Enter)
         Tick(f.gridDet, 0)
         f.btnG.PerformClick()
         Assert.Equal("Para registrar una venta necesita tener una caja abierta...", frmprincial.lblmsg.Text)
 
         ' The box opened from the screen (btncaj → frmcaja).
-        Ui.OnDialog("frmcaja", Sub(d)
-                                   Dim c = CType(d, frmcaja)
-                                   c.txtm.Text = "50000"
-                                   c.btnopen.PerformClick()
-                                   c.closep.PerformClick()
-                               End Sub)
+        Given.OpenBoxInDialog("50000")
         f.btncaj.PerformClick()
         Assert.Equal(Db.Scalar("SELECT MAX(ID_CAJA) FROM APERTURA_CAJA WHERE USR_ID = @p0 AND ESTADO = 'A'", user).ToString(), f.txtcaj.Text)
 
@@ -111,7 +104,7 @@ Public Class ReceiptsTests
         Ui.OnDialog("frmMP", Sub(d)
                                  Dim mp = CType(d, frmMP)
                                  mp.txtefe.Text = "1000"
-                                 Steps.Release(mp.txtefe, Keys.D0)
+                                 Ui.ReleaseKey(mp.txtefe)
                                  ' Posted, so the refusal's message box opens in frmMP's own loop.
                                  mp.BeginInvoke(New Action(Sub()
                                                                mp.Button1.PerformClick()
@@ -135,7 +128,7 @@ Public Class ReceiptsTests
         Dim open = Given.PurchaseInvoice(supplier, (article, 5, 1000))
         Dim f = OpenPayments()
         f.txtpro.Text = supplier
-        Steps.Press(f.txtpro, Keys.Enter)
+        Ui.PressKey(f.txtpro, Keys.Enter)
         Assert.Equal({Line(paid, 10000), Line(part, 20000), Line(open, 5000)}, Listed(f.gridDet))
         f.btnG.PerformClick()
         Assert.Equal("Seleccione uno o mas documentos", frmprincial.lblmsg.Text)
@@ -158,7 +151,7 @@ Public Class ReceiptsTests
         Assert.Equal({paid & " 10000", part & " 5000", open & " 0"}, Rows("SELECT ID, TOTPAGO FROM COMPRAS_CAB WHERE CLIENTE = @p0 ORDER BY ID", supplier))
 
         f.txtpro.Text = supplier
-        Steps.Press(f.txtpro, Keys.Enter)
+        Ui.PressKey(f.txtpro, Keys.Enter)
         Assert.Equal({Line(part, 15000), Line(open, 5000)}, Listed(f.gridDet))
     End Sub
 
@@ -172,7 +165,7 @@ Public Class ReceiptsTests
         Dim id = PayFirstInFull(f.txtpro, f.gridDet, f.txttotal, f.btnG, supplier, "PAGOS_CAB")
 
         f.nvgList.PerformClick()
-        Ui.OnDialog("listacliente", Sub(d) Find(CType(d, listacliente), supplier, id))
+        Ui.OnDialog("listacliente", Sub(d) Given.PickFromList(CType(d, listacliente), supplier, id))
         f.btnbus.PerformClick()
         Assert.Equal({id, supplier, "C"}, {f.txtid.Text, f.txtpro.Text, CStr(f.cmbest.SelectedValue)})
         Assert.Equal(invoice.ToString(), CStr(f.gridDet.Rows(0).Cells("ID_FACT").Value))
@@ -217,7 +210,7 @@ Public Class ReceiptsTests
     Private Shared Sub RefusedWithoutRights(list As ToolStripButton, find As Button, id As TextBox, comment As TextBox,
                                             save As Button, cancel As ToolStripButton, partner As String, docId As String, table As String)
         list.PerformClick()
-        Ui.OnDialog("listacliente", Sub(d) ReceiptsTests.Find(CType(d, listacliente), partner, docId))
+        Ui.OnDialog("listacliente", Sub(d) Given.PickFromList(CType(d, listacliente), partner, docId))
         find.PerformClick()
         Assert.Equal(docId, id.Text)
         comment.Text = "sin permiso"
@@ -239,7 +232,7 @@ Public Class ReceiptsTests
     ''' <summary>Lists the partner's unpaid invoices (code + Enter), ticks the first and pays it in cash; returns the new receipt or payment id.</summary>
     Private Shared Function PayFirstInFull(code As TextBox, grid As DataGridView, total As TextBox, pay As Button, partner As String, table As String) As String
         code.Text = partner
-        Steps.Press(code, Keys.Enter)
+        Ui.PressKey(code, Keys.Enter)
         Tick(grid, 0)
         PayCash(pay, total.Text.Replace(".", ""))
         Return Db.Scalar("SELECT MAX(ID) FROM " & table & " WHERE CLIENTE = @p0", partner).ToString()
@@ -247,25 +240,13 @@ Public Class ReceiptsTests
 
     ''' <summary>Clicks the pay button and pays that amount in cash in frmMP (without printing).</summary>
     Private Shared Sub PayCash(payButton As Button, amount As String)
-        Ui.OnDialog("frmMP", Sub(d)
-                                 Dim mp = CType(d, frmMP)
-                                 mp.txtefe.Text = amount
-                                 Steps.Release(mp.txtefe, Keys.D0)
-                                 mp.Button1.PerformClick()
-                             End Sub)
+        Given.PayInCash(amount)
         payButton.PerformClick()
-    End Sub
-
-    ''' <summary>In listacliente: searches the partner and picks the document with that id.</summary>
-    Private Shared Sub Find(l As listacliente, partner As String, id As String)
-        l.txtbus.Text = partner
-        Steps.Release(l.txtbus, Keys.D0)
-        PurchasesTests.Pick(l.gridDet, id, l.btnG)
     End Sub
 
     ''' <summary>Ticks (or unticks) a listed invoice as a click on its box does.</summary>
     Private Shared Sub Tick(grid As DataGridView, row As Integer)
-        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(6, row)})
+        Ui.Raise(grid, "OnCellContentClick", New DataGridViewCellEventArgs(6, row))
     End Sub
 
     Private Shared Function Listed(grid As DataGridView) As String()

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.Windows.Forms
 
@@ -101,13 +100,7 @@ Public Class ReportsTests
 
     ''' <summary>Picks a partner in frmParamCliProv's list (listacliente): types its code, clicks its row and "Seleccionar".</summary>
     Private Shared Sub Pick(d As Form, code As String)
-        Ui.OnDialog("listacliente", Sub(l)
-                                        Dim f = CType(l, listacliente)
-                                        f.txtbus.Text = code
-                                        Raise(f.txtbus, "OnKeyUp", New KeyEventArgs(Keys.Enter))
-                                        Raise(f.gridDet, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
-                                        f.btnG.PerformClick()
-                                    End Sub)
+        Ui.OnDialog("listacliente", Sub(l) Given.PickFromList(CType(l, listacliente), code, code))
         CType(d, frmParamCliProv).btnbusca.PerformClick()
     End Sub
 
@@ -116,12 +109,7 @@ Public Class ReportsTests
         For Each p In {Tuple.Create(f.btndesde, desde), Tuple.Create(f.btnHasta, hasta)}
             If p.Item2 Is Nothing Then Continue For
             p.Item1.PerformClick()
-            f.calendar.SetDate(p.Item2.Value)
-            Raise(f.calendar, "OnDateSelected", New DateRangeEventArgs(p.Item2.Value, p.Item2.Value))
+            Ui.PickDate(f.calendar, p.Item2.Value)
         Next
-    End Sub
-
-    Private Shared Sub Raise(c As Control, method As String, e As EventArgs)
-        c.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
     End Sub
 End Class

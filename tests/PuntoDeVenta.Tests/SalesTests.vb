@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports CrystalDecisions.CrystalReports.Engine
 
 ''' <summary>V1-V7: the sales screen (frmVentasC) with its payment form, cash box, pickers and reprints.</summary>
@@ -25,13 +24,9 @@ Public Class SalesTests
         Dim a = Given.Article(stock:=2, price:=10000), b = Given.Article(stock:=2, price:=5000)
         Dim f = Given.SalesScreen()
         f.txtcod.Text = CStr(Db.Scalar("SELECT COD_BARRA FROM ARTICULO WHERE CODIGO = @p0", a)) & "7"
-        Key(f.txtcod, Keys.Enter)
-        Dialog(Of listaArticulo)("listaArticulo", Sub(l)
-                                                      l.txtbus.Text = "Articulo " & b
-                                                      Up(l.txtbus)
-                                                      l.btnG.PerformClick()
-                                                  End Sub)
-        Key(f.txtcod, Keys.F1)
+        Ui.PressKey(f.txtcod, Keys.Enter)
+        Given.PickArticle("Articulo " & b)
+        Ui.PressKey(f.txtcod, Keys.F1)
         Assert.Equal({a, b}, f.gridDet.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)))
         Assert.Equal("15.000", f.lblTotal.Text)
         My.Computer.FileSystem.CreateDirectory(PuntoDeVenta.My.MySettings.Default.imgPath) ' the machine's image folder
@@ -40,9 +35,9 @@ Public Class SalesTests
                                                     shown = i.txtdes.Text & " " & i.lblPre.Text
                                                     i.closep.PerformClick()
                                                 End Sub)
-        Cell(f.gridDet, "OnCellContentClick", 10, 1)
+        Ui.Raise(f.gridDet, "OnCellContentClick", New DataGridViewCellEventArgs(10, 1))
         Assert.Equal("Articulo " & b & " 5.000", shown)
-        Cell(f.gridDet, "OnCellContentClick", 9, 0)
+        Ui.Raise(f.gridDet, "OnCellContentClick", New DataGridViewCellEventArgs(9, 0))
         Assert.Equal(1, f.gridDet.Rows.Count)
         Assert.Equal("5.000", f.lblTotal.Text)
     End Sub
@@ -54,30 +49,20 @@ Public Class SalesTests
         Dim cli = Given.Customer(name)
         Dim f = Given.SalesScreen()
         f.txtcli.Text = cli
-        Key(f.txtcli, Keys.Enter)
+        Ui.PressKey(f.txtcli, Keys.Enter)
         Assert.Equal(name, f.txtNom.Text)
         f.txtcli.Text = Ui.Unique("NO")
-        Key(f.txtcli, Keys.Enter)
+        Ui.PressKey(f.txtcli, Keys.Enter)
         Assert.Equal("No existe el codigo ingresado", frmprincial.lblmsg.Text)
-        Dialog(Of listacliente)("listacliente", Sub(l)
-                                                    l.txtbus.Text = name
-                                                    Up(l.txtbus)
-                                                    l.btnG.PerformClick()
-                                                End Sub)
+        Dialog(Of listacliente)("listacliente", Sub(l) Given.PickFromList(l, name))
         f.btnbusca.PerformClick()
         Assert.Equal(cli, f.txtcli.Text)
         Assert.Equal(name, f.txtNom.Text)
         Dim code = Ui.Unique("C")
-        Dialog(Of frmSocioNegocio)("frmSocioNegocio", Sub(s)
-                                                          s.txtcod.Text = code
-                                                          s.txtnom.Text = "Nuevo " & code
-                                                          s.cmbTIP.SelectedValue = "C"
-                                                          s.btnG.PerformClick()
-                                                          s.closep.PerformClick()
-                                                      End Sub)
+        Given.NewPartnerInDialog(code, "Nuevo " & code, "C")
         f.btnC.PerformClick()
         f.txtcli.Text = code
-        Key(f.txtcli, Keys.Enter)
+        Ui.PressKey(f.txtcli, Keys.Enter)
         Assert.Equal("Nuevo " & code, f.txtNom.Text)
     End Sub
 
@@ -87,28 +72,22 @@ Public Class SalesTests
         Dim a = Given.Article(stock:=5, price:=10000), b = Given.Article(stock:=3, price:=25000)
         Dim cli = Given.Customer()
         Dim box = Given.CashBox()
-        Dim f = Given.SalesScreen()
-        f.txtcli.Text = cli
-        Key(f.txtcli, Keys.Enter)
-        For Each c In {a, b}
-            f.txtcod.Text = c
-            Key(f.txtcod, Keys.Enter)
-        Next
+        Dim f = Given.SaleLines(cli, 1, a, b)
         Given.TypeIntoCell(f.gridDet, 0, 3, "2")
         Assert.Equal("45.000", f.lblTotal.Text)
         Dim change = ""
         Dialog(Of frmMP)("frmMP", Sub(mp)
                                       mp.txtefe.Text = "30000"
-                                      Up(mp.txtefe)
+                                      Ui.ReleaseKey(mp.txtefe)
                                       mp.txttar.Text = "20000"
-                                      Up(mp.txttar)
+                                      Ui.ReleaseKey(mp.txttar)
                                       mp.txtNT.Text = "4111"
                                       mp.txtNV.Text = "777"
                                       mp.cmbTar.SelectedValue = "1"
                                       change = mp.txtvuelto.Text
                                       mp.btncoI.PerformClick()
                                   End Sub)
-        Key(f.txtcod, Keys.F7)
+        Ui.PressKey(f.txtcod, Keys.F7)
         Assert.Equal("5.000", change)
         Dim id = Db.Scalar("SELECT MAX(ID) FROM VENTA_CAB WHERE CLIENTE = @p0", cli)
         Assert.Equal("Registro Nº " & id.ToString() & " insertado correctamente...", frmprincial.lblmsg.Text)
@@ -137,11 +116,11 @@ Public Class SalesTests
         Given.CloseCashBox()
         Dim f = Given.SalesScreen()
         f.txtcli.Text = cli
-        Key(f.txtcli, Keys.Enter)
+        Ui.PressKey(f.txtcli, Keys.Enter)
         f.cmbcond.SelectedValue = cond
         Assert.Equal(Today.AddDays(29), CDate(f.txtvenc.Text))
         f.txtcod.Text = a
-        Key(f.txtcod, Keys.Enter)
+        Ui.PressKey(f.txtcod, Keys.Enter)
         Dim printed = ReportDocument.PrintedReports.Count
         f.btnfac.PerformClick()
         Assert.Equal("¿Desea imprimir el documento?", Ui.LastMessage())
@@ -198,8 +177,7 @@ Public Class SalesTests
         Dim order = Given.Order(cli, cond, a, b)
         Dim f = Given.SalesScreen()
         Dialog(Of frmlistaPedido)("frmlistaPedido", Sub(l)
-                                                        Dim row = l.gridDet.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(0).Value) = order)
-                                                        Cell(l.gridDet, "OnCellClick", 0, row.Index)
+                                                        Ui.ClickRow(l.gridDet, order.ToString())
                                                         l.btnG.PerformClick()
                                                     End Sub)
         f.btnped.PerformClick()
@@ -225,21 +203,21 @@ Public Class SalesTests
         Dim f = Given.SalesScreen()
         Dim sales = Db.Scalar("SELECT COUNT(*) FROM VENTA_CAB")
         f.txtcod.Text = a
-        Key(f.txtcod, Keys.Enter)
-        Key(f.txtcod, Keys.F7)
+        Ui.PressKey(f.txtcod, Keys.Enter)
+        Ui.PressKey(f.txtcod, Keys.F7)
         Assert.Equal("Para registrar una venta contado necesita tener una caja abierta...", frmprincial.lblmsg.Text)
         f.txtcod.Text = a
-        Key(f.txtcod, Keys.Enter)
+        Ui.PressKey(f.txtcod, Keys.Enter)
         Assert.Equal("El articulo " & a & " ya existe en la grilla...", frmprincial.lblmsg.Text)
         Dim unknown = Ui.Unique("NO")
         f.txtcod.Text = unknown
-        Key(f.txtcod, Keys.Enter)
+        Ui.PressKey(f.txtcod, Keys.Enter)
         Assert.Equal("No existe el codigo ingresado " & unknown, frmprincial.lblmsg.Text)
         f.txtcod.Text = none
-        Key(f.txtcod, Keys.Enter)
+        Ui.PressKey(f.txtcod, Keys.Enter)
         Assert.Equal("El articulo no posee stock disponible...", frmprincial.lblmsg.Text)
         Assert.Equal(1, f.gridDet.Rows.Count)
-        Cell(f.gridDet, "OnCellContentClick", 9, 0)
+        Ui.Raise(f.gridDet, "OnCellContentClick", New DataGridViewCellEventArgs(9, 0))
         f.cmbcond.SelectedValue = Given.Condition(30)
         f.btntick.PerformClick()
         Assert.Equal("No se puede registrar un documento sin Articulos...", frmprincial.lblmsg.Text)
@@ -251,13 +229,7 @@ Public Class SalesTests
         Ui.Login()
         Dim a = Given.Article(stock:=3, price:=1250000)
         Dim cli = Given.Customer()
-        Dim cond = Given.Condition(30)
-        Dim f = Given.SalesScreen()
-        f.txtcli.Text = cli
-        Key(f.txtcli, Keys.Enter)
-        f.cmbcond.SelectedValue = cond
-        f.txtcod.Text = a
-        Key(f.txtcod, Keys.Enter)
+        Dim f = Given.SaleLines(cli, Given.Condition(30), a)
         Given.TypeIntoCell(f.gridDet, 0, 3, "3")
         Assert.Equal("3.750.000", f.lblTotal.Text)
         Given.TypeIntoCell(f.gridDet, 0, 3, "4")
@@ -281,21 +253,17 @@ Public Class SalesTests
         Dim a = Given.Article(stock:=2, price:=30000)
         Dim cli = Given.Customer()
         Given.CashBox()
-        Dim f = Given.SalesScreen()
-        f.txtcli.Text = cli
-        Key(f.txtcli, Keys.Enter)
-        f.txtcod.Text = a
-        Key(f.txtcod, Keys.Enter)
+        Dim f = Given.SaleLines(cli, 1, a)
         Dim steps As New List(Of String)
         Dialog(Of frmMP)("frmMP", Sub(mp)
                                       mp.Button1.PerformClick()
                                       steps.Add(Ui.LastMessage())
                                       mp.txtefe.Text = "20000"
-                                      Up(mp.txtefe)
+                                      Ui.ReleaseKey(mp.txtefe)
                                       mp.Button1.PerformClick()
                                       steps.Add(mp.txtvuelto.Text & " " & Ui.LastMessage())
                                       mp.txttar.Text = "15000"
-                                      Up(mp.txttar)
+                                      Ui.ReleaseKey(mp.txttar)
                                       mp.Button1.PerformClick()
                                       steps.Add(mp.txtpago.Text & " " & frmprincial.lblmsg.Text)
                                       mp.txtNT.Text = "4111"
@@ -334,17 +302,4 @@ Public Class SalesTests
     Friend Shared Function Shown(r As frmReportes_A4) As String
         Return r.Controls.Find("ReportViewA4", True)(0).Text.Replace(Environment.NewLine, " | ")
     End Function
-
-    Friend Shared Sub Key(c As Control, k As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
-    End Sub
-
-    Friend Shared Sub Up(c As Control)
-        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(Keys.D0)})
-    End Sub
-
-    ''' <summary>Raises a grid cell event (OnCellClick, OnCellContentClick) as a click on that cell does.</summary>
-    Friend Shared Sub Cell(g As DataGridView, handler As String, col As Integer, row As Integer)
-        GetType(DataGridView).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(col, row)})
-    End Sub
 End Class

@@ -1,6 +1,4 @@
-Imports System.Reflection
-
-''' <summary>The program's own queries as the database server answers them: rights, searches, errors.</summary>
+''' <summary>The program's own queries as the database server answers them: rights and errors.</summary>
 Public Class ServerTests
     <Fact>
     Public Sub RightsAreReadForTheLoggedInUserAndAreNoneForAnUnknownOne()
@@ -16,30 +14,9 @@ Public Class ServerTests
     End Sub
 
     <Fact>
-    Public Sub PartnerSearchFindsAnyPartOfNameOrCodeWhateverTheCase()
-        Ui.Login()
-        Dim code = Given.Customer("Juan PEÑA Benítez")
-        Dim f = CType(Ui.Open(frmprincial.btnSN), frmSocioNegocio)
-        f.nvgList.PerformClick() ' the search button shows in list mode
-        Dim found As New List(Of Boolean)
-        Ui.OnDialog("listacliente", Sub(d)
-                                        Dim l = CType(d, listacliente)
-                                        For Each typed In {"peña benÍtez", code.Substring(0, 6).ToLower(), Ui.Unique("Ninguno")}
-                                            l.txtbus.Text = typed
-                                            GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l.txtbus, {New KeyEventArgs(Keys.Z)})
-                                            found.Add(l.gridDet.Rows.Cast(Of DataGridViewRow)().Any(Function(r) CStr(r.Cells(0).Value) = code))
-                                        Next
-                                        l.closep.PerformClick()
-                                    End Sub)
-        f.btnbus.PerformClick()
-        Assert.Equal({True, True, False}, found)
-        Assert.Empty(Ui.Messages)
-    End Sub
-
-    <Fact>
     Public Sub FailingStatementShowsTheServersMessage()
         Ui.Login()
-        Dim f = CType(Steps.Admin(Function(a) a.btnTimE), frmTimEmpresa)
+        Dim f = CType(Given.OpenAdmin(Function(a) a.btnTimE), frmTimEmpresa)
         Dim serie = Ui.Unique("E")
         f.griTimbrado.Rows.Add(Nothing, "FC", serie, "123", "001", "001", "31/02/" & Today.Year, "31/12/" & Today.Year, "1", "999", Nothing)
         f.btnG.PerformClick()

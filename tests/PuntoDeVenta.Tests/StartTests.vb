@@ -20,7 +20,7 @@ Public Class StartTests
     <Fact>
     Public Sub LoginShowsUserNameCompanyTitlesAndDashboardAndRefusesAWrongPassword()
         Ui.Login()
-        Dim datos = CType(Steps.Admin(Function(a) a.btnDI), frmDatosImpr)
+        Dim datos = CType(Given.OpenAdmin(Function(a) a.btnDI), frmDatosImpr)
         Dim t1 = Ui.Unique("Empresa "), t2 = Ui.Unique("Sucursal ")
         datos.txt1.Text = "Empresa S.A."
         datos.txt2.Text = "RUC 80000001-2"

@@ -1,9 +1,5 @@
-Imports System.Reflection
-
 ''' <summary>A1-A3: articles (frmArticulos), categories, warehouses and locations, goods entries (frmEnt_Articulos).</summary>
 Public Class StockTests
-    Private Shared ReadOnly Flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
-
     <Fact>
     Public Sub ArticleIsCreatedWithItsFirstStockRowAndImage()
         Ui.Login()
@@ -12,8 +8,8 @@ Public Class StockTests
         Using b As New Bitmap(4, 4) : b.Save(png, Imaging.ImageFormat.Png) : End Using
         Dim code = Ui.Unique("")
         Dim f = CType(Given.OpenStock(frmprincial.Button19), frmArticulos)
-        PickFile(png)
-        Raise(f.btnIMG, "OnClick", EventArgs.Empty)
+        Ui.AnswerFileDialog(png)
+        Ui.Raise(f.btnIMG, "OnClick", EventArgs.Empty)
         f.txtcod.Text = code
         f.btncb.PerformClick()
         f.txtdes.Text = "Yerba " & code
@@ -49,7 +45,7 @@ Public Class StockTests
         Dim code = Given.Article(stock:=5, price:=10000, minimum:=1)
         Dim f = CType(Given.OpenStock(frmprincial.Button19), frmArticulos)
         f.nvgList.PerformClick()
-        PickArticle("Articulo " & code)
+        Given.PickArticle("Articulo " & code)
         f.btnbus.PerformClick()
 
         Assert.Equal(code, f.txtcod.Text)
@@ -131,7 +127,7 @@ Public Class StockTests
     <Fact>
     Public Sub CategoriesAreAddedRenamedAndDeletedFromAdministration()
         Ui.Login()
-        Dim f = CType(AdminScreen("btncat"), frmCat)
+        Dim f = CType(Given.OpenAdmin(Function(a) a.btncat), frmCat)
         f.btnAdd.PerformClick()
         Assert.Equal("Ingrese dato para grabar", frmprincial.lblmsg.Text)
 
@@ -159,7 +155,7 @@ Public Class StockTests
     <Fact>
     Public Sub WarehousesAndLocationsAreAddedRenamedAndDeletedFromAdministration()
         Ui.Login()
-        Dim f = CType(AdminScreen("btnalm"), frmAlm_Ubi)
+        Dim f = CType(Given.OpenAdmin(Function(a) a.btnalm), frmAlm_Ubi)
         f.btnAddUbi.PerformClick()
         Assert.Equal("Ingrese dato para grabar", frmprincial.lblmsg.Text)
 
@@ -206,14 +202,7 @@ Public Class StockTests
                                       c.closep.PerformClick()
                                   End Sub)
         f.btnUb.PerformClick()
-        Ui.OnDialog("frmSocioNegocio", Sub(d)
-                                           Dim c = CType(d, frmSocioNegocio)
-                                           c.txtcod.Text = sup
-                                           c.txtnom.Text = "Proveedor " & sup
-                                           c.cmbTIP.SelectedValue = "P"
-                                           c.btnG.PerformClick()
-                                           c.closep.PerformClick()
-                                       End Sub)
+        Given.NewPartnerInDialog(sup, "Proveedor " & sup, "P")
         f.btnP.PerformClick()
 
         Assert.True(f.cmbCAT.FindStringExact(cat) >= 0, "category " & String.Join(" | ", Ui.Messages))
@@ -232,18 +221,13 @@ Public Class StockTests
         Dim a = Given.Article(stock:=2, cost:=1000, warehouseId:=wh), b = Given.Article(stock:=0, cost:=2500, warehouseId:=wh)
         Dim f = CType(Given.OpenStock(frmprincial.Button18), frmEnt_Articulos)
         f.cmbA.SelectedValue = wh
-        PickArticle("Articulo " & b)
-        Raise(f.gridDet.EditingControl, "OnKeyDown", New KeyEventArgs(Keys.F1))
+        Given.PickArticle("Articulo " & b)
+        Ui.PressKey(f.gridDet.EditingControl, Keys.F1)
         Given.TypeIntoCell(f.gridDet, 0, 2, "4")
         Given.TypeIntoCell(f.gridDet, 1, 0, a)
         Given.TypeIntoCell(f.gridDet, 1, 2, "3")
         Given.TypeIntoCell(f.gridDet, 1, 3, "2")
-        Ui.OnDialog("listacliente", Sub(d)
-                                        Dim l = CType(d, listacliente)
-                                        l.txtbus.Text = supplier
-                                        Raise(l.txtbus, "OnKeyUp", New KeyEventArgs(Keys.Enter))
-                                        l.btnG.PerformClick()
-                                    End Sub)
+        Ui.OnDialog("listacliente", Sub(d) Given.PickFromList(CType(d, listacliente), supplier))
         f.btnbusca.PerformClick()
         Assert.Equal(invoice.ToString(), f.txtRF.Text)
         Assert.Equal("13.000", f.txttotal.Text)
@@ -318,46 +302,15 @@ Public Class StockTests
         Assert.Equal(8D, Db.Scalar("SELECT STOCK FROM ARTICULO_DETALLE WHERE CODIGO = @p0", a))
     End Sub
 
-    ''' <summary>Opens frmAdmin from the menu and clicks one of its buttons once its panel shows; returns the screen it hosts.</summary>
-    Private Shared Function AdminScreen(button As String) As Form
-        Dim adm = CType(Ui.Open(frmprincial.btnAdm), frmAdmin)
-        Ui.Pump(300)
-        CType(adm.Controls.Find(button, True)(0), Button).PerformClick()
-        Return CType(adm.pnlP.Controls(0), Form)
-    End Function
-
     ''' <summary>The grid row whose first cell holds that id, or Nothing.</summary>
     Private Shared Function GridRow(grid As DataGridView, id As Integer) As DataGridViewRow
         Return grid.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(r) CStr(r.Cells(0).Value) = id.ToString())
     End Function
 
-    ''' <summary>Answers the next listaArticulo by searching that description and choosing the first match.</summary>
-    Private Shared Sub PickArticle(description As String)
-        Ui.OnDialog("listaArticulo", Sub(d)
-                                         Dim l = CType(d, listaArticulo)
-                                         l.txtbus.Text = description
-                                         Raise(l.txtbus, "OnKeyUp", New KeyEventArgs(Keys.Enter))
-                                         l.btnG.PerformClick()
-                                     End Sub)
-    End Sub
-
-    ''' <summary>Answers the next file dialog (Mono's has no Name) by typing that path and pressing Open.</summary>
-    Private Shared Sub PickFile(path As String)
-        Ui.OnDialog("", Sub(d)
-                            d.Controls.OfType(Of ComboBox)().First(Function(c) c.Text = "OpenFileDialog1").Text = path
-                            d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
-                        End Sub)
-    End Sub
-
-    ''' <summary>Raises a control's event through its On... method, so the handlers the program wires run.</summary>
-    Private Shared Sub Raise(c As Control, method As String, e As EventArgs)
-        GetType(Control).GetMethod(method, Flags).Invoke(c, {e})
-    End Sub
-
     ''' <summary>Types one character into the box; True when its KeyPress handler refuses it.</summary>
     Private Shared Function KeyRefused(box As TextBox, ch As Char) As Boolean
         Dim e As New KeyPressEventArgs(ch)
-        Raise(box, "OnKeyPress", e)
+        Ui.Raise(box, "OnKeyPress", e)
         Return e.Handled
     End Function
 End Class

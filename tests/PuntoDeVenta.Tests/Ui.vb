@@ -89,6 +89,41 @@ Public Module Ui
         Next
     End Sub
 
+    ''' <summary>Raises a control's event through its protected On... method (OnClick, OnCellClick...), so the handlers the program wires run.</summary>
+    Public Sub Raise(c As Control, method As String, e As EventArgs)
+        c.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+    End Sub
+
+    ''' <summary>Raises the control's KeyDown, so the handler the program wires runs.</summary>
+    Public Sub PressKey(c As Control, key As Keys)
+        Raise(c, "OnKeyDown", New KeyEventArgs(key))
+    End Sub
+
+    ''' <summary>Raises the control's KeyUp, so the handler the program wires runs.</summary>
+    Public Sub ReleaseKey(c As Control, Optional key As Keys = Keys.D0)
+        Raise(c, "OnKeyUp", New KeyEventArgs(key))
+    End Sub
+
+    ''' <summary>Picks a day on a MonthCalendar as a click does (DateSelected).</summary>
+    Public Sub PickDate(cal As MonthCalendar, d As Date)
+        cal.SetDate(d)
+        Raise(cal, "OnDateSelected", New DateRangeEventArgs(d, d))
+    End Sub
+
+    ''' <summary>Answers the next file dialog (Mono's has no Name): types that path as its file name, then clicks Open.</summary>
+    Public Sub AnswerFileDialog(path As String)
+        OnDialog("", Sub(d)
+                         d.Controls.OfType(Of ComboBox)().Single(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                         d.BeginInvoke(New Action(Sub() d.Controls.OfType(Of Button)().Single(Function(b) b.Text = "Open").PerformClick()))
+                     End Sub)
+    End Sub
+
+    ''' <summary>Clicks the grid row whose first cell holds that value (CellClick).</summary>
+    Public Sub ClickRow(grid As DataGridView, firstCell As String)
+        Dim row = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = firstCell)
+        Raise(grid, "OnCellClick", New DataGridViewCellEventArgs(0, row.Index))
+    End Sub
+
     ''' <summary>Lets the forms handle what is queued (timers, layout, binding).</summary>
     Public Sub Pump(Optional milliseconds As Integer = 100)
         Dim until = Date.Now.AddMilliseconds(milliseconds)
