@@ -1,7 +1,7 @@
 ''' <summary>D1-D3: the dashboard's cards, charts and drill-downs (frmDashboard, frmQuerys).</summary>
 Public Class DashboardTests
     <Fact>
-    Public Sub CardsAddUpTodaysReceiptsProfitLowStockPayablesAndReceivables()
+    Public Sub CardsAddUpTodaysReceiptsProfitPaymentsLowStockPayablesAndReceivables()
         Ui.Login()
         Dim customer = Given.Customer()
         Dim condition = Given.Condition(30)
@@ -12,10 +12,11 @@ Public Class DashboardTests
         Dim a = Given.Article(stock:=3, price:=10000, cost:=6000, minimum:=2)
         Given.CashSale(customer, a)
         Given.CreditSale(customer, condition, a)
-        Given.PurchaseInvoice(supplier, (bought, 2, 5000))
+        Dim purchase = Given.PurchaseInvoice(supplier, (bought, 2, 5000))
+        Given.Payment(supplier, purchase, 4000)
         Dim after = Cards()
         ' income, profit, payments, low stock, payables, receivables
-        Assert.Equal({10000.0, 4000, 0, 1, 10000, 10000}, after.Zip(before, Function(x, y) x - y))
+        Assert.Equal({10000.0, 4000, 4000, 1, 6000, 10000}, after.Zip(before, Function(x, y) x - y))
     End Sub
 
     <Fact>
@@ -56,7 +57,7 @@ Public Class DashboardTests
     End Sub
 
     <Fact>
-    Public Sub DrillDownsListTodaysReceiptsLowStockAndUnpaidInvoices()
+    Public Sub DrillDownsListTodaysReceiptsPaymentsLowStockAndUnpaidInvoices()
         Ui.Login()
         Dim customer = Given.Customer()
         Dim condition = Given.Condition(15)
@@ -66,6 +67,7 @@ Public Class DashboardTests
         Given.CashSale(customer, a)
         Dim invoice = Given.CreditSale(customer, condition, a)
         Dim purchase = Given.PurchaseInvoice(supplier, (Given.Article(stock:=1, tipo:="C"), 3, 1500))
+        Dim payment = Given.Payment(supplier, purchase, 1000)
         Dim d = Dashboard()
 
         Dim income = Drill(d, d.LinkIng)
@@ -83,7 +85,12 @@ Public Class DashboardTests
 
         Dim payable = Drill(d, d.LinkApagar)
         row = payable.Rows.Cast(Of DataRow)().Single(Function(r) CStr(r("CLIENTE")) = supplier)
-        Assert.Equal({CDec(purchase), 4500D, 0D, 4500D}, {CDec(row("ID")), CDec(row("TOTAL_FACTURA")), CDec(row("PAGADO")), CDec(row("DEUDA"))})
+        Assert.Equal({CDec(purchase), 4500D, 1000D, 3500D}, {CDec(row("ID")), CDec(row("TOTAL_FACTURA")), CDec(row("PAGADO")), CDec(row("DEUDA"))})
+
+        Dim payments = Drill(d, d.LinkEgr)
+        row = payments.Rows.Cast(Of DataRow)().Single(Function(r) CStr(r("CLIENTE")) = supplier)
+        Assert.Equal({CDec(payment), 1000D}, {CDec(row("ID")), CDec(row("TOTAL"))})
+        Assert.Equal(Today, CDate(row("FECHA_CREACION")))
     End Sub
 
     ''' <summary>Opens the dashboard from the menu and lets its charts bind.</summary>

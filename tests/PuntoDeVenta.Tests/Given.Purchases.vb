@@ -18,6 +18,25 @@ Partial Public Class Given
         Return CType(Ui.Open(SubMenu(frmprincial.Button7)), frmcompras)
     End Function
 
+    ''' <summary>A cash payment through frmpagosEfectuado (menu Pagos) of that amount of the supplier's purchase invoice (the whole debt at most), not printed; returns PAGOS_CAB.ID.</summary>
+    Public Shared Function Payment(supplierCode As String, purchaseId As Integer, amount As Integer) As Integer
+        Dim f = OpenPayments()
+        f.txtpro.Text = supplierCode
+        Ui.PressKey(f.txtpro, Keys.Enter)
+        Dim row = f.gridDet.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells(0).Value.ToString() = purchaseId.ToString()).Index
+        Ui.Raise(f.gridDet, "OnCellContentClick", New DataGridViewCellEventArgs(6, row)) ' ticks it
+        TypeIntoCell(f.gridDet, row, 5, amount.ToString())
+        PayInCash(f.txttotal.Text.Replace(".", ""))
+        f.btnG.PerformClick()
+        Return CInt(Check(Db.Scalar("SELECT MAX(ID) FROM PAGOS_CAB WHERE CLIENTE = @p0", supplierCode), "payment"))
+    End Function
+
+    ''' <summary>Opens frmpagosEfectuado from the menu (Pagos → Pagos Efectuados).</summary>
+    Public Shared Function OpenPayments() As frmpagosEfectuado
+        If frmprincial Is Nothing Then Ui.Login()
+        Return CType(Ui.Open(SubMenu(frmprincial.Button10)), frmpagosEfectuado)
+    End Function
+
     ''' <summary>Opens the submenu (Compras or Pagos) holding that button when it is closed, and returns the button, ready to click.</summary>
     Public Shared Function SubMenu(button As Button) As Button
         If Not button.Visible Then

@@ -126,7 +126,7 @@ Public Class ReceiptsTests
         Dim paid = Given.PurchaseInvoice(supplier, (article, 10, 1000))
         Dim part = Given.PurchaseInvoice(supplier, (article, 20, 1000))
         Dim open = Given.PurchaseInvoice(supplier, (article, 5, 1000))
-        Dim f = OpenPayments()
+        Dim f = Given.OpenPayments()
         f.txtpro.Text = supplier
         Ui.PressKey(f.txtpro, Keys.Enter)
         Assert.Equal({Line(paid, 10000), Line(part, 20000), Line(open, 5000)}, Listed(f.gridDet))
@@ -161,8 +161,8 @@ Public Class ReceiptsTests
         Dim supplier = Given.Supplier()
         Given.SupplierStamp(supplier)
         Dim invoice = Given.PurchaseInvoice(supplier, (PurchasesTests.PurchaseArticle(700), 3, 700))
-        Dim f = OpenPayments()
-        Dim id = PayFirstInFull(f.txtpro, f.gridDet, f.txttotal, f.btnG, supplier, "PAGOS_CAB")
+        Dim id = Given.Payment(supplier, invoice, 2100).ToString()
+        Dim f = Given.OpenPayments()
 
         f.nvgList.PerformClick()
         Ui.OnDialog("listacliente", Sub(d) Given.PickFromList(CType(d, listacliente), supplier, id))
@@ -195,14 +195,12 @@ Public Class ReceiptsTests
         Dim receipt = PayFirstInFull(r.txtcli, r.gridDet, r.txttotal, r.btnG, customer, "RECIBOS_CAB")
         Dim supplier = Given.Supplier()
         Given.SupplierStamp(supplier)
-        Given.PurchaseInvoice(supplier, (PurchasesTests.PurchaseArticle(500), 1, 500))
-        Dim p = OpenPayments()
-        Dim payment = PayFirstInFull(p.txtpro, p.gridDet, p.txttotal, p.btnG, supplier, "PAGOS_CAB")
+        Dim payment = Given.Payment(supplier, Given.PurchaseInvoice(supplier, (PurchasesTests.PurchaseArticle(500), 1, 500)), 500).ToString()
 
         Ui.Login(user, "clave1")
         Dim fr = OpenReceipts()
         RefusedWithoutRights(fr.nvgList, fr.btnbus, fr.txtid, fr.txtcom, fr.btnG, fr.nvgdel, customer, receipt, "RECIBOS_CAB")
-        Dim fp = OpenPayments()
+        Dim fp = Given.OpenPayments()
         RefusedWithoutRights(fp.nvgList, fp.btnbus, fp.txtid, fp.txtcom, fp.btnG, fp.nvgdel, supplier, payment, "PAGOS_CAB")
     End Sub
 
@@ -223,10 +221,6 @@ Public Class ReceiptsTests
 
     Private Shared Function OpenReceipts() As FrmRecibos
         Return CType(Ui.Open(Given.SubMenu(frmprincial.Button11)), FrmRecibos)
-    End Function
-
-    Private Shared Function OpenPayments() As frmpagosEfectuado
-        Return CType(Ui.Open(Given.SubMenu(frmprincial.Button10)), frmpagosEfectuado)
     End Function
 
     ''' <summary>Lists the partner's unpaid invoices (code + Enter), ticks the first and pays it in cash; returns the new receipt or payment id.</summary>
