@@ -213,9 +213,9 @@ Public Class frmArticulos
     Private Sub actualizar()
         OpenConexion()
         Try
-            Dim loc As String = ""
+            Dim loc As String = lblLocation.Text
 
-            ' With no newly chosen picture, loc stays empty and IMG is written as an empty string.
+            ' With no newly chosen picture, loc keeps the record's current picture path.
             If extencion <> "" Then
                 loc = "C:\imagenes\" & txtcod.Text & extencion
             End If

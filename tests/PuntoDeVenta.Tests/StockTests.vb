@@ -55,11 +55,26 @@ Public Class StockTests
         f.cmbUB.SelectedIndex = 0 ' under Mono the combo does not show the text-typed ID_UBIC, so the location is picked again
         f.txtPV.Text = "12500"
         Given.TypeIntoCell(f.gridet, 0, 3, "4")
+        Dim png = IO.Path.Combine(IO.Path.GetTempPath(), "foto.png")
+        Using b As New Bitmap(4, 4) : b.Save(png, Imaging.ImageFormat.Png) : End Using
+        Ui.AnswerFileDialog(png)
+        Ui.Raise(f.btnIMG, "OnClick", EventArgs.Empty)
         f.btnG.PerformClick()
 
         Assert.Equal("Datos Actualizado Correctamente....", frmprincial.lblmsg.Text)
         Assert.Equal(12500D, Db.Scalar("SELECT PRECIO_VENTA FROM ARTICULO WHERE CODIGO = @p0", code))
         Assert.Equal({5D, 4D}, Db.Table("SELECT STOCK, STOC_MINI FROM ARTICULO_DETALLE WHERE CODIGO = @p0", code).Rows(0).ItemArray)
+        Assert.Equal("C:\imagenes\" & code & ".png", Db.Scalar("SELECT IMG FROM ARTICULO WHERE CODIGO = @p0", code))
+
+        ' Browsed again and updated with no new picture, the article keeps the one it has.
+        f = CType(Given.OpenStock(frmprincial.Button19), frmArticulos)
+        f.nvgList.PerformClick()
+        Given.PickArticle("Articulo " & code)
+        f.btnbus.PerformClick()
+        f.cmbUB.SelectedIndex = 0
+        f.txtPV.Text = "13000"
+        f.btnG.PerformClick()
+        Assert.Equal({13000D, "C:\imagenes\" & code & ".png"}, Db.Table("SELECT PRECIO_VENTA, IMG FROM ARTICULO WHERE CODIGO = @p0", code).Rows(0).ItemArray)
 
         f.nvgNew.PerformClick()
         Assert.Equal("Crear", f.btnG.Text)
