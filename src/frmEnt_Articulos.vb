@@ -7,7 +7,6 @@ Public Class frmEnt_Articulos
     Private _sqlreader As SqlDataReader
     Private _SQLADAPTER As SqlDataAdapter
     Private _DATATABLE As DataTable
-    Dim columna As Integer
     Dim _habilita As Boolean = True
 
     Private Sub gridDet_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles gridDet.CellEndEdit
@@ -532,12 +531,10 @@ Public Class frmEnt_Articulos
     End Sub
 
     Private Sub DataGridView1_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs) Handles gridDet.EditingControlShowing
-        ' The grid reuses one editing control for its text columns, so the KeyDown handler is
-        ' attached only once; attaching it again would open the search once per handler.
-        If columna = 0 Then
-            AddHandler e.Control.KeyDown, AddressOf cell_KeyDown
-            columna = 1
-        End If
+        ' Each editing control shown gets the KeyDown handler once: removed first, so a reused
+        ' control does not open the search once per handler.
+        RemoveHandler e.Control.KeyDown, AddressOf cell_KeyDown
+        AddHandler e.Control.KeyDown, AddressOf cell_KeyDown
 
     End Sub
     Private Sub cell_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)

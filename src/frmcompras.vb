@@ -16,10 +16,6 @@ Public Class frmcompras
     ''' </summary>
     Dim _before As Boolean = False
     ''' <summary>
-    ''' Set to 1 once the editing control has the KeyDown handler.
-    ''' </summary>
-    Dim columna As Integer
-    ''' <summary>
     ''' Turned off by BUSCA_ARTICULO while it fills cells, so CellEndEdit does not run its own
     ''' lookup on those changes.
     ''' </summary>
@@ -813,12 +809,10 @@ Public Class frmcompras
     End Sub
     Private Sub DataGridView1_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs) Handles gridDet.EditingControlShowing
 
-        ' columna is never reset, so the handler is added only once and stays for the life of the
-        ' form. Adding it on every edit would open the article list several times per F1 press.
-        If columna = 0 Then
-            AddHandler e.Control.KeyDown, AddressOf cell_KeyDown
-            columna = 1
-        End If
+        ' Each editing control shown gets the handler once: removed first, so a reused control does
+        ' not open the article list several times per F1 press.
+        RemoveHandler e.Control.KeyDown, AddressOf cell_KeyDown
+        AddHandler e.Control.KeyDown, AddressOf cell_KeyDown
     End Sub
     Private Sub cell_KeyDown(sender As Object, e As KeyEventArgs)
         If e.KeyCode = Keys.F1 Then

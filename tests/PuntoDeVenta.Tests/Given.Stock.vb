@@ -92,6 +92,13 @@ Partial Public Class Given
                                      End Sub)
     End Sub
 
+    ''' <summary>Starts an edit of that row's code cell and presses F1 in it, as a user opens the article picker.</summary>
+    Public Shared Sub PressF1InCodeCell(grid As DataGridView, row As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(0)
+        grid.BeginEdit(True)
+        Ui.PressKey(grid.EditingControl, Keys.F1)
+    End Sub
+
     ''' <summary>Types a value into a grid cell as a user does: make it current, edit, type, end the edit (CellEndEdit runs).</summary>
     Public Shared Sub TypeIntoCell(grid As DataGridView, row As Integer, col As Integer, value As String)
         grid.CurrentCell = grid.Rows(row).Cells(col)

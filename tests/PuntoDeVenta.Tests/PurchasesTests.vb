@@ -5,7 +5,7 @@ Public Class PurchasesTests
         Ui.Login()
         Dim supplier = Given.Supplier()
         Dim stamp = Given.SupplierStamp(supplier)
-        Dim picked = PurchaseArticle(1000), typed = PurchaseArticle(500)
+        Dim picked = PurchaseArticle(1000), second = PurchaseArticle(250), typed = PurchaseArticle(500)
         Dim condition = Given.Condition(30)
         Dim f = Given.OpenPurchases()
         f.txtpro.Text = supplier
@@ -15,24 +15,24 @@ Public Class PurchasesTests
         f.cmbcond.SelectedValue = condition
         Assert.Equal(CStr(Today.AddDays(29)), f.txtvenc.Text)
 
-        ' First line from the F1 picker, its quantity typed; second line by code with its own cost.
-        Ui.OnDialog("listaArticulo", Sub(d)
-                                         Ui.ClickRow(CType(d, listaArticulo).gridDet, picked)
-                                         CType(d, listaArticulo).btnG.PerformClick()
-                                     End Sub)
-        f.gridDet.CurrentCell = f.gridDet.Rows(0).Cells(0)
-        f.gridDet.BeginEdit(True)
-        Ui.PressKey(f.gridDet.EditingControl, Keys.F1)
-        Given.TypeIntoCell(f.gridDet, 0, 2, "3")
+        ' Lines 1 and 2 from the F1 picker, each in an edit of its own, their quantities typed; line 3 by code with its own cost.
+        For Each line As (Code As String, Row As Integer, Quantity As String) In {(picked, 0, "3"), (second, 1, "2")}
+            Ui.OnDialog("listaArticulo", Sub(d)
+                                             Ui.ClickRow(CType(d, listaArticulo).gridDet, line.Code)
+                                             CType(d, listaArticulo).btnG.PerformClick()
+                                         End Sub)
+            Given.PressF1InCodeCell(f.gridDet, line.Row)
+            Given.TypeIntoCell(f.gridDet, line.Row, 2, line.Quantity)
+        Next
         Given.PurchaseLine(f, typed, 2, 600)
-        Assert.Equal("4.200", f.txttotal.Text)
+        Assert.Equal("4.700", f.txttotal.Text)
         f.btnG.PerformClick()
 
         Dim id = Db.Scalar("SELECT MAX(ID) FROM COMPRAS_CAB WHERE CLIENTE = @p0", supplier)
         Assert.Equal("Insertado correctamente registro Nº " & id.ToString(), frmprincial.lblmsg.Text)
-        Assert.Equal({stamp.ToString(), condition.ToString(), Today.AddDays(29).ToString("dd/MM/yyyy"), "4200", "A", "N", "0", "admin"},
+        Assert.Equal({stamp.ToString(), condition.ToString(), Today.AddDays(29).ToString("dd/MM/yyyy"), "4700", "A", "N", "0", "admin"},
                      Db.Table("SELECT TIMBRADO, CONDICION_PAGO, CONVERT(VARCHAR, FECHA_VENCIMIENTO, 103), TOTAL_FACTURA, ESTADO, CANCELADO, TOTPAGO, USR_ID FROM COMPRAS_CAB WHERE ID = @p0", id).Rows(0).ItemArray.Select(Function(v) v.ToString()))
-        Assert.Equal({picked & " 3 1000 3000", typed & " 2 600 1200"},
+        Assert.Equal({picked & " 3 1000 3000", second & " 2 250 500", typed & " 2 600 1200"},
                      Db.Table("SELECT COD_ARTICULO, CANTIDAD, COSTO, SUBTOTAL FROM COMPRAS_DET WHERE ID_FAC = @p0 ORDER BY SECUENCIA", id).Rows.Cast(Of DataRow)().Select(Function(r) String.Join(" ", r.ItemArray)))
     End Sub
 

@@ -234,6 +234,7 @@ Public Class StockTests
         Dim invoice = Given.PurchaseInvoice(supplier, (Given.Article(tipo:="C"), 1, 100))
         Dim wh = Given.Warehouse()
         Dim a = Given.Article(stock:=2, cost:=1000, warehouseId:=wh), b = Given.Article(stock:=0, cost:=2500, warehouseId:=wh)
+        Dim c = Given.Article(stock:=0, cost:=500, warehouseId:=wh)
         Dim f = CType(Given.OpenStock(frmprincial.Button18), frmEnt_Articulos)
         f.cmbA.SelectedValue = wh
         Given.PickArticle("Articulo " & b)
@@ -242,19 +243,22 @@ Public Class StockTests
         Given.TypeIntoCell(f.gridDet, 1, 0, a)
         Given.TypeIntoCell(f.gridDet, 1, 2, "3")
         Given.TypeIntoCell(f.gridDet, 1, 3, "2")
+        Given.PickArticle("Articulo " & c) ' a third line from F1, in a new edit
+        Given.PressF1InCodeCell(f.gridDet, 2)
         Ui.OnDialog("listacliente", Sub(d) Given.PickFromList(CType(d, listacliente), supplier))
         f.btnbusca.PerformClick()
         Assert.Equal(invoice.ToString(), f.txtRF.Text)
-        Assert.Equal("13.000", f.txttotal.Text)
+        Assert.Equal("13.500", f.txttotal.Text)
         f.btnG.PerformClick()
 
         Dim id = CInt(Db.Scalar("SELECT MAX(REF_ID) FROM ENTRADA_DET WHERE COD_ARTICULO = @p0", a))
         Assert.Equal("Insertado correctamente registro Nº " & id, frmprincial.lblmsg.Text)
-        Assert.Equal({invoice, "admin", wh, "A", 13000D}, Db.Table("SELECT REF_FACTURA, USR_ID, ALMACEN, ESTADO, TOTAL FROM ENTRADA_CAB WHERE ID = @p0", id).Rows(0).ItemArray)
+        Assert.Equal({invoice, "admin", wh, "A", 13500D}, Db.Table("SELECT REF_FACTURA, USR_ID, ALMACEN, ESTADO, TOTAL FROM ENTRADA_CAB WHERE ID = @p0", id).Rows(0).ItemArray)
         Dim lines = Db.Table("SELECT COD_ARTICULO, CANTIDAD, COSTO, TOTAL FROM ENTRADA_DET WHERE REF_ID = @p0 ORDER BY SECUENCIA", id).Rows.Cast(Of DataRow).Select(Function(r) r.ItemArray).ToList()
-        Assert.Equal({New Object() {b, 4D, 2500D, 10000D}, New Object() {a, 3D, 1000D, 3000D}}, lines)
+        Assert.Equal({New Object() {b, 4D, 2500D, 10000D}, New Object() {a, 3D, 1000D, 3000D}, New Object() {c, 1D, 500D, 500D}}, lines)
         Assert.Equal({5D, 2D}, Db.Table("SELECT STOCK, STOC_MINI FROM ARTICULO_DETALLE WHERE CODIGO = @p0", a).Rows(0).ItemArray)
         Assert.Equal(4D, Db.Scalar("SELECT STOCK FROM ARTICULO_DETALLE WHERE CODIGO = @p0", b))
+        Assert.Equal(1D, Db.Scalar("SELECT STOCK FROM ARTICULO_DETALLE WHERE CODIGO = @p0", c))
     End Sub
 
     <Fact>
