@@ -4,12 +4,9 @@ Public Class StockTests
     Public Sub ArticleIsCreatedWithItsFirstStockRowAndImage()
         Ui.Login()
         Dim cat = Given.Category(), ubi = Given.Location(), supplier = Given.Supplier(), wh = Given.Warehouse()
-        Dim png = IO.Path.Combine(IO.Path.GetTempPath(), "foto.png")
-        Using b As New Bitmap(4, 4) : b.Save(png, Imaging.ImageFormat.Png) : End Using
         Dim code = Ui.Unique("")
         Dim f = CType(Given.OpenStock(frmprincial.Button19), frmArticulos)
-        Ui.AnswerFileDialog(png)
-        Ui.Raise(f.btnIMG, "OnClick", EventArgs.Empty)
+        ChoosePicture(f)
         f.txtcod.Text = code
         f.btncb.PerformClick()
         f.txtdes.Text = "Yerba " & code
@@ -55,10 +52,7 @@ Public Class StockTests
         f.cmbUB.SelectedIndex = 0 ' under Mono the combo does not show the text-typed ID_UBIC, so the location is picked again
         f.txtPV.Text = "12500"
         Given.TypeIntoCell(f.gridet, 0, 3, "4")
-        Dim png = IO.Path.Combine(IO.Path.GetTempPath(), "foto.png")
-        Using b As New Bitmap(4, 4) : b.Save(png, Imaging.ImageFormat.Png) : End Using
-        Ui.AnswerFileDialog(png)
-        Ui.Raise(f.btnIMG, "OnClick", EventArgs.Empty)
+        ChoosePicture(f)
         f.btnG.PerformClick()
 
         Assert.Equal("Datos Actualizado Correctamente....", frmprincial.lblmsg.Text)
@@ -319,6 +313,14 @@ Public Class StockTests
         Assert.Equal({home, 5D}, Db.Table("SELECT ALMACEN_ID, STOCK FROM ARTICULO_DETALLE WHERE CODIGO = @p0", a).Rows.Cast(Of DataRow).Single().ItemArray)
         Given.GoodsEntry(a, 3, home)
         Assert.Equal(8D, Db.Scalar("SELECT STOCK FROM ARTICULO_DETALLE WHERE CODIGO = @p0", a))
+    End Sub
+
+    ''' <summary>Chooses a small PNG, foto.png, as the article's picture through btnIMG's file dialog.</summary>
+    Private Shared Sub ChoosePicture(f As frmArticulos)
+        Dim png = IO.Path.Combine(IO.Path.GetTempPath(), "foto.png")
+        Using b As New Bitmap(4, 4) : b.Save(png, Imaging.ImageFormat.Png) : End Using
+        Ui.AnswerFileDialog(png)
+        Ui.Raise(f.btnIMG, "OnClick", EventArgs.Empty)
     End Sub
 
     ''' <summary>The grid row whose first cell holds that id, or Nothing.</summary>
