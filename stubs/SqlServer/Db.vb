@@ -70,6 +70,20 @@ Module Db
         Next
     End Sub
 
+    ' A client's transaction holds the database for that client's thread until it ends.
+    Sub BeginTran()
+        Threading.Monitor.Enter(Conn)
+        Exec("BEGIN", Nothing, "")
+    End Sub
+
+    Sub EndTran(commit As Boolean)
+        Try
+            Exec(If(commit, "COMMIT", "ROLLBACK"), Nothing, "")
+        Finally
+            Threading.Monitor.Exit(Conn)
+        End Try
+    End Sub
+
     ' Runs a T-SQL batch; prms are keyed by lower-case name with the "@".
     Function Run(sql As String, prms As Dictionary(Of String, Object)) As List(Of Result)
         Dim res As New List(Of Result)

@@ -7,6 +7,7 @@ Imports System.Text
 Class Connection
     Private ReadOnly Net As NetworkStream
     Private PacketSize As Integer = 4096
+    Private Tran As Long                                  ' descriptor of the open transaction, 0 when none
     Private Shared ReadOnly Collation As Byte() = {&H9, &H4, &HD0, &H0, &H34}   ' Latin1 general, case-insensitive, code page 1252
     Private Shared ReadOnly Ansi As Encoding = GetAnsi()
 
@@ -25,13 +26,13 @@ Class Connection
                 Dim type As Byte
                 Dim msg = ReadMessage(type)
                 If msg Is Nothing Then Exit Do
-                ' A pooled connection's reset (status flag 0x08) needs nothing here: connections keep no state.
                 Select Case type
                     Case &H12 : Send(Prelogin())
                     Case &H10 : Send(Login(msg))
                     Case 1 : Send(Batch(msg))
                     Case 3 : Send(Rpc(msg))
                     Case 6 : Send(Tokens(Sub(w) Done(w, &HFD, &H20, 0, 0)))   ' attention acknowledged
+                    Case &HE : Send(Transaction(msg))
                 End Select
             Loop
         Catch ex As IOException
@@ -39,6 +40,7 @@ Class Connection
         Catch ex As Exception
             Console.Error.WriteLine("connection closed: " & ex.Message)
         Finally
+            If Tran <> 0 Then Db.EndTran(False)
             Net.Close()
         End Try
     End Sub
@@ -51,6 +53,8 @@ Class Connection
         Do
             If Not ReadFull(head) Then Return Nothing
             type = head(0)
+            ' A pooled connection's reset (status 0x08) rolls back the transaction it left open.
+            If (head(1) And 8) <> 0 AndAlso Tran <> 0 Then Db.EndTran(False) : Tran = 0
             Dim body((head(2) * 256 + head(3)) - 9) As Byte
             If Not ReadFull(body) Then Return Nothing
             ms.Write(body, 0, body.Length)
@@ -163,6 +167,27 @@ Class Connection
             Return Respond(New List(Of Result) From {New Result With {.Err = "Could not find stored procedure '" & proc & "'."}}, True)
         End If
         Return Respond(Db.Run(CStr(values(0)), prms), True)
+    End Function
+
+    ' A transaction manager request: begin (5), commit (7) or rollback (8) of a local transaction.
+    Function Transaction(msg As Byte()) As Byte()
+        Dim kind = BitConverter.ToUInt16(msg, CInt(BitConverter.ToUInt32(msg, 0)))
+        Dim old = New Byte() {8}.Concat(BitConverter.GetBytes(Tran)).ToArray()
+        If kind = 5 Then
+            Db.BeginTran()
+            Tran = 1
+        ElseIf Tran <> 0 Then
+            Db.EndTran(kind = 7)
+            Tran = 0
+        End If
+        Return Tokens(Sub(w)
+                          If kind = 5 Then
+                              EnvChange(w, 8, New Byte() {8}.Concat(BitConverter.GetBytes(Tran)).ToArray(), New Byte() {0})
+                          Else
+                              EnvChange(w, CByte(If(kind = 7, 9, 10)), New Byte() {0}, old)
+                          End If
+                          Done(w, &HFD, 0, 0, 0)
+                      End Sub)
     End Function
 
     ' One parameter's TYPE_INFO and value.

@@ -98,6 +98,8 @@ Public Class ReceiptsTests
         Tick(f.gridDet, 0)
         Given.TypeIntoCell(f.gridDet, 0, 5, "99999999")
         Assert.Equal(debt, CStr(f.gridDet.Rows(0).Cells(5).Value))
+        Given.TypeIntoCell(f.gridDet, 0, 5, "") ' a cleared payment is the debt again
+        Assert.Equal(debt, CStr(f.gridDet.Rows(0).Cells(5).Value))
         Assert.Equal(debt, f.txttotal.Text)
 
         ' frmMP refuses less than the total; closed without paying, nothing is saved.
