@@ -10,7 +10,9 @@ Public Class frmAdmin
     ''' </summary>
     Private Sub CargaFormulario(ByVal formU As Form)
         If pnlP.Controls.Count > 0 Then
+            Dim anterior As Control = pnlP.Controls(0)
             pnlP.Controls.RemoveAt(0)
+            anterior.Dispose()
         End If
 
         With formU
