@@ -108,7 +108,7 @@ Public Class frmDashboard
 
         ' The reader must be closed before the next query reuses the shared connection and command
         ' fields.
-        _SQLREADER.Close()
+        If _SQLREADER IsNot Nothing Then _SQLREADER.Close()
         _Conexion.Close()
 
         Return VALOR
