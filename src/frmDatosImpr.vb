@@ -151,7 +151,7 @@ Public Class frmDatosImpr
             mensajeError(ex)
         End Try
 
-        _Sqlreader.Close()
+        If _Sqlreader IsNot Nothing Then _Sqlreader.Close()
         _Conexion.Close()
     End Sub
     Private Sub IconPictureBox1_MouseHover(sender As Object, e As EventArgs) Handles IconPictureBox1.MouseHover
@@ -166,9 +166,12 @@ Public Class frmDatosImpr
         Try
             If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
 
-                ' Overwrite is False, so choosing a file whose name already exists in imagenes
-                ' throws, and the saved logo setting is left unchanged.
-                My.Computer.FileSystem.CopyFile(OpenFileDialog1.FileName, "./imagenes/" & OpenFileDialog1.SafeFileName, False)
+                ' Overwrite is True, so a file whose name already exists in imagenes is
+                ' replaced by the chosen one; a file chosen from imagenes itself stays as it is.
+                Dim destino As String = "./imagenes/" & OpenFileDialog1.SafeFileName
+                If IO.Path.GetFullPath(OpenFileDialog1.FileName) <> IO.Path.GetFullPath(destino) Then
+                    My.Computer.FileSystem.CopyFile(OpenFileDialog1.FileName, destino, True)
+                End If
                 logo = OpenFileDialog1.SafeFileName
                 ' Only the file name is kept, and it is saved at once, apart from the Actualizar
                 ' button. The path is resolved against the working directory.
