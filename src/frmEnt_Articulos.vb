@@ -217,6 +217,7 @@ Public Class frmEnt_Articulos
 
     End Sub
     Private Sub INSERT()
+        Dim _tran As SqlTransaction = Nothing
         Try
             Dim _sgte As String
 
@@ -230,13 +231,14 @@ Public Class frmEnt_Articulos
 
 
             OpenConexion()
+            _tran = _Conexion.BeginTransaction()
             ' The values are positional, so their order must match the column order of
             ' ENTRADA_CAB; the new receipt always starts in state 'A'.
             Dim sql As String = "INSERT INTO ENTRADA_CAB values (SYSDATETIME(),@ref,@usr,NULL,NULL," & _
-            "@almacen,@comentario,'A','N',@total)"
+            "@almacen,@comentario,'A','N',@total); SELECT SCOPE_IDENTITY()"
 
 
-            _sqlcommand = New SqlCommand(sql, _Conexion)
+            _sqlcommand = New SqlCommand(sql, _Conexion, _tran)
             _sqlcommand.Parameters.AddWithValue("@ref", txtRF.Text)
             _sqlcommand.Parameters.AddWithValue("@usr", Usuario)
             _sqlcommand.Parameters.AddWithValue("@almacen", cmbA.SelectedValue.ToString)
@@ -244,12 +246,9 @@ Public Class frmEnt_Articulos
             ' This removes "." group separators from the formatted total, so "12.500" is sent as
             ' "12500".
             _sqlcommand.Parameters.AddWithValue("@total", txttotal.Text.Replace(".", ""))
-            _sqlcommand.ExecuteNonQuery()
-
-            ' The new ID is taken as the highest ID this user created today, so the lines attach
-            ' to the latest header this user saved on the current date.
-            Dim sql2 As String = "Select MAX(ID) from ENTRADA_CAB where usr_id = @usr and FECHA = CONVERT (date, SYSDATETIME()) "
-            Dim _id As String = recuperaIDMAX(sql2, New SqlParameter("@usr", Usuario))
+            ' The new ID is returned by the header insert itself, so the lines attach to this
+            ' header.
+            Dim _id As String = _sqlcommand.ExecuteScalar().ToString
 
 
             For i As Integer = 0 To Me.gridDet.Rows.Count - 1
@@ -262,7 +261,7 @@ Public Class frmEnt_Articulos
                     c3 = Me.gridDet.Rows(i).Cells(4).Value
                     c4 = Me.gridDet.Rows(i).Cells(5).Value
                     Dim sql3 As String = "insert into ENTRADA_DET values(@id,@sec,@codigo,@descrip,@cantidad,@costo,@total)"
-                    _sqlcommand = New SqlCommand(sql3, _Conexion)
+                    _sqlcommand = New SqlCommand(sql3, _Conexion, _tran)
                     _sqlcommand.Parameters.AddWithValue("@id", _id)
                     ' The sequence is the grid row index; rows with an empty code are skipped, so
                     ' the numbers can have gaps.
@@ -277,30 +276,36 @@ Public Class frmEnt_Articulos
                     _sqlcommand.ExecuteNonQuery()
                 End If
             Next
+            _tran.Commit()
             ' This runs on the connection that is still open from the insert, before it is closed.
             UPDATE_STOCK_MIN()
 
             frmprincial.muestraMSG("S", "Insertado correctamente registro Nº " & _id)
 
         Catch ex As Exception
+            If _tran IsNot Nothing AndAlso _tran.Connection IsNot Nothing Then _tran.Rollback()
             mensajeError(ex)
         End Try
         _Conexion.Close()
     End Sub
     Private Sub UPDATE_STOCK_MIN()
 
-        ' Any failure here is ignored and stops the remaining rows, and the receipt is still
-        ' reported as inserted.
+        ' A failure on one row is reported and the remaining rows are still updated; the receipt
+        ' is still reported as inserted.
         Try
             For index As Integer = 0 To Me.gridDet.RowCount - 1
-                ' The filter is only on CODIGO, so the minimum stock is set in every warehouse row
-                ' of that article.
-                Dim sql As String = "Update ARTICULO_DETALLE set STOC_MINI = @stock where CODIGO = @codigo"
+                Try
+                    ' The filter is only on CODIGO, so the minimum stock is set in every warehouse
+                    ' row of that article.
+                    Dim sql As String = "Update ARTICULO_DETALLE set STOC_MINI = @stock where CODIGO = @codigo"
 
-                _sqlcommand = New SqlCommand(sql, _Conexion)
-                _sqlcommand.Parameters.AddWithValue("@stock", Me.gridDet.Rows(index).Cells(3).Value.ToString.Replace(",", "."))
-                _sqlcommand.Parameters.AddWithValue("@codigo", Me.gridDet.Rows(index).Cells(0).Value.ToString)
-                _sqlcommand.ExecuteNonQuery()
+                    _sqlcommand = New SqlCommand(sql, _Conexion)
+                    _sqlcommand.Parameters.AddWithValue("@stock", Me.gridDet.Rows(index).Cells(3).Value.ToString.Replace(",", "."))
+                    _sqlcommand.Parameters.AddWithValue("@codigo", Me.gridDet.Rows(index).Cells(0).Value.ToString)
+                    _sqlcommand.ExecuteNonQuery()
+                Catch ex As Exception
+                    mensajeError(ex)
+                End Try
             Next
 
 
@@ -334,32 +339,6 @@ Public Class frmEnt_Articulos
         End Try
         _Conexion.Close()
         Return True
-    End Function
-
-    Private Function recuperaIDMAX(QUERY As String, ParamArray parametros() As SqlParameter)
-        Dim _ID As String = ""
-        Try
-
-            ' This uses the caller's open connection and does not close it; it returns "" when no
-            ' row comes back.
-            _sqlcommand = New SqlCommand(QUERY, _Conexion)
-            _sqlcommand.Parameters.AddRange(parametros)
-            _sqlreader = _sqlcommand.ExecuteReader
-
-
-            If _sqlreader.Read Then
-                _ID = _sqlreader(0).ToString
-            End If
-
-            _sqlreader.Close()
-            Return _ID
-
-        Catch ex As Exception
-            mensajeError(ex)
-        End Try
-
-        Return False
-
     End Function
 
     Private Sub habilita_column(val As Boolean)
@@ -524,7 +503,7 @@ Public Class frmEnt_Articulos
                 mensajeError(ex)
             End Try
 
-            _sqlreader.Close()
+            If _sqlreader IsNot Nothing Then _sqlreader.Close()
             _Conexion.Close()
         End If
         _habilita = True
