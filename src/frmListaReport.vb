@@ -19,8 +19,8 @@ Public Class frmListaReport
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
-        ' Any exception from opening the reprint window is silently ignored, unlike the other
-        ' buttons.
+        ' Any exception from opening the reprint window is shown to the user in a message box,
+        ' unlike the other buttons.
         Try
 
             Dim frm As New frmreimpresion
@@ -29,7 +29,7 @@ Public Class frmListaReport
             frm.ShowDialog()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
 
