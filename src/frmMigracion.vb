@@ -55,8 +55,6 @@ Public Class frmMigracion
                 dt.Columns.Add("Stock Minimo")
 
                 excelApp = New Excel.Application
-                excelApp = CreateObject("Excel.Application")
-                excelLibro = excelApp.Workbooks.Add
                 excelLibro = excelApp.Workbooks.Open(OpenFD.FileName)
 
                 ' Only the first worksheet is read; the lists that genera_excel writes in columns
@@ -99,6 +97,7 @@ Public Class frmMigracion
         ' Runs whether or not the load succeeded, and clears the fields so the next import starts
         ' fresh.
         If excelLibro IsNot Nothing Then excelLibro.Close()
+        If excelApp IsNot Nothing Then excelApp.Quit()
         excelApp = Nothing
         excelLibro = Nothing
         excelhoja = Nothing
@@ -156,6 +155,8 @@ Public Class frmMigracion
         ' The last grid row is the empty new-row placeholder, so only RowCount - 1 data rows are
         ' processed.
         For A As Integer = 0 To grillaData.RowCount - 2
+            Dim tran As SqlTransaction = Nothing
+            COL1 = "" : COL2 = "" : COL3 = "" : COL4 = "" : COL5 = "" : COL6 = "" : COL7 = "" : COL8 = "" : COL9 = "" : COL10 = "" : COL11 = "" : COL12 = ""
 
             Try
                 COL1 = CType(grillaData.Rows(A).Cells(0).Value, String)
@@ -174,41 +175,41 @@ Public Class frmMigracion
 
                 End If
                 ' The lookups return the ID as text or the string "NULL" when nothing matches.
-                COL4 = GetCategoria(CType(grillaData.Rows(A).Cells(3).Value, String))
-                COL5 = GetUBICACION(CType(grillaData.Rows(A).Cells(4).Value, String))
-                COL6 = CType(grillaData.Rows(A).Cells(5).Value, String)
-                COL7 = CType(grillaData.Rows(A).Cells(6).Value, String)
-                COL8 = CType(grillaData.Rows(A).Cells(7).Value, String)
-                COL9 = GetProveedor(CType(grillaData.Rows(A).Cells(8).Value, String))
-                COL10 = CType(grillaData.Rows(A).Cells(9).Value, String)
-                COL11 = CType(grillaData.Rows(A).Cells(10).Value, String)
-                COL12 = CType(grillaData.Rows(A).Cells(11).Value, String)
+                COL4 = GetCategoria(Convert.ToString(grillaData.Rows(A).Cells(3).Value))
+                COL5 = GetUBICACION(Convert.ToString(grillaData.Rows(A).Cells(4).Value))
+                COL6 = Convert.ToString(grillaData.Rows(A).Cells(5).Value)
+                COL7 = Convert.ToString(grillaData.Rows(A).Cells(6).Value)
+                COL8 = Convert.ToString(grillaData.Rows(A).Cells(7).Value)
+                COL9 = GetProveedor(Convert.ToString(grillaData.Rows(A).Cells(8).Value))
+                COL10 = Convert.ToString(grillaData.Rows(A).Cells(9).Value)
+                COL11 = Convert.ToString(grillaData.Rows(A).Cells(10).Value)
+                COL12 = Convert.ToString(grillaData.Rows(A).Cells(11).Value)
 
 
                 ' With no column list, the VALUES order must match the column order of ARTICULO.
                 _sql = "INSERT INTO ARTICULO VALUES (@codigo,@codbarra,@descripcion,'A',
                                         @categoria,@ubicacion,@costo,@venta,@iva,@proveedor,@deposito,'S','')"
-                _SQLCOMMAND = New SqlCommand(_sql, _Conexion)
+                tran = _Conexion.BeginTransaction()
+                _SQLCOMMAND = New SqlCommand(_sql, _Conexion, tran)
                 _SQLCOMMAND.Parameters.AddWithValue("@codigo", COL1)
                 _SQLCOMMAND.Parameters.AddWithValue("@codbarra", COL3)
                 _SQLCOMMAND.Parameters.AddWithValue("@descripcion", COL2)
-                ' Only the category turns the "NULL" marker into DBNull; location and supplier
-                ' pass on whatever text the lookup returned.
+                ' Category, location and supplier turn the "NULL" marker into DBNull.
                 _SQLCOMMAND.Parameters.AddWithValue("@categoria", If(COL4 = "NULL", CObj(DBNull.Value), COL4))
-                _SQLCOMMAND.Parameters.AddWithValue("@ubicacion", COL5)
+                _SQLCOMMAND.Parameters.AddWithValue("@ubicacion", If(COL5 = "NULL", CObj(DBNull.Value), COL5))
                 ' Dots are removed from prices, so "1.250" is sent as "1250".
                 _SQLCOMMAND.Parameters.AddWithValue("@costo", COL6.Replace(".", ""))
                 _SQLCOMMAND.Parameters.AddWithValue("@venta", COL7.Replace(".", ""))
                 _SQLCOMMAND.Parameters.AddWithValue("@iva", COL8)
-                _SQLCOMMAND.Parameters.AddWithValue("@proveedor", COL9)
+                _SQLCOMMAND.Parameters.AddWithValue("@proveedor", If(COL9 = "NULL", CObj(DBNull.Value), COL9))
                 _SQLCOMMAND.Parameters.AddWithValue("@deposito", COL10)
                 _SQLCOMMAND.ExecuteNonQuery()
 
-                ' This runs after the ARTICULO insert, outside any transaction, so a failure here
-                ' leaves the article inserted and the row is still written to the error sheet.
+                ' This runs after the ARTICULO insert, in the same transaction, so a failure here
+                ' undoes the article insert and the row is written to the error sheet.
                 If Double.Parse(grillaData.Rows(A).Cells(10).Value.ToString) > 0 Then
                     _sql = "INSERT INTO ARTICULO_DETALLE VALUES (@codigo,@deposito,@stock,@stockminimo)"
-                    _SQLCOMMAND = New SqlCommand(_sql, _Conexion)
+                    _SQLCOMMAND = New SqlCommand(_sql, _Conexion, tran)
                     _SQLCOMMAND.Parameters.AddWithValue("@codigo", COL1)
                     _SQLCOMMAND.Parameters.AddWithValue("@deposito", COL10)
                     ' Stock values go the other way: the comma becomes a dot, so "2,5" is sent as
@@ -217,10 +218,12 @@ Public Class frmMigracion
                     _SQLCOMMAND.Parameters.AddWithValue("@stockminimo", COL12.Replace(",", "."))
                     _SQLCOMMAND.ExecuteNonQuery()
                 End If
+                tran.Commit()
                 ' With 4 data rows, finishing A = 1 gives (2 * 100) / 4 = 50, and the last row
                 ' gives 100.
                 progressbar.Value = CInt(((A + 1) * 100) / cant)
             Catch ex As Exception
+                If tran IsNot Nothing AndAlso tran.Connection IsNot Nothing Then tran.Rollback()
                 ' The error sheet keeps the import layout in columns A to L so it can be corrected
                 ' and imported again; the message goes in column N, which the import never reads.
                 exApp.Cells(fila, 1) = COL1
@@ -251,7 +254,10 @@ Public Class frmMigracion
             exLibro.Close()
             MessageBox.Show("Los registros con errores fueron almacenado en: " & archivo, "Sistema BRARETEC", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
+        Else
+            exLibro.Close(False)
         End If
+        exApp.Quit()
         MessageBox.Show("Proceso Finalizado..", "Sistema BRARETEC", MessageBoxButtons.OK, MessageBoxIcon.Information)
         progressbar.Visible = False
         Label4.Visible = False
@@ -344,6 +350,8 @@ Public Class frmMigracion
     ''' locations and suppliers listed from row 2 in columns P, Q and R.
     ''' </summary>
     Private Sub genera_excel(ByVal path As String)
+        Dim exApp As Excel.Application = Nothing
+        Dim exLibro As Excel.Workbook = Nothing
         Try
 
             OpenConexion()
@@ -358,8 +366,8 @@ Public Class frmMigracion
 
             Dim fila As Integer = 2
 
-            Dim exApp As New Excel.Application
-            Dim exLibro As Excel.Workbook = exApp.Workbooks.Add
+            exApp = New Excel.Application
+            exLibro = exApp.Workbooks.Add
             Dim exHoja As Excel.Worksheet = exLibro.ActiveSheet
 
             exApp.Cells(1, 1) = "Codigo"
@@ -415,8 +423,9 @@ Public Class frmMigracion
             MessageBox.Show("Archivo Generado en:" & path, "Sistema BRARETEC", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
             mensajeError(ex)
-            If excelLibro IsNot Nothing Then excelLibro.Close()
+            If exLibro IsNot Nothing Then exLibro.Close(False)
         End Try
+        If exApp IsNot Nothing Then exApp.Quit()
         _Conexion.Close()
     End Sub
 End Class

@@ -1,15 +1,11 @@
 ' Stands in for Microsoft Excel's interop library (Microsoft.Office.Interop.Excel): the members
 ' that the migration screen calls, kept in memory and read from and written to real .xlsx files
 ' through the MiniExcel package.
-Imports System.Runtime.InteropServices
 Imports MiniExcelLibs
 Imports MiniExcelLibs.OpenXml
 
 Namespace Microsoft.Office.Interop.Excel
 
-    ' The ProgId lets CreateObject("Excel.Application") make this class under Mono, whose
-    ' CreateObject looks the name up among the program's own assemblies.
-    <ProgId("Excel.Application")>
     Public Class Application
         Public ReadOnly Property Workbooks As New Workbooks
 
@@ -19,6 +15,11 @@ Namespace Microsoft.Office.Interop.Excel
                 Return New Range(Workbooks.Books.Last().ActiveSheet, 1, 1, 1048576, 16384)
             End Get
         End Property
+
+        ' Closes every workbook still open, unsaved.
+        Public Sub Quit()
+            Workbooks.Books.Clear()
+        End Sub
     End Class
 
     Public Class Workbooks
@@ -92,7 +93,8 @@ Namespace Microsoft.Office.Interop.Excel
             MiniExcel.SaveAs(Filename, libro, printHeader:=False, configuration:=config)
         End Sub
 
-        Public Sub Close()
+        ' Closes without saving; SaveChanges is accepted as Excel takes it.
+        Public Sub Close(Optional SaveChanges As Object = Nothing)
             Owner.Books.Remove(Me)
         End Sub
     End Class

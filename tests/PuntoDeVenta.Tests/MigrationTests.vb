@@ -33,11 +33,13 @@ Public Class MigrationTests
         Dim supplierName = Ui.Unique("Prov Mig ")
         Dim supplier = Given.Supplier(supplierName)
         Dim cat = Descrip("CATEGORIA", catId), ubi = Descrip("UBICACION", ubiId)
-        Dim code1 = Ui.Unique("M"), code2 = Ui.Unique("N")
+        Dim code1 = Ui.Unique("M"), code2 = Ui.Unique("N"), code3 = Ui.Unique("O"), code4 = Ui.Unique("Q")
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), code1 & ".xlsx")
         MiniExcel.SaveAs(file, {Row(code1, "Uno", Nothing, cat, ubi, "1.000", "1.500", 10, supplierName, warehouse, 5, 1),
                                 Row(code2, "Dos", "7790000000017", cat, ubi, "2.000", "2.500", 5, supplierName, warehouse, 3, 0),
-                                Row(code1, "Repetido", Nothing, cat, ubi, "1", "2", 10, supplierName, warehouse, 1, 0)})
+                                Row(code1, "Repetido", Nothing, cat, ubi, "1", "2", 10, supplierName, warehouse, 1, 0),
+                                Row(code3, "Sin datos", Nothing, Nothing, Nothing, "1", "2", 10, Nothing, warehouse, 0, 0),
+                                Row(code4, "Sin stock", Nothing, cat, ubi, "1", "2", 10, supplierName, warehouse, Nothing, 0)})
         IO.Directory.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.Desktop) ' where the error workbook goes
 
         Dim m = CType(Given.OpenAdmin(Function(a) a.btnMI), frmMigracion)
@@ -46,7 +48,7 @@ Public Class MigrationTests
         m.rdAr.Checked = True
         Ui.AnswerFileDialog(file)
         m.btnImp.PerformClick()
-        Assert.Equal(3, m.grillaData.RowCount - 1)
+        Assert.Equal(5, m.grillaData.RowCount - 1)
         m.btnRe.PerformClick()
 
         Assert.Equal("Proceso Finalizado..", Ui.LastMessage())
@@ -55,6 +57,9 @@ Public Class MigrationTests
         Assert.Equal({code1, (code1 & "000000000").Substring(0, 12), "Uno", catId.ToString(), ubiId.ToString(), "1000", "1500", "10", supplier, warehouse.ToString()},
                      arts.Rows(0).ItemArray.Select(Function(v) Convert.ToString(v)))
         Assert.Equal({code2, "7790000000017", "Dos"}, arts.Rows(1).ItemArray.Take(3).Select(Function(v) Convert.ToString(v)))
+        ' Empty optional cells register as NULL; a row whose stock fails leaves no article behind.
+        Assert.Equal({"Sin datos", "", "", ""}, Db.Table("SELECT DESCRIP, ID_CAT, ID_UBIC, PROVEEDOR FROM ARTICULO WHERE CODIGO = @p0", code3).Rows(0).ItemArray.Select(Function(v) Convert.ToString(v)))
+        Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM ARTICULO WHERE CODIGO = @p0", code4)))
         Dim stock = Db.Table("SELECT CODIGO, ALMACEN_ID, STOCK, STOC_MINI FROM ARTICULO_DETALLE WHERE CODIGO IN (@p0, @p1) ORDER BY CODIGO", code1, code2)
         Assert.Equal({code1 & " " & warehouse & " 5 1", code2 & " " & warehouse & " 3 0"},
                      stock.Rows.Cast(Of DataRow)().Select(Function(r) String.Join(" ", r.ItemArray)))
@@ -62,8 +67,9 @@ Public Class MigrationTests
         Dim errors = Ui.Messages.Single(Function(t) t.StartsWith("Los registros con errores fueron almacenado en: "))
         Dim rows = Sheet(errors.Substring(errors.IndexOf(": ") + 2))
         Assert.Equal("Error obtenido", CStr(rows(0)("N")))
-        Assert.Equal(2, rows.Count)
+        Assert.Equal(3, rows.Count)
         Assert.Equal({code1, "Repetido", cat, ubi, supplierName}, {CStr(rows(1)("A")), CStr(rows(1)("B")), CStr(rows(1)("D")), CStr(rows(1)("E")), CStr(rows(1)("I"))})
+        Assert.Equal({code4, "Sin stock"}, {CStr(rows(2)("A")), CStr(rows(2)("B"))})
         Assert.NotEmpty(CStr(rows(1)("N")))
         IO.File.Delete(errors.Substring(errors.IndexOf(": ") + 2))
         IO.File.Delete(file)
