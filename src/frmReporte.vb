@@ -16,14 +16,17 @@ Public Class frmReporte
             Cursor.Current = Cursors.WaitCursor
             Dim Printers As New Printing.PrinterSettings
             Dim Ticket As New Ticket_Factura()
-            Ticket.SetDatabaseLogon(My.Settings.user, My.Settings.pass, My.Settings.server, My.Settings.database)
-            ' The ticket number must parse as an Integer to fill the report's id parameter.
-            Ticket.SetParameterValue("id", Integer.Parse(FAC))
-            ' A new PrinterSettings names the default printer.
-            Ticket.PrintOptions.PrinterName = Printers.PrinterName
-            Ticket.PrintToPrinter(1, False, 0, 0)
-            Ticket.Close()
-            Cursor.Current = Cursors.Default
+            Try
+                Ticket.SetDatabaseLogon(My.Settings.user, My.Settings.pass, My.Settings.server, My.Settings.database)
+                ' The ticket number must parse as an Integer to fill the report's id parameter.
+                Ticket.SetParameterValue("id", Integer.Parse(FAC))
+                ' A new PrinterSettings names the default printer.
+                Ticket.PrintOptions.PrinterName = Printers.PrinterName
+                Ticket.PrintToPrinter(1, False, 0, 0)
+            Finally
+                Ticket.Close()
+                Cursor.Current = Cursors.Default
+            End Try
         End If
     End Sub
 
