@@ -29,6 +29,7 @@ Public Class frmReportes_A4
     ''' and ARTV. An unrecognised tipoo leaves the viewer's report unchanged.
     ''' </summary>
     Sub carga_formulario()
+        Dim anterior As Object = ReportViewA4.ReportSource
         ReportViewA4.Refresh()
         If tipoo = "CAJA" Then
             Dim rp As New control_ingreso_dia
@@ -104,6 +105,23 @@ Public Class frmReportes_A4
             rp.SetParameterValue("fechah", hasta)
             ReportViewA4.ReportSource = rp
         End If
+        If ReportViewA4.ReportSource IsNot anterior Then
+            cerrar_reporte(anterior)
+        End If
+    End Sub
+
+    Private Sub cerrar_reporte(ByVal rpt As Object)
+        Dim doc As ReportDocument = TryCast(rpt, ReportDocument)
+        If doc IsNot Nothing Then
+            doc.Close()
+            doc.Dispose()
+        End If
+    End Sub
+
+    Private Sub frmReportes_A4_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        Dim actual As Object = ReportViewA4.ReportSource
+        ReportViewA4.ReportSource = Nothing
+        cerrar_reporte(actual)
     End Sub
 
     Private Sub closep_Click(sender As Object, e As EventArgs) Handles closep.Click

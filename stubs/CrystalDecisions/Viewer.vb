@@ -25,11 +25,14 @@ Namespace CrystalDecisions.Windows.Forms
             Set(value As Object)
                 _source = value
                 Dim report As ReportDocument = value
-                Dim lines As New List(Of String) From {report.GetType().Name}
-                For Each p In report.DataDefinition.ParameterFields
-                    lines.Add(p.Name & " = " & Convert.ToString(p.Value))
-                Next
-                Text = String.Join(Environment.NewLine, lines)
+                Text = ""
+                If report IsNot Nothing Then
+                    Dim lines As New List(Of String) From {report.GetType().Name}
+                    For Each p In report.DataDefinition.ParameterFields
+                        lines.Add(p.Name & " = " & Convert.ToString(p.Value))
+                    Next
+                    Text = String.Join(Environment.NewLine, lines)
+                End If
                 Invalidate()
             End Set
         End Property
