@@ -56,24 +56,28 @@ Public Class frmResumenMov
             f.hasta = txthas.Text
             f.carga_formulario()
             f.ShowDialog()
+            f.Dispose()
         ElseIf tip = "CP" Then
             Dim f As New frmReportes_A4("", "COMPER")
             f.desde = txtdes.Text
             f.hasta = txthas.Text
             f.carga_formulario()
             f.ShowDialog()
+            f.Dispose()
         ElseIf tip = "RMC" Then
             Dim f As New frmReportes_A4("", "RESUM")
             f.desde = txtdes.Text
             f.hasta = txthas.Text
             f.carga_formulario()
             f.ShowDialog()
+            f.Dispose()
         ElseIf tip = "AV" Then
             Dim f As New frmReportes_A4("", "ARTV")
             f.desde = txtdes.Text
             f.hasta = txthas.Text
             f.carga_formulario()
             f.ShowDialog()
+            f.Dispose()
         End If
         Cursor.Current = Cursors.Default
     End Sub
