@@ -239,9 +239,12 @@ Public Class frmSocioNegocio
         End If
 
         Dim vsub As String = txtcre.Text
-        ' The text goes through an implicit conversion to Double, so a non-numeric value such as
-        ' "-" or a lone separator throws here. NUMEROS filters keystrokes, but pasted text does
-        ' not go through KeyPress.
+        ' A non-numeric value such as "-" or a lone separator is left unformatted, since the
+        ' implicit conversion to Double below would throw. NUMEROS filters keystrokes, but pasted
+        ' text does not go through KeyPress.
+        If Not IsNumeric(vsub) Then
+            Exit Sub
+        End If
         Dim vsu As Double = vsub
         ' Setting Text raises TextChanged again. The formatted string converts back to the same
         ' number, so the second pass writes the same text and the recursion stops. Example: with
