@@ -119,7 +119,7 @@ Public Class frmTimEmpresa
 
                 ' Values are positional, so they must follow the table's column order after ID.
                 ' @V8 appears twice, so a new row starts with num_next equal to num_desde.
-                Dim cadena As String = "insert into series_timbrado values(@V1,@V2,@V3,@V4,@V5,@V6,@V7,@V8,@V9,@V8)"
+                Dim cadena As String = "insert into series_timbrado values(@V1,@V2,@V3,@V4,@V5,@V6,@V7,@V8,@V9,@V8); SELECT SCOPE_IDENTITY()"
                 ' num_next is left as stored; V10 is read from the grid but never sent.
                 Dim cadena2 As String = "UPDATE series_timbrado SET tipo = @V1,series = @V2,timbrado=@V3,establecimiento=@V4,p_emision=@V5,fec_inicio=@V6,fec_vence=@V7,num_desde=@V8 ,num_hasta= @V9 WHERE ID = @V0"
                 Dim x As String
@@ -132,7 +132,7 @@ Public Class frmTimEmpresa
                     If x = "TRUE" Then
                         sqlcommand = New SqlCommand(cadena, _Conexion)
                         agregarParametros(sqlcommand)
-                        sqlcommand.ExecuteNonQuery()
+                        griTimbrado.Rows(i).Cells(0).Value = sqlcommand.ExecuteScalar().ToString
                         frmprincial.muestraMSG("S", "Registro correcto...")
                     Else
                         ' i is zero-based, so the first grid row is reported as Linea: 0.

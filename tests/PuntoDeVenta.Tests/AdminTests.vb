@@ -9,6 +9,8 @@ Public Class AdminTests
         ' Not asserted: the status line. Under Mono the grid (EditOnEnter) keeps its empty new row as a row
         ' once the form loads, and btnG reports that row as "Ingrese Tipo de documento Linea: 0".
         f.btnG.PerformClick()
+        f.btnG.PerformClick() ' a second save updates the row the first one inserted
+        Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM SERIES_TIMBRADO WHERE SERIES = @p0", serie)))
         Dim row = Db.Table("SELECT ID, TIPO, TIMBRADO, NUM_DESDE, NUM_HASTA, NUM_NEXT, FEC_VENCE FROM SERIES_TIMBRADO WHERE SERIES = @p0", serie).Rows(0)
         Assert.Equal({"FC", "12345678", "100", "900", "100"}, {row(1), row(2), row(3), row(4), row(5)}.Select(Function(v) v.ToString()))
         Assert.Equal(New Date(2030, 12, 31), CDate(row(6)))
