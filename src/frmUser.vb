@@ -3,6 +3,7 @@ Imports System.Data.SqlClient
 Public Class frmUser
     Private _sqlcommand As SqlCommand
     Private _SQLREADER As SqlDataReader
+    Private _usrCargado As String = ""
     Private Sub frmUser_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             TEMA()
@@ -61,6 +62,8 @@ Public Class frmUser
         ' updates instead of inserting.
         If btnG.Text = "Crear" Then
             insert()
+        ElseIf txtusr.Text <> _usrCargado Then
+            frmprincial.muestraMSG("E", "Busque el usuario antes de actualizar")
         Else
             update_()
         End If
@@ -226,7 +229,7 @@ Public Class frmUser
             End If
         Catch ex As Exception
             mensajeError(ex)
-            _SQLREADER.Close()
+            If _SQLREADER IsNot Nothing Then _SQLREADER.Close()
         End Try
         _Conexion.Close()
     End Sub
@@ -261,6 +264,7 @@ Public Class frmUser
                 ' Switches btnG to update mode and shows the reset and clear buttons.
                 ' valores_inicial switches them back.
                 btnG.Text = "Actualizar"
+                _usrCargado = txtusr.Text
                 btnReset.Visible = True
                 btnclear.Visible = True
             Catch ex As Exception
@@ -282,6 +286,10 @@ Public Class frmUser
     End Sub
 
     Private Sub btnReset_Click(sender As Object, e As EventArgs) Handles btnReset.Click
+        If txtpass.Text = "" OrElse txtpass.Text = "****" Then
+            frmprincial.muestraMSG("E", "Campo obligatorio 'Contraseña'")
+            Return
+        End If
         Try
             OpenConexion()
             ' The new hash is built from whatever txtpass holds when the button is clicked.

@@ -124,6 +124,10 @@ Public Class AdminTests
         Assert.Equal({"Cajero", "Actualizar", "True"}, {u.txtNom.Text, u.btnG.Text, u.btnReset.Visible.ToString()})
         Dim line = u.gridDet.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(0).Value) = "frmVentasC")
         Assert.Equal({True, True, False}, {line.Cells(2).Value, line.Cells(3).Value, line.Cells(4).Value})
+        u.txtusr.Text = Ui.Unique("otro") ' another id typed after the lookup is not updated
+        u.btnG.PerformClick()
+        Assert.Equal("Busque el usuario antes de actualizar", frmprincial.lblmsg.Text)
+        u.txtusr.Text = id
         u.txtNom.Text = "Cajera"
         Steps.Tick(u, "frmVentasC", True, False, True)
         u.btnG.PerformClick()
@@ -136,6 +140,8 @@ Public Class AdminTests
         u = CType(Given.OpenAdmin(Function(a) a.btnUser), frmUser)
         u.txtusr.Text = id
         Ui.PressKey(u.txtusr, Keys.Enter)
+        u.btnReset.PerformClick() ' the lookup's placeholder is no new password
+        Assert.Equal("Campo obligatorio 'Contraseña'", frmprincial.lblmsg.Text)
         u.txtpass.Text = "xyz"
         u.btnReset.PerformClick()
         Assert.Equal("Contraseña Actualizada", frmprincial.lblmsg.Text)
