@@ -43,6 +43,8 @@ Public Class frmVentasFactura
             mensajeError(ex)
         End Try
 
+        _Conexion.Close()
+
     End Sub
 
 
@@ -246,7 +248,7 @@ Public Class frmVentasFactura
         Try
             Dim frm As New frmReporte(txtid.Text)
         Catch ex As Exception
-
+            mensajeError(ex)
         End Try
 
     End Sub
