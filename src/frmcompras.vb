@@ -10,6 +10,7 @@ Public Class frmcompras
     Dim _DATATABLE As DataTable
     Dim _sqlcommand As SqlCommand
     Dim _sqlreader As SqlDataReader
+    Dim _tran As SqlTransaction
     ''' <summary>
     ''' Guards cmbcond_SelectedIndexChanged. It is False while the combo is being bound and while
     ''' browsing saved invoices, so the due date is not recalculated then.
@@ -113,12 +114,13 @@ Public Class frmcompras
             End If
 
             OpenConexion()
+            _tran = _Conexion.BeginTransaction()
             ' No column list is given, so the values must follow the exact column order of
             ' COMPRAS_CAB. 'A' is the open state also listed in cmbest.
             Dim query_ins As String = "INSERT INTO COMPRAS_CAB values (@CLIENTE,@NOMBRE,NULL,SYSDATETIME(),@VENC,@COND,
                                          @USR,NULL,NULL,@TIM,@PEM,@EST,@FI,@FV
                                          ,@TOTAL,'A',0,'N','GS',@COM)"
-            _sqlcommand = New SqlCommand(query_ins, _Conexion)
+            _sqlcommand = New SqlCommand(query_ins, _Conexion, _tran)
             _sqlcommand.Parameters.AddWithValue("@CLIENTE", txtpro.Text)
             _sqlcommand.Parameters.AddWithValue("@NOMBRE", txtNom.Text)
             _sqlcommand.Parameters.AddWithValue("@VENC", txtvenc.Text)
@@ -152,7 +154,7 @@ Public Class frmcompras
                 Dim total As String = gridDet.Rows(i).Cells(4).Value
 
                 Dim query_insert_det As String = "insert into COMPRAS_DET values(@ID_FAC,@SEC,@COD,@DES,@CANT,@PRECIO,0,NULL,@TOTAL)"
-                _sqlcommand = New SqlCommand(query_insert_det, _Conexion)
+                _sqlcommand = New SqlCommand(query_insert_det, _Conexion, _tran)
                 _sqlcommand.Parameters.AddWithValue("@ID_FAC", ID_FINAL)
                 ' SEC is the zero-based row index.
                 _sqlcommand.Parameters.AddWithValue("@SEC", i.ToString)
@@ -167,11 +169,16 @@ Public Class frmcompras
 
             Next
 
+            _tran.Commit()
+            _tran = Nothing
+
             frmprincial.muestraMSG("S", "Insertado correctamente registro Nº " & ID_FINAL)
 
         Catch ex As Exception
+            If _tran IsNot Nothing AndAlso _tran.Connection IsNot Nothing Then _tran.Rollback()
             mensajeError(ex)
         End Try
+        _tran = Nothing
 
         ' Runs after success and failure alike, since it sits outside the Try.
         _Conexion.Close()
@@ -186,7 +193,7 @@ Public Class frmcompras
 
         Try
 
-            _sqlcommand = New SqlCommand(QUERY, _Conexion)
+            _sqlcommand = New SqlCommand(QUERY, _Conexion, _tran)
 
             _sqlreader = _sqlcommand.ExecuteReader
 
@@ -288,7 +295,7 @@ Public Class frmcompras
 
             OpenConexion()
 
-            _DATAADAPTER = New SqlDataAdapter("SELECT id,descrip from condiciones_pago", _Conexion)
+            _DATAADAPTER = New SqlDataAdapter("SELECT id,descrip,plazo from condiciones_pago", _Conexion)
             _DATATABLE = New DataTable
 
             _DATAADAPTER.Fill(_DATATABLE)
@@ -310,7 +317,7 @@ Public Class frmcompras
             cmbest.DisplayMember = "des"
 
             txtfc.Text = Today()
-            txtvenc.Text = Today.AddDays(cmbcond.SelectedValue - 1)
+            txtvenc.Text = Today.AddDays(DirectCast(cmbcond.SelectedItem, DataRowView)("plazo") - 1)
             txttim.Text = ""
             txtest.Text = ""
             txtpem.Text = ""
@@ -590,7 +597,7 @@ Public Class frmcompras
 
 
         Catch ex As Exception
-
+            mensajeError(ex)
         End Try
 
         _Conexion.Close()
