@@ -3,6 +3,7 @@ Public Class frmpagosEfectuado
     Private _sqlcommand As SqlCommand
     Private _sqlreader As SqlDataReader
     Private _DATATABLE As DataTable
+    Private _sqltran As SqlTransaction
     ''' <summary>
     ''' Payment-method fields are filled from the payment dialog in Medio_pago and read by insert_.
     ''' An entry left empty holds the text "NULL" until valorSQL turns it into DBNull.
@@ -115,9 +116,9 @@ Public Class frmpagosEfectuado
     End Sub
     Private Sub gridDet_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles gridDet.CellEndEdit
         If e.ColumnIndex = 5 Then ' pago
-            ' The payment may not exceed the debt. For example, with a debt of 150.000 and 200.000
-            ' entered, the cell is reset to 150.000.
-            If CDec(gridDet.Rows(e.RowIndex).Cells(4).Value) < CDec(gridDet.Rows(e.RowIndex).Cells(5).Value) Then
+            ' The payment may not exceed the debt, and one that is not a number is reset to it. For
+            ' example, with a debt of 150.000 and 200.000 entered, the cell is reset to 150.000.
+            If Not IsNumeric(gridDet.Rows(e.RowIndex).Cells(5).Value) OrElse CDec(gridDet.Rows(e.RowIndex).Cells(4).Value) < CDec(gridDet.Rows(e.RowIndex).Cells(5).Value) Then
                 gridDet.Rows(e.RowIndex).Cells(5).Value = gridDet.Rows(e.RowIndex).Cells(4).Value
             End If
             gridDet.Rows(e.RowIndex).Cells(5).Value = FormatNumber(gridDet.Rows(e.RowIndex).Cells(5).Value, 0)
@@ -245,11 +246,12 @@ Public Class frmpagosEfectuado
 
         Try
             OpenConexion()
+            _sqltran = _Conexion.BeginTransaction()
             ' Values are inserted by position, so this list must follow the column order of
             ' PAGOS_CAB.
             Dim _query_enca As String = "insert into PAGOS_CAB 
                                       values(@cliente,@nombre,SYSDATETIME(),SYSDATETIME(),NULL,@usuario,null,null,NULL,NULL,NULL,@total,'N','GS','C',@comentario) "
-            _sqlcommand = New SqlCommand(_query_enca, _Conexion)
+            _sqlcommand = New SqlCommand(_query_enca, _Conexion, _sqltran)
             ' Amounts are shown with "." as the thousands separator and are saved as whole numbers
             ' with it removed. For example, "1.500.000" is saved as 1500000.
             _sqlcommand.Parameters.AddWithValue("@total", txttotal.Text.Replace(".", ""))
@@ -266,7 +268,7 @@ Public Class frmpagosEfectuado
             For INDEX As Integer = 0 To gridDet.Rows.Count - 1
                 If gridDet.Rows(INDEX).Cells(6).Value = True Then
                     _query_det = "INSERT INTO PAGOS_DET VALUES(@secuencia,@idrec,@factura,@deuda,@pago)"
-                    _sqlcommand = New SqlCommand(_query_det, _Conexion)
+                    _sqlcommand = New SqlCommand(_query_det, _Conexion, _sqltran)
                     ' The sequence is the grid row index, so unticked rows leave gaps. Ticking
                     ' rows 0 and 2 stores 0 and 2.
                     _sqlcommand.Parameters.AddWithValue("@secuencia", INDEX)
@@ -281,7 +283,7 @@ Public Class frmpagosEfectuado
             Dim _MP As String
             _MP = "INSERT INTO PAGOS_MP 
                       VALUES (@idrec,'GS',@efectivo,@nrotarjeta,@nrovoucher,@tarjeta,@tipcheck,@emision,@vence,NULL,@cheque,@tiptarjeta,@vuelto)"
-            _sqlcommand = New SqlCommand(_MP, _Conexion)
+            _sqlcommand = New SqlCommand(_MP, _Conexion, _sqltran)
             _sqlcommand.Parameters.AddWithValue("@idrec", _IDMAX)
             _sqlcommand.Parameters.AddWithValue("@efectivo", valorSQL(EFECTIVO.Replace(".", "")))
             _sqlcommand.Parameters.AddWithValue("@nrotarjeta", valorSQL(NROTARJETAA))
@@ -297,15 +299,20 @@ Public Class frmpagosEfectuado
             _sqlcommand.Parameters.AddWithValue("@vence", VENCE.Replace("NULL", ""))
             _sqlcommand.ExecuteNonQuery()
 
+            _sqltran.Commit()
             frmprincial.muestraMSG("S", "Registro Nº " & _IDMAX & " grabado correctamente...")
             ' On success the screen is reset for the next payment. On failure the entered data
             ' stays.
             limpiar()
 
         Catch ex As Exception
+            If _sqltran IsNot Nothing AndAlso _sqltran.Connection IsNot Nothing Then
+                _sqltran.Rollback()
+            End If
             mensajeError(ex)
         End Try
         _Conexion.Close()
+        _sqltran = Nothing
     End Sub
     Private Function valorSQL(VALOR As String) As Object
         If VALOR = "NULL" Then
@@ -365,7 +372,7 @@ Public Class frmpagosEfectuado
     Private Function recuperaIDMAX(QUERY As String)
         Dim _IDMAX As String = ""
         Try
-            _sqlcommand = New SqlCommand(QUERY, _Conexion)
+            _sqlcommand = New SqlCommand(QUERY, _Conexion, _sqltran)
             _sqlcommand.Parameters.AddWithValue("@usuario", Usuario)
             _sqlreader = _sqlcommand.ExecuteReader
             If _sqlreader.Read Then

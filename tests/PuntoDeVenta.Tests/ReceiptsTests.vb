@@ -139,6 +139,8 @@ Public Class ReceiptsTests
         Tick(f.gridDet, 1)
         Given.TypeIntoCell(f.gridDet, 1, 5, "25000")
         Assert.Equal("20.000", CStr(f.gridDet.Rows(1).Cells(5).Value))
+        Given.TypeIntoCell(f.gridDet, 1, 5, "")
+        Assert.Equal("20.000", CStr(f.gridDet.Rows(1).Cells(5).Value))
         Given.TypeIntoCell(f.gridDet, 1, 5, "5000")
         Assert.Equal("15.000", f.txttotal.Text)
         f.txtcom.Text = "Pago parcial"
