@@ -14,11 +14,13 @@ Public Class frmreimpresion
     Private Sub IMPRESION_repote(caja As String)
         Try
             Cursor.Current = Cursors.WaitCursor
-            Dim ReporteF As New frmReportes_A4(caja, "CAJA")
-            ReporteF.carga_formulario()
-            ReporteF.ShowDialog()
+            Using ReporteF As New frmReportes_A4(caja, "CAJA")
+                ReporteF.carga_formulario()
+                ReporteF.ShowDialog()
+            End Using
 
         Catch ex As Exception
+            frmprincial.muestraMSG("E", "No se pudo imprimir la caja: " & ex.Message)
         End Try
         ' The cursor is reset after the Try block, so it returns to normal whether or not the
         ' report opened.
