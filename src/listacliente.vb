@@ -240,6 +240,7 @@ Public Class listacliente
                 gridDet.Columns(1).ReadOnly = True
                 gridDet.Columns(2).ReadOnly = True
                 gridDet.Columns(3).ReadOnly = True
+                gridDet.Columns(4).ReadOnly = True
 
             ElseIf _tipo = "FP" Then
                 Dim sql As String = "SELECT ID Factura,CLIENTE Cliente,NOMBRE Nombre,FECHA_CREACION Fecha,FECHA_VENCIMIENTO Vencimiento,TOTAL_FACTURA Total
@@ -281,6 +282,7 @@ Public Class listacliente
                 gridDet.Columns(1).ReadOnly = True
                 gridDet.Columns(2).ReadOnly = True
                 gridDet.Columns(3).ReadOnly = True
+                gridDet.Columns(4).ReadOnly = True
             ElseIf _tipo = "SN" Then
                 Dim sql As String = "Select  a.ID,a.NOMBRE,A.DIRECCION,A.CIUDAD FROM CLIENTES A WHERE (a.NOMBRE like '%' + @bus + '%' OR a.ID like '%' + @bus + '%') "
                 _sqlcommand = New SqlCommand(sql, _Conexion)
