@@ -172,14 +172,14 @@ Public Class frmPedidos
         TEMA()
         Try
             OpenConexion()
-            _DATAADAPTER = New SqlDataAdapter("SELECT id,descrip from condiciones_pago", _Conexion)
+            _DATAADAPTER = New SqlDataAdapter("SELECT id,descrip,plazo from condiciones_pago", _Conexion)
             _DATATABLE = New DataTable
             _DATAADAPTER.Fill(_DATATABLE)
             Me.cmbcond.DataSource = _DATATABLE
             Me.cmbcond.ValueMember = "id"
             Me.cmbcond.DisplayMember = "descrip"
             Me.txtfc.Text = Today()
-            Me.txtvenc.Text = Today().AddDays(cmbcond.SelectedValue - 1)
+            Me.txtvenc.Text = Today().AddDays(DirectCast(cmbcond.SelectedItem, DataRowView)("plazo") - 1)
             ' This is set only after cmbcond is bound, so the SelectedIndexChanged events raised
             ' while binding do not run the PLAZO query.
             _before = True
@@ -399,7 +399,7 @@ Public Class frmPedidos
         ' Setting SelectedIndex raises SelectedIndexChanged, which runs the PLAZO lookup because
         ' _before is already True.
         Me.cmbcond.SelectedIndex = 0
-        Me.txtvenc.Text = Today().AddDays(cmbcond.SelectedValue - 1)
+        Me.txtvenc.Text = Today().AddDays(DirectCast(cmbcond.SelectedItem, DataRowView)("plazo") - 1)
 
     End Sub
     ''' <summary>

@@ -24,7 +24,7 @@ Public Class frmVentasC
             TEMA()
             OpenConexion()
             '********************************CARGA DE CONDICIONES DE PAGO***********************************'
-            _DATAADAPTER = New SqlDataAdapter("SELECT id,descrip from condiciones_pago", _Conexion)
+            _DATAADAPTER = New SqlDataAdapter("SELECT id,descrip,plazo from condiciones_pago", _Conexion)
             _DATATABLE = New DataTable
             _DATAADAPTER.Fill(_DATATABLE)
             cmbcond.DataSource = _DATATABLE
@@ -54,7 +54,7 @@ Public Class frmVentasC
             _sqlreader.Close()
             '************************************************************************************************************************'
             txtfc.Text = Today() 'CARGA FECHA DE LA FACTURA
-            txtvenc.Text = Today.AddDays(cmbcond.SelectedValue - 1) 'CARGA LA FECHA DE VENCIMIENTO SEGUN CONDICION DE PAGO
+            txtvenc.Text = Today.AddDays(DirectCast(cmbcond.SelectedItem, DataRowView)("plazo") - 1) 'CARGA LA FECHA DE VENCIMIENTO SEGUN CONDICION DE PAGO
             ' Only a box opened by this user, still in state 'A', whose APERTURA equals today's
             ' date as dd-mm-yyyy text. With no row, txtcaj stays empty, which blocks cash sales.
             Dim MAXIDCAJ As String = "SELECT ID_CAJA FROM APERTURA_CAJA WHERE USR_ID = @usr AND ESTADO = 'A' and APERTURA = CONVERT(VARCHAR,SYSDATETIME(),105)"
