@@ -37,6 +37,7 @@ Public Class frmParamArt
         Dim f As New frmReportes_A4(Convert.ToString(cmbcat.SelectedValue), If(chkbajo.Checked, "INV2", "INV"))
         f.carga_formulario()
         f.ShowDialog()
+        f.Dispose()
         Cursor.Current = Cursors.Default
     End Sub
 

@@ -36,6 +36,7 @@ Public Class frmParamCliProv
             f.carga_formulario()
 
             f.ShowDialog()
+            f.Dispose()
 
         Else
 
@@ -43,6 +44,7 @@ Public Class frmParamCliProv
             f.carga_formulario()
 
             f.ShowDialog()
+            f.Dispose()
 
         End If
 
