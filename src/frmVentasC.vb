@@ -451,12 +451,13 @@ Public Class frmVentasC
         Return False
     End Function
     ''' <summary>
-    ''' Any exception here is swallowed, so a report failure shows nothing once the sale is saved.
+    ''' Any exception here is reported; the sale stays saved.
     ''' </summary>
     Private Sub IMPRESION_TICKET(ByVal FAC_ID As String)
         Try
             Dim REPORT As New frmReporte(FAC_ID)
         Catch ex As Exception
+            mensajeError(ex)
         End Try
     End Sub
     ''' <summary>

@@ -110,15 +110,16 @@ Public Class frmcaja
     End Sub
 
     ''' <summary>
-    ''' Errors while showing the report are ignored, and the register stays closed.
+    ''' Errors while showing the report are reported, and the register stays closed.
     ''' </summary>
     Private Sub IMPRESION_repote(ByVal caja As String)
         Try
-            Dim reporte As New frmReportes_A4(caja, "CAJA")
-            reporte.carga_formulario()
-            reporte.ShowDialog()
+            Using reporte As New frmReportes_A4(caja, "CAJA")
+                reporte.carga_formulario()
+                reporte.ShowDialog()
+            End Using
         Catch ex As Exception
-
+            frmprincial.muestraMSG("E", "No se pudo imprimir la caja: " & ex.Message)
         End Try
     End Sub
 
