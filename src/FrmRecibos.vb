@@ -149,7 +149,7 @@ Public Class FrmRecibos
             ' The insert is positional, so this value list must match the column order of
             ' Recibos_cab. The state is always written as 'C' and the currency as 'GS'.
             Dim query As String = "insert into Recibos_cab 
-                                      values(@CLIENTE,@NOMBRE,SYSDATETIME(),SYSDATETIME(),@CAJA,@USR,null,null,NULL,NULL,NULL,@TOTAL,'N','GS','C',@COMENTARIO) "
+                                      values(@CLIENTE,@NOMBRE,SYSDATETIME(),SYSDATETIME(),@CAJA,@USR,null,null,NULL,NULL,NULL,@TOTAL,'N','GS','C',@COMENTARIO); SELECT SCOPE_IDENTITY()"
             _SQLCOMMAND = New SqlCommand(query, _Conexion, _TRANSACCION)
             _SQLCOMMAND.Parameters.AddWithValue("@CLIENTE", txtcli.Text)
             _SQLCOMMAND.Parameters.AddWithValue("@NOMBRE", txtNom.Text)
@@ -159,12 +159,10 @@ Public Class FrmRecibos
             ' stored as "1250000".
             _SQLCOMMAND.Parameters.AddWithValue("@TOTAL", txttotal.Text.Replace(".", ""))
             _SQLCOMMAND.Parameters.AddWithValue("@COMENTARIO", txtcom.Text)
-            _SQLCOMMAND.ExecuteNonQuery()
 
-            ' The new receipt number is taken as the highest ID created by this user today. Both
-            ' the detail rows and the payment row hang off it.
-            Dim maxIDquery As String = "SELECT MAX(id) from Recibos_cab where usr_id = @USR and fecha_creacion = CONVERT (date, SYSDATETIME())"
-            Dim maxID As String = recuperaIDMAX(maxIDquery, Usuario)
+            ' The insert returns the new receipt number. Both the detail rows and the payment row
+            ' hang off it.
+            Dim maxID As String = _SQLCOMMAND.ExecuteScalar().ToString
 
             Dim query2 As String
             ' Only ticked rows are written, and each stores its own debt and the amount entered in
@@ -220,26 +218,6 @@ Public Class FrmRecibos
         _Conexion.Close()
     End Sub
 
-
-    Private Function recuperaIDMAX(ByVal QUERY As String, ByVal USR As String)
-        Dim Codigo As String = ""
-        Try
-            ' This uses the connection as the caller left it, so _Conexion must already be open.
-            _SQLCOMMAND = New SqlCommand(QUERY, _Conexion, _TRANSACCION)
-            _SQLCOMMAND.Parameters.AddWithValue("@USR", USR)
-            _sqlreader = _SQLCOMMAND.ExecuteReader()
-            ' The code returns an empty string when the query yields no row.
-            If _sqlreader.Read() Then
-                Codigo = _sqlreader.Item(0).ToString
-            End If
-            _sqlreader.Close()
-            Return Codigo
-        Catch ex As Exception
-            mensajeError(ex)
-            Return False
-        End Try
-
-    End Function
 
     Private Sub txtcli_KeyDown(sender As Object, e As KeyEventArgs) Handles txtcli.KeyDown
 

@@ -244,7 +244,7 @@ Public Class frmPedidos
             Dim TOTAL As String = Me.lblTotal.Text.Replace(".", "")
             ' This is a positional insert, so the values must follow the PEDIDO_CAB column order
             ' exactly. A new order is always saved with status 'A'.
-            Dim SQL As String = "INSERT INTO PEDIDO_CAB values (@cli,@nom, '',SYSDATETIME(),@fv,@cond,@usr,null,null,null,null,5,null, null,null,null,null,@total,'A',0,'N','GS',null)"
+            Dim SQL As String = "INSERT INTO PEDIDO_CAB values (@cli,@nom, '',SYSDATETIME(),@fv,@cond,@usr,null,null,null,null,5,null, null,null,null,null,@total,'A',0,'N','GS',null); SELECT SCOPE_IDENTITY()"
             _SQLCOMMAND = New SqlCommand(SQL, _Conexion)
             _SQLCOMMAND.Parameters.AddWithValue("@cli", Me.txtcli.Text)
             _SQLCOMMAND.Parameters.AddWithValue("@nom", Me.txtNom.Text)
@@ -252,10 +252,8 @@ Public Class frmPedidos
             _SQLCOMMAND.Parameters.AddWithValue("@cond", CONDI & "")
             _SQLCOMMAND.Parameters.AddWithValue("@usr", Usuario & "")
             _SQLCOMMAND.Parameters.AddWithValue("@total", TOTAL)
-            _SQLCOMMAND.ExecuteNonQuery()
-            ' The new header ID is taken as the highest ID created today by this user.
-            Dim query As String = "SELECT MAX(id) from PEDIDO_CAB where usr_id = @usr and fecha_creacion = CONVERT (date, SYSDATETIME()) "
-            Dim ID_fac As String = recuperaIDMAX(query, Usuario & "")
+            ' The insert returns the new header ID.
+            Dim ID_fac As String = _SQLCOMMAND.ExecuteScalar().ToString
             ' Lines are inserted on the same connection as the header, one command per grid row.
             For row = 0 To Me.gridDet.Rows.Count - 1
                 Dim cod As String = Me.gridDet.Rows(row).Cells(0).Value
@@ -298,23 +296,6 @@ Public Class frmPedidos
         Me.txtNom.Text = "SIN NOMBRE"
         Me.lblTotal.Text = "0"
     End Sub
-    Private Function recuperaIDMAX(ByVal QUERY As String, ByVal USR As String)
-        Dim varId As String = ""
-        Try
-            _SQLCOMMAND = New SqlCommand(QUERY, _Conexion)
-            _SQLCOMMAND.Parameters.AddWithValue("@usr", USR & "")
-            _sqlreader = _SQLCOMMAND.ExecuteReader
-            If _sqlreader.Read Then
-                varId = _sqlreader(0).ToString
-            End If
-            _sqlreader.Close()
-            Return varId
-        Catch ex As Exception
-            mensajeError(ex)
-        End Try
-        Return False
-
-    End Function
 
     Private Sub btnG_Click(sender As Object, e As EventArgs) Handles btnG.Click
         ' An order needs at least one line before it can be saved.

@@ -302,7 +302,7 @@ Public Class frmVentasC
             '*****************************************INSERTA LA CABECERA DE LA FACTURA****************************************************'
             Dim QUERY As String = _
                 "INSERT INTO venta_cab values (@pedido,@cli,@nom, '',SYSDATETIME(),@plazo,@cond,@usr,null,null,null," _
-                & "@serie,5,@tim, @pem,@est,@fini,@fven,@total,@estado,0,'N','GS',null)"
+                & "@serie,5,@tim, @pem,@est,@fini,@fven,@total,@estado,0,'N','GS',null); SELECT SCOPE_IDENTITY()"
             ' Values are positional, so their order must follow venta_cab's column order.
             _SQLCOMMAND = New SqlCommand(QUERY, _Conexion)
             _SQLCOMMAND.Parameters.AddWithValue("@pedido", valorSQL(FACT_PEDIDO))
@@ -319,12 +319,9 @@ Public Class frmVentasC
             _SQLCOMMAND.Parameters.AddWithValue("@fven", fecha_vence)
             _SQLCOMMAND.Parameters.AddWithValue("@total", TOTAL_FACTURA)
             _SQLCOMMAND.Parameters.AddWithValue("@estado", estado_fac)
-            _SQLCOMMAND.ExecuteNonQuery()
-            '*****************************************INSERTA EL DETALLE DE LA FACTURA****************************************************' 
-            Dim sqlIDMAX As String = "SELECT MAX(id) from venta_cab where usr_id = @usr and fecha_creacion = CONVERT (date, SYSDATETIME()) "
-            Dim IDFACMAX As String
             '*****************************************RECUPERA EL ULTIMO ID PARA PODER AGREGAR EL DETALLE****************************************************'
-            IDFACMAX = recuperaIDMAX(sqlIDMAX)
+            Dim IDFACMAX As String = _SQLCOMMAND.ExecuteScalar().ToString
+            '*****************************************INSERTA EL DETALLE DE LA FACTURA****************************************************' 
             ' @item is the zero-based grid row, so items are numbered 0, 1, 2 and so on.
             For h As Integer = 0 To gridDet.Rows.Count - 1
                 Dim CODIGOPRODUCTO As String = CType(gridDet.Rows(h).Cells(0).Value, String)
@@ -353,18 +350,16 @@ Public Class frmVentasC
             '*****************************************INSERTA LA CABECERA  Y DETALLE DEL RECIBO DE PAGO****************************************************'
             If tipo = "CON" Then
                 Dim strCAB_REC As String = "insert into Recibos_cab 
-                                      values(@cli,@nom,SYSDATETIME(),SYSDATETIME(),@caja,@usr,null,null,NULL,NULL,NULL,@total,'N','GS','C',null) "
+                                      values(@cli,@nom,SYSDATETIME(),SYSDATETIME(),@caja,@usr,null,null,NULL,NULL,NULL,@total,'N','GS','C',null); SELECT SCOPE_IDENTITY()"
                 _SQLCOMMAND = New SqlCommand(strCAB_REC, _Conexion)
                 _SQLCOMMAND.Parameters.AddWithValue("@cli", txtcli.Text)
                 _SQLCOMMAND.Parameters.AddWithValue("@nom", txtNom.Text)
                 _SQLCOMMAND.Parameters.AddWithValue("@caja", txtcaj.Text)
                 _SQLCOMMAND.Parameters.AddWithValue("@usr", USUARIO)
                 _SQLCOMMAND.Parameters.AddWithValue("@total", TOTAL_FACTURA)
-                _SQLCOMMAND.ExecuteNonQuery()
 
-                ' Same rule for the receipt: the highest receipt id of this user today.
-                Dim sqlIDMAXREC As String = "SELECT MAX(id) from Recibos_cab where usr_id = @usr and fecha_creacion = CONVERT (date, SYSDATETIME())"
-                Dim IDREC As String = recuperaIDMAX(sqlIDMAXREC)
+                ' The receipt's insert likewise returns its id.
+                Dim IDREC As String = _SQLCOMMAND.ExecuteScalar().ToString
 
                 Dim strDET_REC As String = "INSERT INTO Recibos_det VALUES(0,@rec,@fac,@total,@total)"
                 _SQLCOMMAND = New SqlCommand(strDET_REC, _Conexion)
@@ -434,22 +429,6 @@ Public Class frmVentasC
         txtNom.Text = "SIN NOMBRE"
         lblTotal.Text = "0"
     End Sub
-    Private Function recuperaIDMAX(ByVal QUERY As String)
-        Dim ID As String = ""
-        Try
-            _SQLCOMMAND = New SqlCommand(QUERY, _Conexion)
-            _SQLCOMMAND.Parameters.AddWithValue("@usr", USUARIO)
-            _sqlreader = _SQLCOMMAND.ExecuteReader
-            If _sqlreader.Read Then
-                ID = _sqlreader(0).ToString
-            End If
-            _sqlreader.Close()
-            Return ID
-        Catch ex As Exception
-            mensajeError(ex)
-        End Try
-        Return False
-    End Function
     ''' <summary>
     ''' Any exception here is reported; the sale stays saved.
     ''' </summary>

@@ -70,21 +70,12 @@ Public Class frmcaja
             ' The branch follows the button caption, which CONTROL_CAJA sets to "Cerrar Caja" when
             ' an open register exists, so both strings must stay identical.
             If btnopen.Text = "Abrir Caja" Then
-                Dim SQLCMD As String = "INSERT INTO APERTURA_CAJA VALUES(SYSDATETIME(),null,@usr,@monto,'A')"
+                Dim SQLCMD As String = "INSERT INTO APERTURA_CAJA VALUES(SYSDATETIME(),null,@usr,@monto,'A'); SELECT SCOPE_IDENTITY()"
                 _SQLCOMMAND = New SqlCommand(SQLCMD, _Conexion)
                 _SQLCOMMAND.Parameters.AddWithValue("@usr", If(Usuario, ""))
                 _SQLCOMMAND.Parameters.AddWithValue("@monto", mont)
-                _SQLCOMMAND.ExecuteNonQuery()
-                ' This reads the new register number back from the table, taking the highest ID
-                ' among this user's open rows.
-                Dim SQLC As String = "select max(ID_CAJA) FROM APERTURA_CAJA WHERE USR_ID = @usr AND APERTURA = CONVERT(VARCHAR,SYSDATETIME(),105) AND ESTADO = 'A'"
-                _SQLCOMMAND = New SqlCommand(SQLC, _Conexion)
-                _SQLCOMMAND.Parameters.AddWithValue("@usr", If(Usuario, ""))
-                _sqlreader = _SQLCOMMAND.ExecuteReader
-                If _sqlreader.Read Then
-                    txtcaj.Text = _sqlreader(0).ToString
-                End If
-                _sqlreader.Close()
+                ' The insert returns the new register number.
+                txtcaj.Text = _SQLCOMMAND.ExecuteScalar().ToString
                 frmprincial.muestraMSG("S", "Caja Abierta N° " & txtcaj.Text)
                 NRO_CAJA = txtcaj.Text
                 ' The button is disabled after opening, so a second click cannot insert another

@@ -119,7 +119,7 @@ Public Class frmcompras
             ' COMPRAS_CAB. 'A' is the open state also listed in cmbest.
             Dim query_ins As String = "INSERT INTO COMPRAS_CAB values (@CLIENTE,@NOMBRE,NULL,SYSDATETIME(),@VENC,@COND,
                                          @USR,NULL,NULL,@TIM,@PEM,@EST,@FI,@FV
-                                         ,@TOTAL,'A',0,'N','GS',@COM)"
+                                         ,@TOTAL,'A',0,'N','GS',@COM); SELECT SCOPE_IDENTITY()"
             _sqlcommand = New SqlCommand(query_ins, _Conexion, _tran)
             _sqlcommand.Parameters.AddWithValue("@CLIENTE", txtpro.Text)
             _sqlcommand.Parameters.AddWithValue("@NOMBRE", txtNom.Text)
@@ -134,13 +134,9 @@ Public Class frmcompras
             ' Group separators are stripped before saving: "1.234.567" is sent as "1234567".
             _sqlcommand.Parameters.AddWithValue("@TOTAL", txttotal.Text.Replace(".", ""))
             _sqlcommand.Parameters.AddWithValue("@COM", txtcom.Text)
-            _sqlcommand.ExecuteNonQuery()
 
-            ' The new header ID is taken as the highest ID this user created today, so the header
-            ' insert above must run before this query.
-            Dim query_getMax As String = "Select MAX(ID) from COMPRAS_CAB where usr_id = '" & Usuario & "' and FECHA_CREACION = CONVERT (date, SYSDATETIME()) "
-
-            Dim ID_FINAL As String = recuperaIDMAX(query_getMax)
+            ' The insert returns the new header ID.
+            Dim ID_FINAL As String = _sqlcommand.ExecuteScalar().ToString
 
             Dim cantidad As Integer = gridDet.Rows.Count - 1
 
@@ -184,34 +180,6 @@ Public Class frmcompras
         _Conexion.Close()
 
     End Sub
-    ''' <summary>
-    ''' Returns the first column of the first row as text, or "" when the query returns no row.
-    ''' </summary>
-    Private Function recuperaIDMAX(ByVal QUERY As String)
-
-        Dim resultado As String = ""
-
-        Try
-
-            _sqlcommand = New SqlCommand(QUERY, _Conexion, _tran)
-
-            _sqlreader = _sqlcommand.ExecuteReader
-
-            If _sqlreader.Read Then
-                resultado = _sqlreader(0).ToString
-
-
-            End If
-            ' The reader is closed before the detail inserts reuse the connection, since a
-            ' SqlConnection allows only one open reader unless MARS is enabled.
-            _sqlreader.Close()
-
-            Return resultado
-        Catch ex As Exception
-            mensajeError(ex)
-        End Try
-        Return False
-    End Function
     ''' <summary>
     ''' Only the comment and the update audit fields change. Lines, total and the other header data
     ''' stay as saved. Cancelled ("D") invoices are refused.

@@ -250,7 +250,7 @@ Public Class frmpagosEfectuado
             ' Values are inserted by position, so this list must follow the column order of
             ' PAGOS_CAB.
             Dim _query_enca As String = "insert into PAGOS_CAB 
-                                      values(@cliente,@nombre,SYSDATETIME(),SYSDATETIME(),NULL,@usuario,null,null,NULL,NULL,NULL,@total,'N','GS','C',@comentario) "
+                                      values(@cliente,@nombre,SYSDATETIME(),SYSDATETIME(),NULL,@usuario,null,null,NULL,NULL,NULL,@total,'N','GS','C',@comentario); SELECT SCOPE_IDENTITY()"
             _sqlcommand = New SqlCommand(_query_enca, _Conexion, _sqltran)
             ' Amounts are shown with "." as the thousands separator and are saved as whole numbers
             ' with it removed. For example, "1.500.000" is saved as 1500000.
@@ -259,11 +259,9 @@ Public Class frmpagosEfectuado
             _sqlcommand.Parameters.AddWithValue("@nombre", txtNom.Text)
             _sqlcommand.Parameters.AddWithValue("@usuario", Usuario)
             _sqlcommand.Parameters.AddWithValue("@comentario", txtcom.Text)
-            _sqlcommand.ExecuteNonQuery()
-            ' This recovers the new receipt's ID as the highest one created by this user today. It
-            ' must run before the detail and payment-method rows, which all reference it.
-            Dim _VAL_MAX As String = "SELECT MAX(id) from PAGOS_CAB where usr_id = @usuario and fecha_creacion = CONVERT (date, SYSDATETIME())"
-            Dim _IDMAX As String = recuperaIDMAX(_VAL_MAX)
+            ' The insert returns the new receipt's ID, which the detail and payment-method rows
+            ' all reference.
+            Dim _IDMAX As String = _sqlcommand.ExecuteScalar().ToString
             Dim _query_det As String
             For INDEX As Integer = 0 To gridDet.Rows.Count - 1
                 If gridDet.Rows(INDEX).Cells(6).Value = True Then
@@ -368,22 +366,6 @@ Public Class frmpagosEfectuado
         End Try
         _Conexion.Close()
         Return True
-    End Function
-    Private Function recuperaIDMAX(QUERY As String)
-        Dim _IDMAX As String = ""
-        Try
-            _sqlcommand = New SqlCommand(QUERY, _Conexion, _sqltran)
-            _sqlcommand.Parameters.AddWithValue("@usuario", Usuario)
-            _sqlreader = _sqlcommand.ExecuteReader
-            If _sqlreader.Read Then
-                _IDMAX = _sqlreader(0).ToString
-            End If
-            _sqlreader.Close()
-            Return _IDMAX
-        Catch ex As Exception
-            mensajeError(ex)
-        End Try
-        Return False
     End Function
     Private Sub txttotal_TextChanged(sender As Object, e As EventArgs) Handles txttotal.TextChanged
         If txttotal.Text <> "" Then
