@@ -326,7 +326,7 @@ Public Class FrmRecibos
         Catch ex As Exception
             mensajeError(ex)
         End Try
-        _sqlreader.Close()
+        If _sqlreader IsNot Nothing Then _sqlreader.Close()
         _Conexion.Close()
     End Sub
 

@@ -148,7 +148,7 @@ Public Class frmDashboard
             mensajeError(ex)
         End Try
 
-        _SQLREADER.Close()
+        If _SQLREADER IsNot Nothing Then _SQLREADER.Close()
         _Conexion.Close()
     End Sub
     Private Sub RETORNA_VALORES_EGRESOS_AHNOS()
@@ -185,7 +185,7 @@ Public Class frmDashboard
             mensajeError(ex)
         End Try
 
-        _SQLREADER.Close()
+        If _SQLREADER IsNot Nothing Then _SQLREADER.Close()
         _Conexion.Close()
     End Sub
     Private Sub RETORNA_VALORES_INGRESO_NETO()
@@ -256,7 +256,7 @@ Public Class frmDashboard
             mensajeError(ex)
         End Try
 
-        _SQLREADER.Close()
+        If _SQLREADER IsNot Nothing Then _SQLREADER.Close()
         _Conexion.Close()
     End Sub
 
@@ -286,7 +286,7 @@ Public Class frmDashboard
             mensajeError(ex)
         End Try
 
-        _SQLREADER.Close()
+        If _SQLREADER IsNot Nothing Then _SQLREADER.Close()
         _Conexion.Close()
     End Sub
 

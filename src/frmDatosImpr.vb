@@ -45,7 +45,7 @@ Public Class frmDatosImpr
             mensajeError(ex)
         End Try
 
-        _Sqlreader.Close()
+        If _Sqlreader IsNot Nothing Then _Sqlreader.Close()
         _Conexion.Close()
         Return valor
     End Function

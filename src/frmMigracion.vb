@@ -287,7 +287,7 @@ Public Class frmMigracion
         Catch ex As Exception
 
         End Try
-        _sqlreader.Close()
+        If _sqlreader IsNot Nothing Then _sqlreader.Close()
         Return "NULL"
 
     End Function
@@ -307,7 +307,7 @@ Public Class frmMigracion
         Catch ex As Exception
 
         End Try
-        _sqlreader.Close()
+        If _sqlreader IsNot Nothing Then _sqlreader.Close()
         Return "NULL"
 
     End Function
@@ -331,7 +331,7 @@ Public Class frmMigracion
         Catch ex As Exception
 
         End Try
-        _sqlreader.Close()
+        If _sqlreader IsNot Nothing Then _sqlreader.Close()
         Return "NULL"
 
     End Function

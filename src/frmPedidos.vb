@@ -85,7 +85,7 @@ Public Class frmPedidos
         End Try
         ' This runs after the Try block whether or not the lookup failed, so the reader and
         ' connection are closed on every path.
-        _sqlreader.Close()
+        If _sqlreader IsNot Nothing Then _sqlreader.Close()
         _Conexion.Close()
         Return False
     End Function

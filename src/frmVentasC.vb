@@ -72,7 +72,7 @@ Public Class frmVentasC
             mensajeError(ex)
             _Conexion.Close()
         End Try
-        _sqlreader.Close()
+        If _sqlreader IsNot Nothing Then _sqlreader.Close()
         _Conexion.Close()
     End Sub
     Private Function btnAdd_Click(sender As Object, e As EventArgs) Handles btnAdd.Click
@@ -141,7 +141,7 @@ Public Class frmVentasC
         Catch ex As Exception
             mensajeError(ex)
         End Try
-        _sqlreader.Close()
+        If _sqlreader IsNot Nothing Then _sqlreader.Close()
         _Conexion.Close()
         Return False
     End Function

@@ -777,7 +777,7 @@ Public Class frmcompras
             Catch ex As Exception
                 mensajeError(ex)
             End Try
-            _sqlreader.Close()
+            If _sqlreader IsNot Nothing Then _sqlreader.Close()
             _Conexion.Close()
         End If
         _habilita = True
