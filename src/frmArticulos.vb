@@ -371,7 +371,7 @@ Public Class frmArticulos
     Private Sub txtPC_KeyUp(sender As Object, e As KeyEventArgs) Handles txtPC.KeyUp
         'FORMATO DE COMAS
 
-        If txtPC.Text = "" Then Exit Sub
+        If Not IsNumeric(txtPC.Text) Then Exit Sub
         ' FormatNumber with 0 decimals adds group separators. Rewriting Text moves the caret to
         ' the start, so the next line puts it back at the end.
         txtPC.Text = FormatNumber(txtPC.Text, 0)
@@ -381,14 +381,14 @@ Public Class frmArticulos
     Private Sub txtPV_KeyUp(sender As Object, e As KeyEventArgs) Handles txtPV.KeyUp
         'FORMATO DE COMAS
 
-        If txtPV.Text = "" Then Exit Sub
+        If Not IsNumeric(txtPV.Text) Then Exit Sub
         txtPV.Text = FormatNumber(txtPV.Text, 0)
         txtPV.Select(txtPV.Text.Length, 0)
     End Sub
 
     Private Sub txtPC_TextChanged(sender As Object, e As EventArgs) Handles txtPC.TextChanged
         'FORMATO DE COMAS
-        If txtPC.Text = "" Then Exit Sub
+        If Not IsNumeric(txtPC.Text) Then Exit Sub
         ' Setting Text inside TextChanged raises the event again. The second pass produces the
         ' same string, so it stops there.
         Dim numero As Double = txtPC.Text
@@ -398,7 +398,7 @@ Public Class frmArticulos
 
     Private Sub txtPV_TextChanged(sender As Object, e As EventArgs) Handles txtPV.TextChanged
         'FORMATO DE COMAS
-        If txtPV.Text = "" Then Exit Sub
+        If Not IsNumeric(txtPV.Text) Then Exit Sub
         Dim numero As Double = txtPV.Text
         txtPV.Text = FormatNumber(numero, 0)
         txtPV.Select(txtPV.Text.Length, 0)
