@@ -265,7 +265,9 @@ Public Class frmArticulos
     End Sub
     Private Sub insertar()
         OpenConexion()
+        Dim tran As SqlTransaction = Nothing
         Try
+            tran = _Conexion.BeginTransaction()
             Dim loc As String = ""
 
             ' Uses ImageLocation rather than extencion. Any loaded picture path therefore produces
@@ -278,7 +280,7 @@ Public Class frmArticulos
             ' ARTICULO. ESTADO is always inserted as 'S'.
             Dim _sql As String = "INSERT INTO ARTICULO VALUES (@CODIGO,@COD_BARRA,@DESCRIP,@TIPO,
                                         @ID_CAT,@ID_UBIC,@PRECIO_COSTO,@PRECIO_VENTA,@IND_IVA,@PROVEEDOR,@ALMACEN_DEFAULT,'S',@IMG)"
-            _sqlcommand = New SqlCommand(_sql, _Conexion)
+            _sqlcommand = New SqlCommand(_sql, _Conexion, tran)
             _sqlcommand.Parameters.AddWithValue("@CODIGO", txtcod.Text)
             _sqlcommand.Parameters.AddWithValue("@COD_BARRA", txtcb.Text)
             _sqlcommand.Parameters.AddWithValue("@DESCRIP", txtdes.Text)
@@ -296,13 +298,14 @@ Public Class frmArticulos
             ' only row 0 is inserted. Its cells are warehouse, stock and minimum stock.
             If gridet.Rows.Count > 0 Then
                 _sql = "INSERT INTO ARTICULO_DETALLE VALUES (@CODIGO,@ALMACEN,@STOCK,@STOC_MINI)"
-                _sqlcommand = New SqlCommand(_sql, _Conexion)
+                _sqlcommand = New SqlCommand(_sql, _Conexion, tran)
                 _sqlcommand.Parameters.AddWithValue("@CODIGO", txtcod.Text)
                 _sqlcommand.Parameters.AddWithValue("@ALMACEN", gridet.Rows(0).Cells(0).Value.ToString())
                 _sqlcommand.Parameters.AddWithValue("@STOCK", gridet.Rows(0).Cells(1).Value.ToString().Replace(",", "."))
                 _sqlcommand.Parameters.AddWithValue("@STOC_MINI", gridet.Rows(0).Cells(2).Value.ToString().Replace(",", "."))
                 _sqlcommand.ExecuteNonQuery()
             End If
+            tran.Commit()
 
             frmprincial.muestraMSG("S", "Datos Grabados Correctamente....")
             If picIMG.ImageLocation <> "" Then
@@ -311,6 +314,7 @@ Public Class frmArticulos
             ' Clearing the form also clears the grid columns, so the next new item rebuilds them.
             limpiar()
         Catch ex As Exception
+            If tran IsNot Nothing AndAlso tran.Connection IsNot Nothing Then tran.Rollback()
             mensajeError(ex)
         End Try
         extencion = ""

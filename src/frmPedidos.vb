@@ -235,8 +235,10 @@ Public Class frmPedidos
         End Try
     End Sub
     Private Function INSERT()
+        Dim tran As SqlTransaction = Nothing
         Try
             OpenConexion()
+            tran = _Conexion.BeginTransaction()
             Dim FV As Date = CDate(Me.txtvenc.Text)
             Dim CONDI As String = Me.cmbcond.SelectedValue
             ' lblTotal holds FormatNumber output with "." as the group separator. Removing the
@@ -245,7 +247,7 @@ Public Class frmPedidos
             ' This is a positional insert, so the values must follow the PEDIDO_CAB column order
             ' exactly. A new order is always saved with status 'A'.
             Dim SQL As String = "INSERT INTO PEDIDO_CAB values (@cli,@nom, '',SYSDATETIME(),@fv,@cond,@usr,null,null,null,null,5,null, null,null,null,null,@total,'A',0,'N','GS',null); SELECT SCOPE_IDENTITY()"
-            _SQLCOMMAND = New SqlCommand(SQL, _Conexion)
+            _SQLCOMMAND = New SqlCommand(SQL, _Conexion, tran)
             _SQLCOMMAND.Parameters.AddWithValue("@cli", Me.txtcli.Text)
             _SQLCOMMAND.Parameters.AddWithValue("@nom", Me.txtNom.Text)
             _SQLCOMMAND.Parameters.AddWithValue("@fv", FV)
@@ -264,7 +266,7 @@ Public Class frmPedidos
                 Dim total_l As Double = Me.gridDet.Rows(row).Cells(7).Value
                 Dim COSTO As Double = Me.gridDet.Rows(row).Cells(8).Value
                 Dim SQL_D As String = "insert into PEDIDO_DET values(@id,@sec,@cod,@cant,@prec,@desc,@iva,@total,@costo)"
-                _SQLCOMMAND = New SqlCommand(SQL_D, _Conexion)
+                _SQLCOMMAND = New SqlCommand(SQL_D, _Conexion, tran)
                 _SQLCOMMAND.Parameters.AddWithValue("@id", ID_fac & "")
                 ' The line sequence is the grid row index, starting at 0.
                 _SQLCOMMAND.Parameters.AddWithValue("@sec", row)
@@ -278,11 +280,13 @@ Public Class frmPedidos
                 _SQLCOMMAND.Parameters.AddWithValue("@costo", COSTO)
                 _SQLCOMMAND.ExecuteNonQuery()
             Next
+            tran.Commit()
 
             MessageBox.Show("Nº de Pedido: " & ID_fac, "Mensaje de Sitema", MessageBoxButtons.OK, MessageBoxIcon.Information)
             frmprincial.muestraMSG("S", "Pedido Nº " & ID_fac & " insertado correctamente...")
             limpia()
         Catch ex As Exception
+            If tran IsNot Nothing AndAlso tran.Connection IsNot Nothing Then tran.Rollback()
             mensajeError(ex)
         End Try
         _Conexion.Close()

@@ -69,6 +69,7 @@ Public Class frmUser
         End If
     End Sub
     Private Sub insert()
+        Dim tran As SqlTransaction = Nothing
         Try
             OpenConexion()
             Dim CAMPOS As String = control_campos()
@@ -78,7 +79,8 @@ Public Class frmUser
                 ' There is no column list, so the values must match the USUARIO column order of
                 ' id, name and password. PWDENCRYPT hashes the password on the server.
                 Dim _sql As String = "INSERT INTO USUARIO VALUES(@usr,@nom,PWDENCRYPT(@pass))"
-                _sqlcommand = New SqlCommand(_sql, _Conexion)
+                tran = _Conexion.BeginTransaction()
+                _sqlcommand = New SqlCommand(_sql, _Conexion, tran)
                 _sqlcommand.Parameters.AddWithValue("@usr", txtusr.Text)
                 _sqlcommand.Parameters.AddWithValue("@nom", txtNom.Text)
                 _sqlcommand.Parameters.AddWithValue("@pass", txtpass.Text)
@@ -109,7 +111,7 @@ Public Class frmUser
                         vDelete = "N"
                     End If
                     Dim _sqlpermiso As String = "INSERT INTO PERMISOS values(@usr,@form,@desc,@ins,@upd,@del)"
-                    _sqlcommand = New SqlCommand(_sqlpermiso, _Conexion)
+                    _sqlcommand = New SqlCommand(_sqlpermiso, _Conexion, tran)
                     _sqlcommand.Parameters.AddWithValue("@usr", txtusr.Text)
                     _sqlcommand.Parameters.AddWithValue("@form", If(vform, ""))
                     _sqlcommand.Parameters.AddWithValue("@desc", If(vdesc, ""))
@@ -118,6 +120,7 @@ Public Class frmUser
                     _sqlcommand.Parameters.AddWithValue("@del", vDelete)
                     _sqlcommand.ExecuteNonQuery()
                 Next
+                tran.Commit()
                 frmprincial.muestraMSG("S", "Registro de usuario correcto " + txtusr.Text + "...")
                 ' The grid is cleared first because valores_inicial appends the twelve rows again.
                 gridDet.Rows.Clear()
@@ -126,6 +129,7 @@ Public Class frmUser
                 frmprincial.muestraMSG("E", CAMPOS)
             End If
         Catch ex As Exception
+            If tran IsNot Nothing AndAlso tran.Connection IsNot Nothing Then tran.Rollback()
             mensajeError(ex)
         End Try
         ' This is outside the Try, so the connection is closed even after an error.

@@ -243,6 +243,7 @@ Public Class frmVentasC
     ''' already written in place, skips limpia and keeps the grid loaded.
     ''' </summary>
     Private Function INSERT(tipo As String)
+        Dim tran As SqlTransaction = Nothing
         Try
             Dim imp As String = ""
             Dim id_cob As String = ""
@@ -304,7 +305,8 @@ Public Class frmVentasC
                 "INSERT INTO venta_cab values (@pedido,@cli,@nom, '',SYSDATETIME(),@plazo,@cond,@usr,null,null,null," _
                 & "@serie,5,@tim, @pem,@est,@fini,@fven,@total,@estado,0,'N','GS',null); SELECT SCOPE_IDENTITY()"
             ' Values are positional, so their order must follow venta_cab's column order.
-            _SQLCOMMAND = New SqlCommand(QUERY, _Conexion)
+            tran = _Conexion.BeginTransaction()
+            _SQLCOMMAND = New SqlCommand(QUERY, _Conexion, tran)
             _SQLCOMMAND.Parameters.AddWithValue("@pedido", valorSQL(FACT_PEDIDO))
             _SQLCOMMAND.Parameters.AddWithValue("@cli", txtcli.Text)
             _SQLCOMMAND.Parameters.AddWithValue("@nom", txtNom.Text)
@@ -333,7 +335,7 @@ Public Class frmVentasC
                 Dim costo As Double = CType(gridDet.Rows(h).Cells(8).Value, Double)
                 Dim QUERY_det As String = "insert into venta_det values(@fac,@item,@cod,@cant,@precio,@desc" _
                     & ",@iva,@total,@costo)"
-                _SQLCOMMAND = New SqlCommand(QUERY_det, _Conexion)
+                _SQLCOMMAND = New SqlCommand(QUERY_det, _Conexion, tran)
                 _SQLCOMMAND.Parameters.AddWithValue("@fac", IDFACMAX)
                 _SQLCOMMAND.Parameters.AddWithValue("@item", h)
                 _SQLCOMMAND.Parameters.AddWithValue("@cod", CODIGOPRODUCTO)
@@ -351,7 +353,7 @@ Public Class frmVentasC
             If tipo = "CON" Then
                 Dim strCAB_REC As String = "insert into Recibos_cab 
                                       values(@cli,@nom,SYSDATETIME(),SYSDATETIME(),@caja,@usr,null,null,NULL,NULL,NULL,@total,'N','GS','C',null); SELECT SCOPE_IDENTITY()"
-                _SQLCOMMAND = New SqlCommand(strCAB_REC, _Conexion)
+                _SQLCOMMAND = New SqlCommand(strCAB_REC, _Conexion, tran)
                 _SQLCOMMAND.Parameters.AddWithValue("@cli", txtcli.Text)
                 _SQLCOMMAND.Parameters.AddWithValue("@nom", txtNom.Text)
                 _SQLCOMMAND.Parameters.AddWithValue("@caja", txtcaj.Text)
@@ -362,7 +364,7 @@ Public Class frmVentasC
                 Dim IDREC As String = _SQLCOMMAND.ExecuteScalar().ToString
 
                 Dim strDET_REC As String = "INSERT INTO Recibos_det VALUES(0,@rec,@fac,@total,@total)"
-                _SQLCOMMAND = New SqlCommand(strDET_REC, _Conexion)
+                _SQLCOMMAND = New SqlCommand(strDET_REC, _Conexion, tran)
                 _SQLCOMMAND.Parameters.AddWithValue("@rec", IDREC)
                 _SQLCOMMAND.Parameters.AddWithValue("@fac", IDFACMAX)
                 _SQLCOMMAND.Parameters.AddWithValue("@total", TOTAL_FACTURA)
@@ -370,7 +372,7 @@ Public Class frmVentasC
 
                 Dim str_MP As String = "INSERT INTO Recibos_MP 
                       VALUES (@rec,'GS',@imp,@mp1,@cta1,@mp2,@cta2,@mp3,@cta3,NULL,@mp4,@cob,@ped)"
-                _SQLCOMMAND = New SqlCommand(str_MP, _Conexion)
+                _SQLCOMMAND = New SqlCommand(str_MP, _Conexion, tran)
                 _SQLCOMMAND.Parameters.AddWithValue("@rec", IDREC)
                 ' Amounts from the payment form carry dot grouping, removed here as with the
                 ' total.
@@ -388,6 +390,7 @@ Public Class frmVentasC
                 _SQLCOMMAND.Parameters.AddWithValue("@ped", valorSQL(PEDIDO.Replace(".", "")))
                 _SQLCOMMAND.ExecuteNonQuery()
             End If
+            tran.Commit()
             frmprincial.muestraMSG("S", "Registro Nº " & IDFACMAX & " insertado correctamente...")
             ' Cash sales print only when the payment form returned "S"; credit sales ask the user.
             If tipo = "CON" And IMPRIMIR = "S" Then
@@ -402,6 +405,7 @@ Public Class frmVentasC
             txtPed.Text = ""
             limpia() 'LIMPIA    
         Catch ex As Exception
+            If tran IsNot Nothing AndAlso tran.Connection IsNot Nothing Then tran.Rollback()
             mensajeError(ex)
         End Try
         _Conexion.Close()
