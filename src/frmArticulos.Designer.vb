@@ -44,7 +44,7 @@ Partial Class frmArticulos
         Me.BindingNavigatorSeparator2 = New System.Windows.Forms.ToolStripSeparator()
         Me.nvgNew = New System.Windows.Forms.ToolStripButton()
         Me.nvgList = New System.Windows.Forms.ToolStripButton()
-        Me.xxx = New System.Windows.Forms.TabControl()
+        Me.tabArticulo = New System.Windows.Forms.TabControl()
         Me.General = New System.Windows.Forms.TabPage()
         Me.lblLocation = New System.Windows.Forms.Label()
         Me.ARTICULOBindingSource = New System.Windows.Forms.BindingSource(Me.components)
@@ -112,7 +112,7 @@ Partial Class frmArticulos
         Me.Panel1.SuspendLayout()
         CType(Me.navigatorArt, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.navigatorArt.SuspendLayout()
-        Me.xxx.SuspendLayout()
+        Me.tabArticulo.SuspendLayout()
         Me.General.SuspendLayout()
         CType(Me.ARTICULOBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataSetMaetroArticulo, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -165,7 +165,7 @@ Partial Class frmArticulos
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Panel1.BackColor = System.Drawing.Color.WhiteSmoke
         Me.Panel1.Controls.Add(Me.navigatorArt)
-        Me.Panel1.Controls.Add(Me.xxx)
+        Me.Panel1.Controls.Add(Me.tabArticulo)
         Me.Panel1.Controls.Add(Me.btnG)
         Me.Panel1.Location = New System.Drawing.Point(17, 66)
         Me.Panel1.Name = "Panel1"
@@ -276,20 +276,20 @@ Partial Class frmArticulos
         Me.nvgList.Size = New System.Drawing.Size(23, 22)
         Me.nvgList.Text = "Listar"
         '
-        'xxx
+        'tabArticulo
         '
-        Me.xxx.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.tabArticulo.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.xxx.Appearance = System.Windows.Forms.TabAppearance.FlatButtons
-        Me.xxx.Controls.Add(Me.General)
-        Me.xxx.Controls.Add(Me.TabPage2)
-        Me.xxx.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.xxx.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.xxx.Location = New System.Drawing.Point(17, 36)
-        Me.xxx.Name = "xxx"
-        Me.xxx.SelectedIndex = 0
-        Me.xxx.Size = New System.Drawing.Size(749, 429)
-        Me.xxx.TabIndex = 28
+        Me.tabArticulo.Appearance = System.Windows.Forms.TabAppearance.FlatButtons
+        Me.tabArticulo.Controls.Add(Me.General)
+        Me.tabArticulo.Controls.Add(Me.TabPage2)
+        Me.tabArticulo.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tabArticulo.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.tabArticulo.Location = New System.Drawing.Point(17, 36)
+        Me.tabArticulo.Name = "tabArticulo"
+        Me.tabArticulo.SelectedIndex = 0
+        Me.tabArticulo.Size = New System.Drawing.Size(749, 429)
+        Me.tabArticulo.TabIndex = 28
         '
         'General
         '
@@ -1091,7 +1091,7 @@ Partial Class frmArticulos
         CType(Me.navigatorArt, System.ComponentModel.ISupportInitialize).EndInit()
         Me.navigatorArt.ResumeLayout(False)
         Me.navigatorArt.PerformLayout()
-        Me.xxx.ResumeLayout(False)
+        Me.tabArticulo.ResumeLayout(False)
         Me.General.ResumeLayout(False)
         Me.General.PerformLayout()
         CType(Me.ARTICULOBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
@@ -1122,7 +1122,7 @@ Partial Class frmArticulos
     Friend WithEvents BunifuSeparator1 As ns1.BunifuSeparator
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
-    Friend WithEvents xxx As System.Windows.Forms.TabControl
+    Friend WithEvents tabArticulo As System.Windows.Forms.TabControl
     Friend WithEvents General As System.Windows.Forms.TabPage
     Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
     Friend WithEvents navigatorArt As System.Windows.Forms.BindingNavigator

@@ -294,8 +294,8 @@ Public Class frmArticulos
             _sqlcommand.Parameters.AddWithValue("@ALMACEN_DEFAULT", cmbal.SelectedValue.ToString())
             _sqlcommand.Parameters.AddWithValue("@IMG", loc)
             _sqlcommand.ExecuteNonQuery()
-            ' In create mode the grid holds the single row built in xxx_SelectedIndexChanged, and
-            ' only row 0 is inserted. Its cells are warehouse, stock and minimum stock.
+            ' In create mode the grid holds the single row built in tabArticulo_SelectedIndexChanged,
+            ' and only row 0 is inserted. Its cells are warehouse, stock and minimum stock.
             If gridet.Rows.Count > 0 Then
                 _sql = "INSERT INTO ARTICULO_DETALLE VALUES (@CODIGO,@ALMACEN,@STOCK,@STOC_MINI)"
                 _sqlcommand = New SqlCommand(_sql, _Conexion, tran)
@@ -465,11 +465,11 @@ Public Class frmArticulos
     End Sub
 
 
-    Private Sub xxx_SelectedIndexChanged(sender As Object, e As EventArgs) Handles xxx.SelectedIndexChanged
+    Private Sub tabArticulo_SelectedIndexChanged(sender As Object, e As EventArgs) Handles tabArticulo.SelectedIndexChanged
 
         ' Builds the grid only in create mode and only while it has no rows, so returning to the
         ' tab does not add another row.
-        If xxx.SelectedIndex = 1 And btnG.Text = "Crear" And gridet.Rows.Count = 0 Then
+        If tabArticulo.SelectedIndex = 1 And btnG.Text = "Crear" And gridet.Rows.Count = 0 Then
             Dim dgtxt1 As New DataGridViewTextBoxColumn()
             dgtxt1.HeaderText = "Almacen"
             dgtxt1.Name = "Almacen"

@@ -56,7 +56,7 @@ Partial Public Class Given
         f.cmbIVA.Text = "10"
         f.txtPC.Text = cost.ToString()
         f.txtPV.Text = price.ToString()
-        f.xxx.SelectedIndex = 1 ' the inventory tab builds the stock row for cmbal's warehouse
+        f.tabArticulo.SelectedIndex = 1 ' the inventory tab builds the stock row for cmbal's warehouse
         TypeIntoCell(f.gridet, 0, 0, warehouseId.ToString()) ' under Mono that cell opens for editing empty
         TypeIntoCell(f.gridet, 0, 1, stock.ToString())
         TypeIntoCell(f.gridet, 0, 2, minimum.ToString())

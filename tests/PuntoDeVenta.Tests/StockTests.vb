@@ -18,7 +18,7 @@ Public Class StockTests
         f.cmbIVA.Text = "5"
         f.txtPC.Text = "1250000"
         f.txtPV.Text = "1500000"
-        f.xxx.SelectedIndex = 1
+        f.tabArticulo.SelectedIndex = 1
         Given.TypeIntoCell(f.gridet, 0, 0, wh.ToString())
         Given.TypeIntoCell(f.gridet, 0, 1, "12")
         Given.TypeIntoCell(f.gridet, 0, 2, "3")
