@@ -320,7 +320,7 @@ Public Class FrmRecibos
             _sqlreader = _SQLCOMMAND.ExecuteReader()
             If _sqlreader.Read() Then
                 txtcaj.Text = _sqlreader.Item(0).ToString
-                btncaj.BackColor = Color.FromArgb(CType(CType(99, Byte), Integer), CType(CType(69, Byte), Integer), CType(CType(155, Byte), Integer))
+                btncaj.BackColor = Color.FromArgb(99, 69, 155)
             End If
             txtcli.Focus()
         Catch ex As Exception
@@ -402,7 +402,7 @@ Public Class FrmRecibos
         ' to show it.
         If CAJ.NRO_CAJA <> "" Then
             txtcaj.Text = CAJ.NRO_CAJA
-            btncaj.BackColor = Color.FromArgb(CType(CType(99, Byte), Integer), CType(CType(69, Byte), Integer), CType(CType(155, Byte), Integer))
+            btncaj.BackColor = Color.FromArgb(99, 69, 155)
         Else
             txtcaj.Text = CAJ.NRO_CAJA
             btncaj.BackColor = Color.Firebrick

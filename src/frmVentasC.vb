@@ -64,7 +64,7 @@ Public Class frmVentasC
             If _sqlreader.Read Then
                 txtcaj.Text = _sqlreader(0).ToString
                 ' This colour marks an open box; Firebrick marks none.
-                btncaj.BackColor = Color.FromArgb(CType(CType(99, Byte), Integer), CType(CType(69, Byte), Integer), CType(CType(155, Byte), Integer))
+                btncaj.BackColor = Color.FromArgb(99, 69, 155)
             End If
             _before = True 'Si ya terminó de carga seteala en true
             txtcod.Focus()
@@ -503,7 +503,7 @@ Public Class frmVentasC
         ' dd-MM-yyyy. Otherwise the box is cleared and shown red, which blocks cash sales.
         If rep.NRO_CAJA <> "" And rep.fechaCaj = Date.Now.ToString("dd-MM-yyyy") Then
             txtcaj.Text = rep.NRO_CAJA
-            btncaj.BackColor = Color.FromArgb(CType(CType(99, Byte), Integer), CType(CType(69, Byte), Integer), CType(CType(155, Byte), Integer))
+            btncaj.BackColor = Color.FromArgb(99, 69, 155)
         Else
             txtcaj.Text = ""
             btncaj.BackColor = Color.Firebrick
