@@ -122,32 +122,32 @@ Public Class frmListaReport
             'OSCURO
 
             Me.panelV.GradientBottomLeft = System.Drawing.Color.Black
-            Me.panelV.GradientBottomRight = System.Drawing.Color.FromArgb(64, 64, 64)
-            Me.panelV.GradientTopLeft = System.Drawing.Color.FromArgb(64, 64, 64)
+            Me.panelV.GradientBottomRight = OSCURO
+            Me.panelV.GradientTopLeft = OSCURO
             Me.panelV.GradientTopRight = System.Drawing.Color.Gray
             Me.panelI.GradientBottomLeft = System.Drawing.Color.Black
-            Me.panelI.GradientBottomRight = System.Drawing.Color.FromArgb(64, 64, 64)
-            Me.panelI.GradientTopLeft = System.Drawing.Color.FromArgb(64, 64, 64)
+            Me.panelI.GradientBottomRight = OSCURO
+            Me.panelI.GradientTopLeft = OSCURO
             Me.panelI.GradientTopRight = System.Drawing.Color.Gray
 
             btnTimE.FlatAppearance.MouseDownBackColor = Color.Gray
-            btnTimE.FlatAppearance.MouseOverBackColor = Color.FromArgb(64, 64, 64)
+            btnTimE.FlatAppearance.MouseOverBackColor = OSCURO
             Button1.FlatAppearance.MouseDownBackColor = Color.Gray
-            Button1.FlatAppearance.MouseOverBackColor = Color.FromArgb(64, 64, 64)
+            Button1.FlatAppearance.MouseOverBackColor = OSCURO
             btnResum.FlatAppearance.MouseDownBackColor = Color.Gray
-            btnResum.FlatAppearance.MouseOverBackColor = Color.FromArgb(64, 64, 64)
+            btnResum.FlatAppearance.MouseOverBackColor = OSCURO
             Button3.FlatAppearance.MouseDownBackColor = Color.Gray
-            Button3.FlatAppearance.MouseOverBackColor = Color.FromArgb(64, 64, 64)
+            Button3.FlatAppearance.MouseOverBackColor = OSCURO
             Button2.FlatAppearance.MouseDownBackColor = Color.Gray
-            Button2.FlatAppearance.MouseOverBackColor = Color.FromArgb(64, 64, 64)
+            Button2.FlatAppearance.MouseOverBackColor = OSCURO
             btnVP.FlatAppearance.MouseDownBackColor = Color.Gray
-            btnVP.FlatAppearance.MouseOverBackColor = Color.FromArgb(64, 64, 64)
+            btnVP.FlatAppearance.MouseOverBackColor = OSCURO
             btnCP.FlatAppearance.MouseDownBackColor = Color.Gray
-            btnCP.FlatAppearance.MouseOverBackColor = Color.FromArgb(64, 64, 64)
+            btnCP.FlatAppearance.MouseOverBackColor = OSCURO
             Button4.FlatAppearance.MouseDownBackColor = Color.Gray
-            Button4.FlatAppearance.MouseOverBackColor = Color.FromArgb(64, 64, 64)
+            Button4.FlatAppearance.MouseOverBackColor = OSCURO
             btnAV.FlatAppearance.MouseDownBackColor = Color.Gray
-            btnAV.FlatAppearance.MouseOverBackColor = Color.FromArgb(64, 64, 64)
+            btnAV.FlatAppearance.MouseOverBackColor = OSCURO
 
         End If
 

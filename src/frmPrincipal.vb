@@ -470,35 +470,35 @@ Public Class frmPrincipal
             Button18.BackColor = Color.FromArgb(99, 29, 155)
         ElseIf My.Settings.tema = "OSCURO" Then
 
-            panelfondo.BackColor = Color.FromArgb(64, 64, 64)
-            panelInterno.BackColor = Color.FromArgb(64, 64, 64)
-            panelInterno.GradientBottomLeft = Color.FromArgb(64, 64, 64)
-            panelInterno.GradientBottomRight = Color.FromArgb(64, 64, 64)
-            panelInterno.GradientTopLeft = Color.FromArgb(64, 64, 64)
-            panelInterno.GradientTopRight = Color.FromArgb(64, 64, 64)
+            panelfondo.BackColor = OSCURO
+            panelInterno.BackColor = OSCURO
+            panelInterno.GradientBottomLeft = OSCURO
+            panelInterno.GradientBottomRight = OSCURO
+            panelInterno.GradientTopLeft = OSCURO
+            panelInterno.GradientTopRight = OSCURO
 
 
-            btndasb.BackColor = Color.FromArgb(64, 64, 64)
-            btnven.BackColor = Color.FromArgb(64, 64, 64)
-            btnCom.BackColor = Color.FromArgb(64, 64, 64)
-            btnSN.BackColor = Color.FromArgb(64, 64, 64)
-            btnpag.BackColor = Color.FromArgb(64, 64, 64)
-            btnInv.BackColor = Color.FromArgb(64, 64, 64)
-            btnrep.BackColor = Color.FromArgb(64, 64, 64)
-            btnAdm.BackColor = Color.FromArgb(64, 64, 64)
-            panelVen.BackColor = Color.FromArgb(64, 64, 64)
-            Button3.BackColor = Color.FromArgb(64, 64, 64)
-            Button4.BackColor = Color.FromArgb(64, 64, 64)
-            Button16.BackColor = Color.FromArgb(64, 64, 64)
-            panelCom.BackColor = Color.FromArgb(64, 64, 64)
-            Button7.BackColor = Color.FromArgb(64, 64, 64)
-            panelPag.BackColor = Color.FromArgb(64, 64, 64)
-            Button11.BackColor = Color.FromArgb(64, 64, 64)
-            Button10.BackColor = Color.FromArgb(64, 64, 64)
-            Button1.BackColor = Color.FromArgb(64, 64, 64)
-            panelInv.BackColor = Color.FromArgb(64, 64, 64)
-            Button19.BackColor = Color.FromArgb(64, 64, 64)
-            Button18.BackColor = Color.FromArgb(64, 64, 64)
+            btndasb.BackColor = OSCURO
+            btnven.BackColor = OSCURO
+            btnCom.BackColor = OSCURO
+            btnSN.BackColor = OSCURO
+            btnpag.BackColor = OSCURO
+            btnInv.BackColor = OSCURO
+            btnrep.BackColor = OSCURO
+            btnAdm.BackColor = OSCURO
+            panelVen.BackColor = OSCURO
+            Button3.BackColor = OSCURO
+            Button4.BackColor = OSCURO
+            Button16.BackColor = OSCURO
+            panelCom.BackColor = OSCURO
+            Button7.BackColor = OSCURO
+            panelPag.BackColor = OSCURO
+            Button11.BackColor = OSCURO
+            Button10.BackColor = OSCURO
+            Button1.BackColor = OSCURO
+            panelInv.BackColor = OSCURO
+            Button19.BackColor = OSCURO
+            Button18.BackColor = OSCURO
         Else
 
 

@@ -194,39 +194,39 @@ Module mdlGral
             'reportes:
             frmprincial.Button18.BackColor = Color.FromArgb(99, 29, 155)
         ElseIf My.Settings.tema = "OSCURO" Then
-            frmprincial.panelfondo.BackColor = Color.FromArgb(64, 64, 64)
-            frmprincial.panelInterno.BackColor = Color.FromArgb(64, 64, 64)
-            frmprincial.panelInterno.GradientBottomLeft = Color.FromArgb(64, 64, 64)
-            frmprincial.panelInterno.GradientBottomRight = Color.FromArgb(64, 64, 64)
-            frmprincial.panelInterno.GradientTopLeft = Color.FromArgb(64, 64, 64)
-            frmprincial.panelInterno.GradientTopRight = Color.FromArgb(64, 64, 64)
-            frmprincial.btndasb.BackColor = Color.FromArgb(64, 64, 64)
-            frmprincial.btnven.BackColor = Color.FromArgb(64, 64, 64)
-            frmprincial.btnCom.BackColor = Color.FromArgb(64, 64, 64)
-            frmprincial.btnSN.BackColor = Color.FromArgb(64, 64, 64)
-            frmprincial.btnpag.BackColor = Color.FromArgb(64, 64, 64)
-            frmprincial.btnInv.BackColor = Color.FromArgb(64, 64, 64)
-            frmprincial.btnrep.BackColor = Color.FromArgb(64, 64, 64)
-            frmprincial.btnAdm.BackColor = Color.FromArgb(64, 64, 64)
+            frmprincial.panelfondo.BackColor = OSCURO
+            frmprincial.panelInterno.BackColor = OSCURO
+            frmprincial.panelInterno.GradientBottomLeft = OSCURO
+            frmprincial.panelInterno.GradientBottomRight = OSCURO
+            frmprincial.panelInterno.GradientTopLeft = OSCURO
+            frmprincial.panelInterno.GradientTopRight = OSCURO
+            frmprincial.btndasb.BackColor = OSCURO
+            frmprincial.btnven.BackColor = OSCURO
+            frmprincial.btnCom.BackColor = OSCURO
+            frmprincial.btnSN.BackColor = OSCURO
+            frmprincial.btnpag.BackColor = OSCURO
+            frmprincial.btnInv.BackColor = OSCURO
+            frmprincial.btnrep.BackColor = OSCURO
+            frmprincial.btnAdm.BackColor = OSCURO
 
-            frmprincial.panelVen.BackColor = Color.FromArgb(64, 64, 64)
-            frmprincial.Button3.BackColor = Color.FromArgb(64, 64, 64) 'FATURA VENTA
-            frmprincial.Button4.BackColor = Color.FromArgb(64, 64, 64) 'FORMA VENTA/PEDIDO
-            frmprincial.Button16.BackColor = Color.FromArgb(64, 64, 64) 'clientes
+            frmprincial.panelVen.BackColor = OSCURO
+            frmprincial.Button3.BackColor = OSCURO 'FATURA VENTA
+            frmprincial.Button4.BackColor = OSCURO 'FORMA VENTA/PEDIDO
+            frmprincial.Button16.BackColor = OSCURO 'clientes
 
-            frmprincial.panelCom.BackColor = Color.FromArgb(64, 64, 64)
-            frmprincial.Button7.BackColor = Color.FromArgb(64, 64, 64) 'factura de compras
-            frmprincial.panelPag.BackColor = Color.FromArgb(64, 64, 64)
-            frmprincial.Button11.BackColor = Color.FromArgb(64, 64, 64) 'factura de pagos
-            frmprincial.Button10.BackColor = Color.FromArgb(64, 64, 64) 'factura de pagos
+            frmprincial.panelCom.BackColor = OSCURO
+            frmprincial.Button7.BackColor = OSCURO 'factura de compras
+            frmprincial.panelPag.BackColor = OSCURO
+            frmprincial.Button11.BackColor = OSCURO 'factura de pagos
+            frmprincial.Button10.BackColor = OSCURO 'factura de pagos
 
-            frmprincial.Button1.BackColor = Color.FromArgb(64, 64, 64) 'proveedores
+            frmprincial.Button1.BackColor = OSCURO 'proveedores
 
-            frmprincial.panelInv.BackColor = Color.FromArgb(64, 64, 64)
-            frmprincial.Button19.BackColor = Color.FromArgb(64, 64, 64) 'inventarios
+            frmprincial.panelInv.BackColor = OSCURO
+            frmprincial.Button19.BackColor = OSCURO 'inventarios
 
             'reportes:
-            frmprincial.Button18.BackColor = Color.FromArgb(64, 64, 64)
+            frmprincial.Button18.BackColor = OSCURO
 
         Else
             frmprincial.panelfondo.BackColor = BLUE_MENU
