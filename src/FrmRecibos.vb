@@ -18,7 +18,6 @@ Public Class FrmRecibos
     Dim _SQLCOMMAND As SqlCommand
     Dim _DATATABLE As DataTable
     Dim _DATAADAPTER As SqlDataAdapter
-    Dim _TRANSACCION As SqlTransaction
 
     Private Sub btnG_Click(sender As Object, e As EventArgs) Handles btnG.Click
         ' The button text doubles as the mode flag. "Pagar" means a new receipt is being entered,
@@ -143,14 +142,15 @@ Public Class FrmRecibos
 
 
     Private Sub insert_()
+        Dim tran As SqlTransaction = Nothing
         Try
             OpenConexion()
-            _TRANSACCION = _Conexion.BeginTransaction()
+            tran = _Conexion.BeginTransaction()
             ' The insert is positional, so this value list must match the column order of
             ' Recibos_cab. The state is always written as 'C' and the currency as 'GS'.
             Dim query As String = "insert into Recibos_cab 
                                       values(@CLIENTE,@NOMBRE,SYSDATETIME(),SYSDATETIME(),@CAJA,@USR,null,null,NULL,NULL,NULL,@TOTAL,'N','GS','C',@COMENTARIO); SELECT SCOPE_IDENTITY()"
-            _SQLCOMMAND = New SqlCommand(query, _Conexion, _TRANSACCION)
+            _SQLCOMMAND = New SqlCommand(query, _Conexion, tran)
             _SQLCOMMAND.Parameters.AddWithValue("@CLIENTE", txtcli.Text)
             _SQLCOMMAND.Parameters.AddWithValue("@NOMBRE", txtNom.Text)
             _SQLCOMMAND.Parameters.AddWithValue("@CAJA", txtcaj.Text)
@@ -170,7 +170,7 @@ Public Class FrmRecibos
             For filas = 0 To gridDet.Rows.Count - 1
                 If gridDet.Rows(filas).Cells(6).Value = True Then
                     query = "INSERT INTO Recibos_det VALUES(@SECUENCIA,@ID_REC,@FACTURA,@DEUDA,@PAGO)"
-                    _SQLCOMMAND = New SqlCommand(query, _Conexion, _TRANSACCION)
+                    _SQLCOMMAND = New SqlCommand(query, _Conexion, tran)
                     ' The sequence is the grid row index, so gaps appear when rows are skipped.
                     ' With rows 0 and 2 ticked, the stored sequences are 0 and 2.
                     _SQLCOMMAND.Parameters.AddWithValue("@SECUENCIA", filas)
@@ -185,7 +185,7 @@ Public Class FrmRecibos
             ' This insert is also positional.
             query2 = "INSERT INTO Recibos_MP 
                       VALUES (@ID_REC,'GS',@EFECTIVO,@NROTARJETA,@NROVOUCHER,@TARJETA,@TIPCHECK,@EMISION,@VENCE,NULL,@CHEQUE,@TIPTARJETA,@VUELTO)"
-            _SQLCOMMAND = New SqlCommand(query2, _Conexion, _TRANSACCION)
+            _SQLCOMMAND = New SqlCommand(query2, _Conexion, tran)
             _SQLCOMMAND.Parameters.AddWithValue("@ID_REC", maxID)
             _SQLCOMMAND.Parameters.AddWithValue("@EFECTIVO", valorSQL(EFECTIVO.Replace(".", "")))
             _SQLCOMMAND.Parameters.AddWithValue("@NROTARJETA", valorSQL(NROTARJETAA))
@@ -199,20 +199,13 @@ Public Class FrmRecibos
             _SQLCOMMAND.Parameters.AddWithValue("@TIPTARJETA", valorSQL(TIPTARJETA))
             _SQLCOMMAND.Parameters.AddWithValue("@VUELTO", valorSQL(vuelto.Replace(".", "")))
             _SQLCOMMAND.ExecuteNonQuery()
-            _TRANSACCION.Commit()
-            _TRANSACCION = Nothing
+            tran.Commit()
 
             frmprincial.muestraMSG("S", "Registro Nº " & maxID & " grabado correctamente...")
             ' limpiar also looks up the open register again.
             limpiar()
         Catch ex As Exception
-            If _TRANSACCION IsNot Nothing Then
-                Try
-                    _TRANSACCION.Rollback()
-                Catch
-                End Try
-                _TRANSACCION = Nothing
-            End If
+            If tran IsNot Nothing AndAlso tran.Connection IsNot Nothing Then tran.Rollback()
             mensajeError(ex)
         End Try
         _Conexion.Close()

@@ -217,7 +217,7 @@ Public Class frmEnt_Articulos
 
     End Sub
     Private Sub INSERT()
-        Dim _tran As SqlTransaction = Nothing
+        Dim tran As SqlTransaction = Nothing
         Try
             Dim _sgte As String
 
@@ -231,14 +231,14 @@ Public Class frmEnt_Articulos
 
 
             OpenConexion()
-            _tran = _Conexion.BeginTransaction()
+            tran = _Conexion.BeginTransaction()
             ' The values are positional, so their order must match the column order of
             ' ENTRADA_CAB; the new receipt always starts in state 'A'.
             Dim sql As String = "INSERT INTO ENTRADA_CAB values (SYSDATETIME(),@ref,@usr,NULL,NULL," & _
             "@almacen,@comentario,'A','N',@total); SELECT SCOPE_IDENTITY()"
 
 
-            _sqlcommand = New SqlCommand(sql, _Conexion, _tran)
+            _sqlcommand = New SqlCommand(sql, _Conexion, tran)
             _sqlcommand.Parameters.AddWithValue("@ref", txtRF.Text)
             _sqlcommand.Parameters.AddWithValue("@usr", Usuario)
             _sqlcommand.Parameters.AddWithValue("@almacen", cmbA.SelectedValue.ToString)
@@ -261,7 +261,7 @@ Public Class frmEnt_Articulos
                     c3 = Me.gridDet.Rows(i).Cells(4).Value
                     c4 = Me.gridDet.Rows(i).Cells(5).Value
                     Dim sql3 As String = "insert into ENTRADA_DET values(@id,@sec,@codigo,@descrip,@cantidad,@costo,@total)"
-                    _sqlcommand = New SqlCommand(sql3, _Conexion, _tran)
+                    _sqlcommand = New SqlCommand(sql3, _Conexion, tran)
                     _sqlcommand.Parameters.AddWithValue("@id", _id)
                     ' The sequence is the grid row index; rows with an empty code are skipped, so
                     ' the numbers can have gaps.
@@ -276,14 +276,14 @@ Public Class frmEnt_Articulos
                     _sqlcommand.ExecuteNonQuery()
                 End If
             Next
-            _tran.Commit()
+            tran.Commit()
             ' This runs on the connection that is still open from the insert, before it is closed.
             UPDATE_STOCK_MIN()
 
             frmprincial.muestraMSG("S", "Insertado correctamente registro Nº " & _id)
 
         Catch ex As Exception
-            If _tran IsNot Nothing AndAlso _tran.Connection IsNot Nothing Then _tran.Rollback()
+            If tran IsNot Nothing AndAlso tran.Connection IsNot Nothing Then tran.Rollback()
             mensajeError(ex)
         End Try
         _Conexion.Close()

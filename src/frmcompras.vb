@@ -10,7 +10,6 @@ Public Class frmcompras
     Dim _DATATABLE As DataTable
     Dim _sqlcommand As SqlCommand
     Dim _sqlreader As SqlDataReader
-    Dim _tran As SqlTransaction
     ''' <summary>
     ''' Guards cmbcond_SelectedIndexChanged. It is False while the combo is being bound and while
     ''' browsing saved invoices, so the due date is not recalculated then.
@@ -104,7 +103,7 @@ Public Class frmcompras
         Return True
     End Function
     Private Sub INSERT()
-
+        Dim tran As SqlTransaction = Nothing
         Try
 
             ' The trailing entry row is removed first so it is not saved as a detail line.
@@ -114,13 +113,13 @@ Public Class frmcompras
             End If
 
             OpenConexion()
-            _tran = _Conexion.BeginTransaction()
+            tran = _Conexion.BeginTransaction()
             ' No column list is given, so the values must follow the exact column order of
             ' COMPRAS_CAB. 'A' is the open state also listed in cmbest.
             Dim query_ins As String = "INSERT INTO COMPRAS_CAB values (@CLIENTE,@NOMBRE,NULL,SYSDATETIME(),@VENC,@COND,
                                          @USR,NULL,NULL,@TIM,@PEM,@EST,@FI,@FV
                                          ,@TOTAL,'A',0,'N','GS',@COM); SELECT SCOPE_IDENTITY()"
-            _sqlcommand = New SqlCommand(query_ins, _Conexion, _tran)
+            _sqlcommand = New SqlCommand(query_ins, _Conexion, tran)
             _sqlcommand.Parameters.AddWithValue("@CLIENTE", txtpro.Text)
             _sqlcommand.Parameters.AddWithValue("@NOMBRE", txtNom.Text)
             _sqlcommand.Parameters.AddWithValue("@VENC", txtvenc.Text)
@@ -150,7 +149,7 @@ Public Class frmcompras
                 Dim total As String = gridDet.Rows(i).Cells(4).Value
 
                 Dim query_insert_det As String = "insert into COMPRAS_DET values(@ID_FAC,@SEC,@COD,@DES,@CANT,@PRECIO,0,NULL,@TOTAL)"
-                _sqlcommand = New SqlCommand(query_insert_det, _Conexion, _tran)
+                _sqlcommand = New SqlCommand(query_insert_det, _Conexion, tran)
                 _sqlcommand.Parameters.AddWithValue("@ID_FAC", ID_FINAL)
                 ' SEC is the zero-based row index.
                 _sqlcommand.Parameters.AddWithValue("@SEC", i.ToString)
@@ -165,16 +164,14 @@ Public Class frmcompras
 
             Next
 
-            _tran.Commit()
-            _tran = Nothing
+            tran.Commit()
 
             frmprincial.muestraMSG("S", "Insertado correctamente registro Nº " & ID_FINAL)
 
         Catch ex As Exception
-            If _tran IsNot Nothing AndAlso _tran.Connection IsNot Nothing Then _tran.Rollback()
+            If tran IsNot Nothing AndAlso tran.Connection IsNot Nothing Then tran.Rollback()
             mensajeError(ex)
         End Try
-        _tran = Nothing
 
         ' Runs after success and failure alike, since it sits outside the Try.
         _Conexion.Close()

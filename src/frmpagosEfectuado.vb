@@ -3,7 +3,6 @@ Public Class frmpagosEfectuado
     Private _sqlcommand As SqlCommand
     Private _sqlreader As SqlDataReader
     Private _DATATABLE As DataTable
-    Private _sqltran As SqlTransaction
     ''' <summary>
     ''' Payment-method fields are filled from the payment dialog in Medio_pago and read by insert_.
     ''' An entry left empty holds the text "NULL" until valorSQL turns it into DBNull.
@@ -243,15 +242,15 @@ Public Class frmpagosEfectuado
 
     End Sub
     Private Sub insert_()
-
+        Dim tran As SqlTransaction = Nothing
         Try
             OpenConexion()
-            _sqltran = _Conexion.BeginTransaction()
+            tran = _Conexion.BeginTransaction()
             ' Values are inserted by position, so this list must follow the column order of
             ' PAGOS_CAB.
             Dim _query_enca As String = "insert into PAGOS_CAB 
                                       values(@cliente,@nombre,SYSDATETIME(),SYSDATETIME(),NULL,@usuario,null,null,NULL,NULL,NULL,@total,'N','GS','C',@comentario); SELECT SCOPE_IDENTITY()"
-            _sqlcommand = New SqlCommand(_query_enca, _Conexion, _sqltran)
+            _sqlcommand = New SqlCommand(_query_enca, _Conexion, tran)
             ' Amounts are shown with "." as the thousands separator and are saved as whole numbers
             ' with it removed. For example, "1.500.000" is saved as 1500000.
             _sqlcommand.Parameters.AddWithValue("@total", txttotal.Text.Replace(".", ""))
@@ -266,7 +265,7 @@ Public Class frmpagosEfectuado
             For INDEX As Integer = 0 To gridDet.Rows.Count - 1
                 If gridDet.Rows(INDEX).Cells(6).Value = True Then
                     _query_det = "INSERT INTO PAGOS_DET VALUES(@secuencia,@idrec,@factura,@deuda,@pago)"
-                    _sqlcommand = New SqlCommand(_query_det, _Conexion, _sqltran)
+                    _sqlcommand = New SqlCommand(_query_det, _Conexion, tran)
                     ' The sequence is the grid row index, so unticked rows leave gaps. Ticking
                     ' rows 0 and 2 stores 0 and 2.
                     _sqlcommand.Parameters.AddWithValue("@secuencia", INDEX)
@@ -281,7 +280,7 @@ Public Class frmpagosEfectuado
             Dim _MP As String
             _MP = "INSERT INTO PAGOS_MP 
                       VALUES (@idrec,'GS',@efectivo,@nrotarjeta,@nrovoucher,@tarjeta,@tipcheck,@emision,@vence,NULL,@cheque,@tiptarjeta,@vuelto)"
-            _sqlcommand = New SqlCommand(_MP, _Conexion, _sqltran)
+            _sqlcommand = New SqlCommand(_MP, _Conexion, tran)
             _sqlcommand.Parameters.AddWithValue("@idrec", _IDMAX)
             _sqlcommand.Parameters.AddWithValue("@efectivo", valorSQL(EFECTIVO.Replace(".", "")))
             _sqlcommand.Parameters.AddWithValue("@nrotarjeta", valorSQL(NROTARJETAA))
@@ -297,20 +296,17 @@ Public Class frmpagosEfectuado
             _sqlcommand.Parameters.AddWithValue("@vence", VENCE.Replace("NULL", ""))
             _sqlcommand.ExecuteNonQuery()
 
-            _sqltran.Commit()
+            tran.Commit()
             frmprincial.muestraMSG("S", "Registro Nº " & _IDMAX & " grabado correctamente...")
             ' On success the screen is reset for the next payment. On failure the entered data
             ' stays.
             limpiar()
 
         Catch ex As Exception
-            If _sqltran IsNot Nothing AndAlso _sqltran.Connection IsNot Nothing Then
-                _sqltran.Rollback()
-            End If
+            If tran IsNot Nothing AndAlso tran.Connection IsNot Nothing Then tran.Rollback()
             mensajeError(ex)
         End Try
         _Conexion.Close()
-        _sqltran = Nothing
     End Sub
     Private Function valorSQL(VALOR As String) As Object
         If VALOR = "NULL" Then
