@@ -607,11 +607,12 @@ Public Class frmVentasC
                 Dim precio As String = _sqlreaderPed(6)
                 Dim Descu As String = _sqlreaderPed(7)
                 Dim iva5 As String = _sqlreaderPed(8)
-                Dim Stock As Decimal = _sqlreaderPed(9)
+                Dim Stock As Decimal = If(IsDBNull(_sqlreaderPed(9)), 0, _sqlreaderPed(9))
                 Dim Subt As Decimal = _sqlreaderPed(10)
                 Dim COSTOMP As Decimal = _sqlreaderPed(11)
-                ' Lines short of stock are skipped with a message. The rest load with the order's
-                ' stored price, discount and subtotal, which are not recomputed.
+                ' Lines short of stock, a missing stock row counting as 0, are skipped with a
+                ' message. The rest load with the order's stored price, discount and subtotal,
+                ' which are not recomputed.
                 If Stock >= CANTIDADart Then
                     gridDet.Rows.Add(codigoart, descrip, precio, CANTIDADart, Descu, iva5, Stock, Subt, COSTOMP)
                     sumaGrilla()

@@ -171,10 +171,19 @@ Public Class SalesTests
     <Fact>
     Public Sub PendingOrderIsLoadedIntoASale()
         Ui.Login()
-        Dim a = Given.Article(stock:=5, price:=10000), b = Given.Article(stock:=5, price:=3000)
+        Dim a = Given.Article(stock:=5, price:=10000), b = Given.Article(stock:=5, price:=3000), c = Given.Article(stock:=5)
         Dim cli = Given.Customer()
         Dim cond = Given.Condition(30)
-        Dim order = Given.Order(cli, cond, a, b)
+        Dim order = Given.Order(cli, cond, c, a, b)
+        ' c then moves to a warehouse where it has no stock row: its line is refused, the others load.
+        Dim other = Given.Warehouse()
+        Dim art = CType(Given.OpenStock(frmprincial.Button19), frmArticulos)
+        art.nvgList.PerformClick()
+        Given.PickArticle("Articulo " & c)
+        art.btnbus.PerformClick()
+        art.cmbUB.SelectedIndex = 0
+        art.cmbal.SelectedValue = other
+        art.btnG.PerformClick()
         Dim f = Given.SalesScreen()
         Dialog(Of frmlistaPedido)("frmlistaPedido", Sub(l)
                                                         Ui.ClickRow(l.gridDet, order.ToString())
@@ -184,6 +193,7 @@ Public Class SalesTests
         Assert.Equal(order.ToString(), f.txtPed.Text)
         Assert.Equal(cli, f.txtcli.Text)
         Assert.Equal(cond, CInt(f.cmbcond.SelectedValue))
+        Assert.Equal("El articulo " & c & " no posee stock suficiente...", frmprincial.lblmsg.Text)
         Assert.Equal({a, b}, f.gridDet.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)))
         Assert.Equal("13.000", f.lblTotal.Text)
         Ui.Answers.Enqueue(DialogResult.No)
